@@ -1,0 +1,56 @@
+Partial Class FrmProd
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblitotal As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents lblidisc As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label19 As Label
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents Label18 As Label
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents Label17 As Label
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents Label16 As Label
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox10 As TextBox
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents lblvalue As Label
+    Friend WithEvents TextBox8 As TextBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents lbluser As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents TextBox6 As TextBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents lblloc As Label
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label25 As Label
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents lblcateno As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents lbldescription As Label
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents DataGridView2 As DataGridView
+    Friend WithEvents Button3 As Button
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Button1 As Button
+End Class

@@ -1,0 +1,56 @@
+Partial Class Frmmain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbladdress As Label
+    Friend WithEvents lblcontact As Label
+    Friend WithEvents lblNTN As Label
+    Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents lblbusiness As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents lblscroll As Label
+    Friend WithEvents Stock As ToolStripDropDownButton
+    Friend WithEvents ReorderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CreateOrderToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockTakingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents AllToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NoneToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C2ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C3ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C5ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C6ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C7ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C8ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C9ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents C10ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents SalesStatusCustomerWiseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Summary As ToolStripButton
+    Friend WithEvents Label7 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents SalesmanSalesStatusToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GSTClientSalesListToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents lblbranch As Label
+    Friend WithEvents DailyPrograssToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents BankLedgerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaleReturnStockReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CashInHandToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
+    Friend WithEvents Button2 As Button
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents SummaryReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As ToolStripSeparator
+    Friend WithEvents RecipeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ManufacturingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StockIssueToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents pb1 As ProgressBar
+    Friend WithEvents pic_status As PictureBox
+    Friend WithEvents lblprovince As Label
+End Class

@@ -1,0 +1,59 @@
+Partial Class Frmmain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MainMenu As ToolStrip
+    Friend WithEvents Data As ToolStripDropDownButton
+    Friend WithEvents POSToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents CategoryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ProductToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PreviewToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SupplierToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EmployeeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripadmin As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents Tansaction As ToolStripDropDownButton
+    Friend WithEvents DailyLogToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LogReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SupplierLadgerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientLadgerToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents Report As ToolStripDropDownButton
+    Friend WithEvents DailySalesReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CounterWiseReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DailyPurchaseReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents BillWiseReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SupplierWiseReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClientReportToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents EmployeeReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents toolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents barcode As ToolStripButton
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents SMS As ToolStripDropDownButton
+    Friend WithEvents BulkSMSToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CloudSettingsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents Registration As ToolStripButton
+    Friend WithEvents HelpToolStripButton As ToolStripButton
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel5 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel8 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel9 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel10 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel11 As ToolStripStatusLabel
+    Friend WithEvents Password As ToolStripDropDownButton
+    Friend WithEvents ChangePasswordToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel12 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel7 As ToolStripStatusLabel
+
+End Class

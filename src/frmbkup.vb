@@ -1,0 +1,130 @@
+Imports System
+Imports System.IO
+Imports System.Data.SqlClient
+
+Imports Microsoft.VisualBasic
+Public Class frmbkup
+#Region "Fields"
+
+    Private sqlstr As String
+    ''' <summary>
+    ''' Set once when the form is created, so every backup from this window targets the same file
+    ''' name; the hour is two digits, month and day are unpadded.
+    ''' </summary>
+    Private fname As String = "posdbase" & "-" & Format(Date.Now, "yyyy-M-d HH.bak")
+    Private fdname As String = ("bk") + Format(Date.Now, "yyyy-M-d")
+    Private path As String = "D:\pellaBex.Software\dbbkup\"
+    Private restorefilepath As String
+    Private Property Response As Object
+
+#End Region
+
+#Region "Methods"
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        'Backup Database
+        Dim filename1 As String = String.Empty
+        Dim backupPath As String = String.Empty
+        Try
+            If Not Directory.Exists(path & fdname) Then
+                Directory.CreateDirectory(path & fdname)
+            End If
+            Dim DBName As String
+            DBName = "posdbase"
+
+
+            If System.IO.File.Exists("D:\pellaBex.Software\Data\posdbase.mdf") Then
+                backupPath = path & fdname & "\" & fname
+                sqlstr = "BACKUP DATABASE [" & DBName & "] TO DISK='" & backupPath & "'"
+                cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                Connection()
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+                cn.Close()
+            End If
+            lblbkpath.Text = backupPath
+            MsgBox("Database Backup has been Created Successfully!")
+            ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".bak")
+        Catch myerror As Exception
+            MsgBox(myerror.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' KeyPreview is on, so any key pressed over any control closes the form.
+    ''' </summary>
+    Private Sub keyhandler(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+
+        Me.Close()
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        'restore Dtabase
+        Try
+            ' With nothing selected, SelectedIndex is -1 and this throws; the empty Catch below
+            ' means the click then does nothing.
+            Dim resvalue As String = ListBox2.Items.Item(ListBox2.SelectedIndex)
+            Dim backupPath As String = String.Empty
+            Dim DBName As String = "posdbase"
+            ' The pre-restore backup runs only while today's folder does not exist yet; once
+            ' Button1 has created it, no fresh backup is taken before restoring.
+            If Not Directory.Exists(path & fdname) Then
+                'backup database before restore
+                If System.IO.File.Exists("D:\pellaBex.Software\Data\posdbase.mdf") Then
+                    backupPath = path & fdname & "\" & fname
+                    sqlstr = "BACKUP DATABASE [" & DBName & "] TO DISK='" & backupPath & "'"
+                    cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                    Connection()
+                    cmd.ExecuteNonQuery()
+                    cmd.Dispose()
+                    cn.Close()
+                End If
+                ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".Bak")
+            End If
+
+
+            ' Other sessions are dropped and their open transactions rolled back so RESTORE can
+            ' take exclusive access.
+            sqlstr = "ALTER DATABASE [" & DBName & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE"
+            cmd = New SqlClient.SqlCommand(sqlstr, cn)
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
+
+            'restore
+            Dim SqlRestore As String = "USE MASTER RESTORE DATABASE [" & DBName & "] FROM DISK=@restorefile WITH REPLACE"
+            Dim cmd1 As New System.Data.SqlClient.SqlCommand(SqlRestore, cn)
+            cmd1.Parameters.AddWithValue("@restorefile", resvalue)
+            cmd.Dispose()
+            cmd1.ExecuteNonQuery()
+
+            'execute the below sql to  back the ormal usage
+            Dim SQLSingleUser As String = (String.Format("ALTER DATABASE [" & DBName & "] SET MULTI_USER"))
+            ' Reached only when the restore succeeded.
+            Dim cmd2 As New SqlClient.SqlCommand(SQLSingleUser, cn)
+            cmd2.ExecuteNonQuery()
+            MessageBox.Show("Database has been restored successefuly")
+            cn.Close()
+
+        Catch RestoreError As Exception
+        End Try
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            OpenFileDialog1.Filter = "DBbkup | *.Bak"
+            If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ' SafeFileName is the file name without its folder; the full path goes only to
+                ' lblrestore.
+                restorefilepath = OpenFileDialog1.SafeFileName
+                ListBox2.Items.Add(OpenFileDialog1.SafeFileName)
+                lblrestore.Text = OpenFileDialog1.FileName
+            End If
+        Catch myerr As Exception
+        End Try
+
+
+    End Sub
+
+#End Region
+End Class
