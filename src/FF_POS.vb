@@ -12,6 +12,13 @@ Partial Public Class FF_POS
     Private temp_qty As Integer = 1
     Private scomm As Double = 0
     Private lrp As Double = 0
+    Dim sqlstr As String
+    Dim bno As String
+    Dim rcount As Integer
+    Dim deal As Boolean
+    Dim temp_total As Double
+    Dim tempgstp As Integer
+    Dim cust_ID, cust_name, cust_add, cust_no As String
 
     Public Sub New()
         InitializeComponent()

@@ -10,11 +10,9 @@ Partial Public Class FrmReports
         ' All three reports share the [Print] table, so it is emptied first and holds only this
         ' run's rows.
         sqlstr = "Delete from [Print]"
-        With condb
-            .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .Connection()
-            .cmd.ExecuteNonQuery()
-            .cmd.Dispose()
-        End With
+            cmd = New SqlClient.SqlCommand(sqlstr, cn) : Connection()
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
         Dim coupenamt As Double
         Dim str As String
         ' Val gives 0 for blank or non-numeric text. A limit of 0 makes the Double division below
@@ -33,17 +31,16 @@ Partial Public Class FrmReports
             ' Between includes both end dates. The dates are sent as short date strings in the
             ' current culture, so the server has to read them in that format.
             sqlstr = "Select Sum([Qty]) as SumQty,Sum([sTotal]) As SumsTotal From [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name =@cname and Category =@cate"
-            With condb
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn)
-                .cmd.Parameters.AddWithValue("@cname", sname) : .cmd.Parameters.AddWithValue("@cate", ComboBox3.Text)
-                .dr = .cmd.ExecuteReader
-                While .dr.Read
+                cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                cmd.Parameters.AddWithValue("@cname", sname) : cmd.Parameters.AddWithValue("@cate", ComboBox3.Text)
+                dr = cmd.ExecuteReader
+                While dr.Read
                     ' SUM without GROUP BY always returns exactly one row, and it is NULL when
                     ' nothing matched. This check skips clients with no sales, so each client adds
                     ' at most one grid row.
-                    If Not IsDBNull(.dr(1)) Then
-                        Dim sQty As Integer = .dr(0)
-                        Dim sAmount As Double = .dr(1)
+                    If Not IsDBNull(dr(1)) Then
+                        Dim sQty As Integer = dr(0)
+                        Dim sAmount As Double = dr(1)
                         If sAmount > 0 Then
                             Dim ncoupen As Double
                             ' For example, 2430 / 500 = 4.86, which is stored as 4.9 after the
@@ -59,30 +56,28 @@ Partial Public Class FrmReports
                             gp.gatepass_qty = sQty
                             gp.gatepass_amount = sAmount
                             gp.gatepass_limit = coupenamt
-                            .gplist.Add(gp)
+                            gplist.Add(gp)
                             DataGridView1.Rows.Add(sname, ComboBox3.Text, ncoupen, sQty, sAmount, str)
                         End If
                     End If
                 End While
-                .dr.Close() : .cmd.Dispose()
+                dr.Close() : cmd.Dispose()
                 If Not DataGridView1.Rows.Count = 0 Then
                     DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.LightYellow
                 End If
-            End With
         Next
-        With condb
-            .dr.Close() : .cmd.Dispose()
+            dr.Close() : cmd.Dispose()
             ' Rows are collected first and inserted only after every reader is closed. SqlClient
             ' allows only one open reader per connection, and it cannot run other commands while
             ' that reader is open.
-            For Each crlist As gatepass In .gplist
+            For Each crlist As gatepass In gplist
                 sqlstr = "Insert Into[Print] ([Client_Name],[Category],[Schem],[Qty],[Total],[R_Price])Values(@cname,@cate,@schem,@qty,@total,@rprice)"
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn)
-                .cmd.Parameters.AddWithValue("@cname", crlist.gatepass_name) : .cmd.Parameters.AddWithValue("@cate", crlist.gatepass_cate)
-                .cmd.Parameters.AddWithValue("@schem", crlist.gatepass_coupen) : .cmd.Parameters.AddWithValue("@qty", crlist.gatepass_qty)
-                .cmd.Parameters.AddWithValue("@total", crlist.gatepass_amount) : .cmd.Parameters.AddWithValue("@rprice", str)
-                .cmd.ExecuteNonQuery() : .cmd.Dispose()
-            Next : .cmd.Dispose()
+                cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                cmd.Parameters.AddWithValue("@cname", crlist.gatepass_name) : cmd.Parameters.AddWithValue("@cate", crlist.gatepass_cate)
+                cmd.Parameters.AddWithValue("@schem", crlist.gatepass_coupen) : cmd.Parameters.AddWithValue("@qty", crlist.gatepass_qty)
+                cmd.Parameters.AddWithValue("@total", crlist.gatepass_amount) : cmd.Parameters.AddWithValue("@rprice", str)
+                cmd.ExecuteNonQuery() : cmd.Dispose()
+            Next : cmd.Dispose()
             DataGridView1.Columns(0).SortMode = DataGridViewColumnSortMode.Automatic
             Me.Cursor = Cursors.Default
 
@@ -90,8 +85,7 @@ Partial Public Class FrmReports
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.Yellow
                 DataGridView1.Columns(2).DefaultCellStyle.Format = "0.0"
             End If
-            .dr.Close() : .cn.Close()
-        End With
+            dr.Close() : cn.Close()
         ' The totals are read back from the grid, and cells that format as empty are left out.
         txtqty.Text = DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(row) (row.Cells(3).FormattedValue.ToString <> String.Empty)).Select(Function(row) CDbl(row.Cells(3).FormattedValue)).Sum
         ' This counts the grid rows with a coupon value, which is one per client.
@@ -105,42 +99,39 @@ Partial Public Class FrmReports
         Dim DataT As New DataTable
         Try
             sqlstr = "Delete from [Print]"
-            With condb
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .Connection()
-                .cmd.ExecuteNonQuery() : .cmd.Dispose()
-            End With
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : Connection()
+                cmd.ExecuteNonQuery() : cmd.Dispose()
             ' Columns are rebuilt when the DataTable is bound below. The styling that follows
             ' depends on the column order in the select.
             If DataGridView1.Rows.Count > 0 Then DataGridView1.Columns.Clear()
             Me.Cursor = Cursors.WaitCursor
             ' Raw-Product lines are left out when picking products.
             sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Category <>'Raw-Product'"
-            With condb
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .dr = .cmd.ExecuteReader
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : dr = cmd.ExecuteReader
                 srlist.Clear()
-                While .dr.Read
+                While dr.Read
                     addata = New ssreport
-                    addata.proname = .dr("Product").ToString
+                    addata.proname = dr("Product").ToString
                     srlist.Add(addata)
                 End While
-                .dr.Close() : .cmd.Dispose()
+                dr.Close() : cmd.Dispose()
 
                 For Each dr As ssreport In srlist
                     ' INSERT ... SELECT with aggregates adds exactly one row per product. The sums
                     ' match on product name and date only, not category.
                     sqlstr = "Insert into[Print] ([Product],[Schem],[Qty],[Discount],[GST],[Total])" & "Select @pname,sum([Schem]),sum([Qty]),sum([Discount]),sum([GST]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "'"
 
-                    .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .cmd.Parameters.AddWithValue("@pname", dr.proname) : .cmd.ExecuteNonQuery() : .cmd.Dispose()
+                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
                 Next
 
                 sqlstr = "Select [Product],[Schem],[Qty],[Discount],[GST],[Total] from [Print]"
 
                 ' Columns are indexed from here on as 0 Product, 1 Schem, 2 Qty, 3 Discount, 4
                 ' GST, 5 Total.
-                .adp = New SqlClient.SqlDataAdapter(sqlstr, .cn) : DataT.Clear() : .adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
+                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.LightYellow
-                DataGridView1.Columns(2).HeaderText = .qformat
-                DataGridView1.DefaultCellStyle.Format = .numformat
+                DataGridView1.Columns(2).HeaderText = qformat
+                DataGridView1.DefaultCellStyle.Format = numformat
                 DataGridView1.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                 txtqty.Text = DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(row) (row.Cells(2).FormattedValue.ToString <> String.Empty)).Select(Function(row) Convert.ToDouble(row.Cells(2).FormattedValue)).Sum().ToString()
@@ -156,8 +147,7 @@ Partial Public Class FrmReports
                 txtamount.Text = Format(Val(txtamount.Text), ",##0")
 
                 Me.Cursor = Me.DefaultCursor
-                .adp.Dispose() : .cn.Close()
-            End With
+                adp.Dispose() : cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             condb.cn.Close()
@@ -167,43 +157,40 @@ Partial Public Class FrmReports
         Dim DataT As New DataTable
         Try
             sqlstr = "Delete from [Print]"
-            With condb
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .Connection()
-                .cmd.ExecuteNonQuery() : .cmd.Dispose()
-            End With
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : Connection()
+                cmd.ExecuteNonQuery() : cmd.Dispose()
             If DataGridView1.Rows.Count > 0 Then DataGridView1.Columns.Clear()
             Me.Cursor = Cursors.WaitCursor
             ' Distinct is taken over the pair of product and code. A product sold under two codes
             ' gives two rows, and each row carries that product's full totals, because the insert
             ' below filters by name only.
             sqlstr = "Select Distinct[Product],[Code] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Category ='Raw-Product'"
-            With condb
-                .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .dr = .cmd.ExecuteReader
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : dr = cmd.ExecuteReader
                 srlist.Clear()
-                While .dr.Read
+                While dr.Read
                     addata = New ssreport
-                    addata.billno = .dr("Code").ToString
-                    addata.proname = .dr("Product").ToString
+                    addata.billno = dr("Code").ToString
+                    addata.proname = dr("Product").ToString
                     srlist.Add(addata)
                 End While
-                .dr.Close() : .cmd.Dispose()
+                dr.Close() : cmd.Dispose()
 
                 For Each dr As ssreport In srlist
                     ' Only rows whose category is Raw-Product chose the products here. The sums
                     ' match on product name and date only.
                     sqlstr = "Insert into[Print] ([BCode],[Product],[Qty],[Total])" & "Select @bcode,@pname,sum([Qty]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "'"
 
-                    .cmd = New SqlClient.SqlCommand(sqlstr, .cn) : .cmd.Parameters.AddWithValue("@bcode", dr.billno) : .cmd.Parameters.AddWithValue("@pname", dr.proname) : .cmd.ExecuteNonQuery() : .cmd.Dispose()
+                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@bcode", dr.billno) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
                 Next
 
                 ' Columns are indexed from here on as 0 BCode, 1 Product, 2 Qty, 3 Total.
                 sqlstr = "Select [BCode],[Product],[Qty],[Total] from [Print]"
 
-                .adp = New SqlClient.SqlDataAdapter(sqlstr, .cn) : DataT.Clear() : .adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
+                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.LightYellow
-                DataGridView1.Columns(2).HeaderText = .qformat
+                DataGridView1.Columns(2).HeaderText = qformat
                 DataGridView1.Columns(3).HeaderText = "Emp/Section"
-                DataGridView1.DefaultCellStyle.Format = .numformat
+                DataGridView1.DefaultCellStyle.Format = numformat
                 DataGridView1.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
 
                 txtqty.Text = DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(row) (row.Cells(2).FormattedValue.ToString <> String.Empty)).Select(Function(row) Convert.ToDouble(row.Cells(2).FormattedValue)).Sum().ToString()
@@ -216,8 +203,7 @@ Partial Public Class FrmReports
                 txtamount.Text = Format(Val(txtamount.Text), ",##0")
 
                 Me.Cursor = Me.DefaultCursor
-                .adp.Dispose() : .cn.Close()
-            End With
+                adp.Dispose() : cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             condb.cn.Close()

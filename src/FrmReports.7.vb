@@ -50,18 +50,18 @@ Partial Public Class FrmReports
 
             adp.Dispose()
             cn.Close()
-            txtqty.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(5).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(5).FormattedValue)).Sum.ToString()
+            txtqty.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(5).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(5).FormattedValue)).Sum.ToString()
             ' Counts the rows whose Commission cell is not empty; it does not sum them.
-            txtnopro.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(1).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(1).FormattedValue)).Count.ToString()
+            txtnopro.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(1).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(1).FormattedValue)).Count.ToString()
 
             If uuser = "admin" Then
                 ' Admin layout: index 9 is pTotal (cost) and index 10 is sTotal (sales amount).
-                txtcost.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(9).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(9).FormattedValue)).Sum.ToString()
-                txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(10).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(10).FormattedValue)).Sum.ToString()
+                txtcost.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(9).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(9).FormattedValue)).Sum.ToString()
+                txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(10).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(10).FormattedValue)).Sum.ToString()
             Else
                 ' Without pTotal, sTotal sits at index 9, and txtcost is not set, so it keeps its
                 ' earlier text.
-                txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(9).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(9).FormattedValue)).Sum.ToString()
+                txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(9).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(9).FormattedValue)).Sum.ToString()
 
             End If
 
@@ -132,7 +132,7 @@ Partial Public Class FrmReports
             DataGridView1.Columns(7).HeaderText = "Salesman"
             ' Index 5 is Current_Bal, so the total is the outstanding credit of the listed
             ' customers.
-            txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows Where Not row.Cells(5).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(5).FormattedValue)).Sum.ToString()
+            txtamount.Text = (From row As DataGridViewRow In DataGridView1.Rows.Cast(Of DataGridViewRow)() Where Not row.Cells(5).FormattedValue.ToString() = String.Empty Select Convert.ToDouble(row.Cells(5).FormattedValue)).Sum.ToString()
             txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Credit"
         Catch ex As Exception
