@@ -1,0 +1,46 @@
+#!/usr/bin/env bash
+# Builds the program, lays out its working folder run/ (the files it reads by Windows path are
+# literal file names there, see README), starts the stand-ins in stubs/ on this machine, then
+#   bash run.sh        starts the program (under the current display, or Xvfb where there is none)
+#   bash run.sh test   builds and runs all tests
+set -e
+cd "$(dirname "$0")"
+root=$PWD
+dotnet build src/pellaBexNet.vbproj -nologo -v q -clp:ErrorsOnly
+[ "$1" = test ] && dotnet build tests/pellaBexNet.Tests.vbproj -nologo -v q -clp:ErrorsOnly
+
+# The working folder: D:\pellaBex.Software\... and net48\... are the names the program opens.
+d='D:\pellaBex.Software'
+mkdir -p run "src/bin/Debug"
+cd run
+for f in clogo.png Chartbg.jpg Chartlevel.jpg qrc.png 'logo\logoA4.jpg' 'logo\logo.jpg' 'logo\Note.jpg' 'logo\tNote.jpg' wa_qr.jpg; do
+  [ -f "$d\\$f" ] || convert -size 64x64 xc:white "png:$d\\$f"
+done
+for f in online.jpg offline.jpg; do
+  [ -f "../src/bin/Debug/net48\\$f" ] || convert -size 16x16 xc:white "png:../src/bin/Debug/net48\\$f"
+done
+touch "$d\\Remarks.txt"
+
+# This machine answers for the servers the program names.
+grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
+
+pids=()
+trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
+
+exe="$root/src/bin/Debug/net48/pellaBexNet.exe"
+if [ "$1" = test ]; then
+  runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
+  set +e
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml"
+  status=$?
+  python3 - "$root/run/results.xml" <<'PY' || true
+import sys, xml.etree.ElementTree as ET
+a = ET.parse(sys.argv[1]).getroot().find('assembly')
+print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {a.get('skipped')} skipped")
+PY
+  exit $status
+elif [ -n "$DISPLAY" ]; then
+  mono "$exe"
+else
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe"
+fi
