@@ -1,0 +1,2 @@
+Public Class FrmClosing
+End Class

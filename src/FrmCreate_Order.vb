@@ -1,0 +1,3 @@
+Public Class FrmCreate_Order
+    Public porder As Boolean
+End Class

@@ -1,0 +1,3 @@
+Public Class FrmSupplier_legder
+    Public supplier_prt As Boolean
+End Class

@@ -1,0 +1,2 @@
+Public Class Frm_dupbill
+End Class

@@ -1,0 +1,3 @@
+Public Class frmClient_Legder
+    Public Client_prt As Boolean
+End Class
