@@ -2,6 +2,7 @@
 ' writes them as a PDF document (through PDFsharp) or as a PNG picture of one page.
 Imports System.IO
 Imports PdfSharp.Drawing
+Imports PdfSharp.Fonts
 Imports PdfSharp.Pdf
 
 Namespace Global.Microsoft.Reporting.WinForms
@@ -20,9 +21,27 @@ Namespace Global.Microsoft.Reporting.WinForms
             Return result
         End Function
 
+        ''' <summary>Gives PDFsharp, which finds no fonts of its own here, the DejaVu Sans face.</summary>
+        Private Class DejaVuFontResolver
+            Implements IFontResolver
+
+            Public Function ResolveTypeface(familyName As String, bold As Boolean, italic As Boolean) As FontResolverInfo Implements IFontResolver.ResolveTypeface
+                Return New FontResolverInfo("DejaVuSans")
+            End Function
+
+            Public Function GetFont(faceName As String) As Byte() Implements IFontResolver.GetFont
+                Return File.ReadAllBytes("/usr/share/fonts/truetype/dejavu/DejaVuSans.ttf")
+            End Function
+        End Class
+
         Public Function Pdf(report As LocalReport) As Byte()
+            If GlobalFontSettings.FontResolver Is Nothing Then GlobalFontSettings.FontResolver = New DejaVuFontResolver()
             Using document As New PdfDocument()
-                Dim font As New XFont("DejaVu Sans", 9)
+                ' Nothing is compressed: PDFsharp's deflated streams come out truncated under Mono. Text
+                ' is written as plain WinAnsi strings, so the report's words can be found in the file.
+                document.Options.NoCompression = True
+                document.Options.CompressContentStreams = False
+                Dim font As New XFont("DejaVu Sans", 9, XFontStyleEx.Regular, New XPdfFontOptions(PdfFontEncoding.WinAnsi))
                 For Each lines In Pages(report)
                     Dim page = document.AddPage()
                     page.Width = XUnit.FromPoint(PageWidth)
