@@ -14,7 +14,6 @@ Partial Class Frmmain
     End Sub
 
     'NOTE: The following procedure is required by the Windows Form Designer
-    'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
