@@ -1,0 +1,2 @@
+Public Class FrmAdmin
+End Class

@@ -1,0 +1,2 @@
+Public Class FrmCate
+End Class

@@ -1,0 +1,2 @@
+Public Class FrmDaily_Log
+End Class

@@ -1,0 +1,2 @@
+Public Class FrmPassword
+End Class

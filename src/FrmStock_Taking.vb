@@ -1,0 +1,2 @@
+Public Class FrmStock_Taking
+End Class

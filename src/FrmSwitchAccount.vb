@@ -1,0 +1,2 @@
+Public Class FrmSwitchAccount
+End Class

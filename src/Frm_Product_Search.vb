@@ -1,0 +1,2 @@
+Public Class Frm_Product_Search
+End Class

@@ -1,0 +1,2 @@
+Public Class Frm_Summary
+End Class

@@ -1,0 +1,2 @@
+Public Class Frm_title
+End Class

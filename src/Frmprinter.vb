@@ -1,0 +1,2 @@
+Public Class Frmprinter
+End Class

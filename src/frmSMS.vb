@@ -1,0 +1,2 @@
+Public Class frmSMS
+End Class

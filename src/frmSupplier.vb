@@ -1,0 +1,2 @@
+Public Class frmSupplier
+End Class

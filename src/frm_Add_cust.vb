@@ -1,0 +1,2 @@
+Public Class frm_Add_cust
+End Class

@@ -1,0 +1,2 @@
+Public Class frm_Bank
+End Class

@@ -1,0 +1,2 @@
+Public Class frm_Bank_Ledger
+End Class

@@ -1,0 +1,2 @@
+Public Class frm_Colecting_Data
+End Class

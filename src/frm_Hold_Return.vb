@@ -1,0 +1,2 @@
+Public Class frm_Hold_Return
+End Class

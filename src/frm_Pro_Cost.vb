@@ -1,0 +1,2 @@
+Public Class frm_Pro_Cost
+End Class

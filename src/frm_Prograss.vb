@@ -1,0 +1,2 @@
+Public Class frm_Prograss
+End Class

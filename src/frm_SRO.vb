@@ -1,0 +1,2 @@
+Public Class frm_SRO
+End Class

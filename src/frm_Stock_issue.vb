@@ -1,0 +1,2 @@
+Public Class frm_Stock_issue
+End Class

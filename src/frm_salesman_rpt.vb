@@ -1,0 +1,2 @@
+Public Class frm_salesman_rpt
+End Class

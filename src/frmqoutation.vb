@@ -1,0 +1,2 @@
+Public Class frmqoutation
+End Class
