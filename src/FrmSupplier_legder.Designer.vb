@@ -27,6 +27,7 @@ Partial Class FrmSupplier_legder
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -71,6 +72,14 @@ Partial Class FrmSupplier_legder
         Me.Button3.TabIndex = 4
         Me.Button3.Text = "Purchase"
         '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(615, 10)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(90, 25)
+        Me.Button4.TabIndex = 5
+        Me.Button4.Text = "Daily List"
+        '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
@@ -79,7 +88,7 @@ Partial Class FrmSupplier_legder
         Me.DataGridView1.Location = New System.Drawing.Point(12, 44)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(776, 240)
-        Me.DataGridView1.TabIndex = 5
+        Me.DataGridView1.TabIndex = 6
         '
         'DataGridView2
         '
@@ -89,7 +98,7 @@ Partial Class FrmSupplier_legder
         Me.DataGridView2.Location = New System.Drawing.Point(12, 292)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(776, 260)
-        Me.DataGridView2.TabIndex = 6
+        Me.DataGridView2.TabIndex = 7
         '
         'FrmSupplier_legder
         '
@@ -101,6 +110,7 @@ Partial Class FrmSupplier_legder
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.DataGridView2)
         Me.KeyPreview = True
@@ -119,6 +129,7 @@ Partial Class FrmSupplier_legder
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
 End Class

@@ -28,6 +28,8 @@ Partial Class frmClient_Legder
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
         Me.RadioButton3 = New System.Windows.Forms.RadioButton()
@@ -56,6 +58,7 @@ Partial Class frmClient_Legder
         '
         'ComboBox1
         '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox1.Location = New System.Drawing.Point(330, 12)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(140, 21)
@@ -63,6 +66,7 @@ Partial Class frmClient_Legder
         '
         'ComboBox2
         '
+        Me.ComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboBox2.Location = New System.Drawing.Point(480, 12)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(140, 21)
@@ -84,44 +88,60 @@ Partial Class frmClient_Legder
         Me.Button2.TabIndex = 5
         Me.Button2.Text = "List"
         '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(630, 62)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(75, 25)
+        Me.Button3.TabIndex = 6
+        Me.Button3.Text = "Receipt"
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(710, 62)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(75, 25)
+        Me.Button4.TabIndex = 7
+        Me.Button4.Text = "Daily"
+        '
         'RadioButton1
         '
         Me.RadioButton1.Location = New System.Drawing.Point(12, 40)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton1.TabIndex = 6
-        Me.RadioButton1.Text = "Balance"
+        Me.RadioButton1.TabIndex = 8
+        Me.RadioButton1.Text = "With Balance"
         '
         'RadioButton2
         '
         Me.RadioButton2.Location = New System.Drawing.Point(135, 40)
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton2.TabIndex = 7
-        Me.RadioButton2.Text = "Billed"
+        Me.RadioButton2.TabIndex = 9
+        Me.RadioButton2.Text = "Billed in Dates"
         '
         'RadioButton3
         '
         Me.RadioButton3.Location = New System.Drawing.Point(258, 40)
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton3.TabIndex = 8
-        Me.RadioButton3.Text = "Paid"
+        Me.RadioButton3.TabIndex = 10
+        Me.RadioButton3.Text = "Paid in Dates"
         '
         'RadioButton4
         '
         Me.RadioButton4.Location = New System.Drawing.Point(381, 40)
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton4.TabIndex = 9
-        Me.RadioButton4.Text = "Bills"
+        Me.RadioButton4.TabIndex = 11
+        Me.RadioButton4.Text = "Credit Bills"
         '
         'RadioButton5
         '
         Me.RadioButton5.Location = New System.Drawing.Point(504, 40)
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton5.TabIndex = 10
+        Me.RadioButton5.TabIndex = 12
         Me.RadioButton5.Text = "Recovery"
         '
         'RadioButton6
@@ -129,34 +149,34 @@ Partial Class frmClient_Legder
         Me.RadioButton6.Location = New System.Drawing.Point(627, 40)
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(120, 20)
-        Me.RadioButton6.TabIndex = 11
-        Me.RadioButton6.Text = "Silent"
+        Me.RadioButton6.TabIndex = 13
+        Me.RadioButton6.Text = "Unpaid Since"
         '
         'CheckBox1
         '
         Me.CheckBox1.Location = New System.Drawing.Point(12, 62)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(120, 20)
-        Me.CheckBox1.TabIndex = 12
-        Me.CheckBox1.Text = "Credit"
+        Me.CheckBox1.TabIndex = 14
+        Me.CheckBox1.Text = "Bill List"
         '
         'CheckBox2
         '
         Me.CheckBox2.Location = New System.Drawing.Point(135, 62)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(120, 20)
-        Me.CheckBox2.TabIndex = 13
-        Me.CheckBox2.Text = "Debit"
+        Me.CheckBox2.TabIndex = 15
+        Me.CheckBox2.Text = "Recovery List"
         '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 88)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 92)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(776, 420)
-        Me.DataGridView1.TabIndex = 14
+        Me.DataGridView1.Size = New System.Drawing.Size(776, 416)
+        Me.DataGridView1.TabIndex = 16
         '
         'frmClient_Legder
         '
@@ -169,6 +189,8 @@ Partial Class frmClient_Legder
         Me.Controls.Add(Me.ComboBox2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.RadioButton3)
@@ -194,6 +216,8 @@ Partial Class frmClient_Legder
     Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
