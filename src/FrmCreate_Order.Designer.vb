@@ -26,10 +26,7 @@ Partial Class FrmCreate_Order
         Me.lblname = New System.Windows.Forms.Label()
         Me.lblarea = New System.Windows.Forms.Label()
         Me.lblorder_num = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -66,46 +63,22 @@ Partial Class FrmCreate_Order
         Me.lblorder_num.TabIndex = 3
         Me.lblorder_num.Text = "0"
         '
-        'ComboBox1
-        '
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Location = New System.Drawing.Point(12, 44)
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(250, 21)
-        Me.ComboBox1.TabIndex = 4
-        '
-        'TextBox1
-        '
-        Me.TextBox1.Location = New System.Drawing.Point(270, 44)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(80, 20)
-        Me.TextBox1.TabIndex = 5
-        '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(360, 42)
+        Me.Button1.Location = New System.Drawing.Point(12, 42)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(90, 25)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "Add"
-        '
-        'Button2
-        '
-        Me.Button2.Location = New System.Drawing.Point(460, 42)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(90, 25)
-        Me.Button2.TabIndex = 7
-        Me.Button2.Text = "Save"
+        Me.Button1.Size = New System.Drawing.Size(150, 25)
+        Me.Button1.TabIndex = 4
+        Me.Button1.Text = "Save and Print"
         '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
-        Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.Location = New System.Drawing.Point(12, 76)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(776, 430)
-        Me.DataGridView1.TabIndex = 8
+        Me.DataGridView1.TabIndex = 5
         '
         'FrmCreate_Order
         '
@@ -116,10 +89,7 @@ Partial Class FrmCreate_Order
         Me.Controls.Add(Me.lblname)
         Me.Controls.Add(Me.lblarea)
         Me.Controls.Add(Me.lblorder_num)
-        Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Button1)
-        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.DataGridView1)
         Me.KeyPreview = True
         Me.Name = "FrmCreate_Order"
@@ -135,9 +105,6 @@ Partial Class FrmCreate_Order
     Friend WithEvents lblname As System.Windows.Forms.Label
     Friend WithEvents lblarea As System.Windows.Forms.Label
     Friend WithEvents lblorder_num As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
 End Class
