@@ -53,9 +53,9 @@ Partial Public Class FF_POS
         ElseIf cmbpaymode.Text = "Refund" Then
             ief = 3
         End If
-        sqlstr = "Select * from [Temp_Bill] where user =@user"
+        sqlstr = "Select * from [Temp_Bill] where [User] =@user"
         cmd = New SqlClient.SqlCommand(sqlstr, cn)
-        cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
+        cmd.Parameters.AddWithValue("@user", uuser & "")
         Connection()
         dr = cmd.ExecuteReader
         Do While dr.Read
@@ -99,9 +99,9 @@ Partial Public Class FF_POS
             p = 1
         End If
         Try
-            Dim sqlstr As String = "Select Sum([Qty]),Sum([R_Price] * [Qty]),Sum([GST]),Sum([Discount]) from [Temp_Bill] where user =@user"
+            Dim sqlstr As String = "Select Sum([Qty]),Sum([R_Price] * [Qty]),Sum([GST]),Sum([Discount]) from [Temp_Bill] where [User] =@user"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
+            cmd.Parameters.AddWithValue("@user", uuser & "")
             Connection()
             dr = cmd.ExecuteReader
 

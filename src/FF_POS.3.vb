@@ -16,7 +16,7 @@ Partial Public Class FF_POS
             ' Columns are cleared and rebuilt on every reload, so column indexes below refer to
             ' the four selected fields, in query order.
             DataGridView3.Columns.Clear()
-            str = "Select [Qty],[Product],[R_Price],[sTotal] from [Temp_Bill] where user =@User Order by SN"
+            str = "Select [Qty],[Product],[R_Price],[sTotal] from [Temp_Bill] where [User] =@User Order by SN"
 
             adp = New SqlDataAdapter(str, cn)
             adp.SelectCommand.Parameters.AddWithValue("@User", uuser)
@@ -32,7 +32,7 @@ Partial Public Class FF_POS
             DataGridView3.Columns(1).FillWeight = 145
             DataGridView3.Columns(2).FillWeight = 60
             DataGridView3.Columns(3).FillWeight = 70
-            str = "Select Sum([sTotal]) As SumsTotal,sum([Discount]) AS SumDiscount,Sum([Qty]) AS SumQty,count([Code]),sum([pTotal]) AS SumpTotal,sum([Commission]) As SumCommission from [Temp_Bill] where User=@User"
+            str = "Select Sum([sTotal]) As SumsTotal,sum([Discount]) AS SumDiscount,Sum([Qty]) AS SumQty,count([Code]),sum([pTotal]) AS SumpTotal,sum([Commission]) As SumCommission from [Temp_Bill] where [User]=@User"
             cmd = New SqlCommand(str, cn)
             cmd.Parameters.AddWithValue("@User", uuser)
             dr = cmd.ExecuteReader
@@ -158,7 +158,7 @@ Partial Public Class FF_POS
         Bill_No()
 
         Load_bill()
-        POS_Settings(ToolStripuser.Text)
+        POS_Settings("Select * from [POS_Setting] where User_name ='" & uuser & "'")
         If gst = True Then
             ' Only the last line of the file is kept as the advance-tax percent.
             For Each line As String In System.IO.File.ReadLines("D:\pellaBex.Software\AdvTax.txt")
@@ -253,7 +253,7 @@ Partial Public Class FF_POS
                 cmd.Dispose()
                 TT = Val(dr.Item("R_Price")) * Val(txtgstp.Text) / 100
 
-                sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User from [Product] where Product =@Product"
+                sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User],[User_Name]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User,@User from [Product] where Product =@Product"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@Qty", Temp_q)
                 cmd.Parameters.AddWithValue("@GSTP", Val(txtgstp.Text))
@@ -284,7 +284,7 @@ Partial Public Class FF_POS
     Sub ADD_ITEM(temp_code As String)
         Try
             Dim TT As Double
-            sqlstr = "Select * from [Temp_Bill] where Code =@Code and User =@User"
+            sqlstr = "Select * from [Temp_Bill] where Code =@Code and [User] =@User"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@Code", temp_code)
             cmd.Parameters.AddWithValue("@User", uuser)
@@ -300,7 +300,7 @@ Partial Public Class FF_POS
                 ' quantity. For example, rate 250 at 16% and an existing qty of 2 gives qty 3,
                 ' sTotal 750 and GST 40 * 3 = 120.
                 TT = TT * temp_qty
-                sqlstr = "Update [Temp_Bill] Set [Qty]=[Qty]+1,[sTotal]=[R_Price] * @Qty,[GST]=@GST where Code =@Code and user =@User"
+                sqlstr = "Update [Temp_Bill] Set [Qty]=[Qty]+1,[sTotal]=[R_Price] * @Qty,[GST]=@GST where Code =@Code and [User] =@User"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@Qty", temp_qty)
                 cmd.Parameters.AddWithValue("@GST", TT)
@@ -309,7 +309,7 @@ Partial Public Class FF_POS
                 cmd.ExecuteNonQuery()
             Else
                 If deal = False Then
-                    sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User from [Product] where Bcode =@Code"
+                    sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User],[User_Name]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User,@User from [Product] where Bcode =@Code"
                     cmd = New SqlCommand(sqlstr, cn)
                     cmd.Parameters.AddWithValue("@Qty", temp_qty)
                     cmd.Parameters.AddWithValue("@GSTP", Val(txtgstp.Text))
@@ -320,7 +320,7 @@ Partial Public Class FF_POS
                 Else
                     ' In deal mode DataGridView2 holds deal sub-items, so the line is copied from
                     ' Product_Sub rather than Product.
-                    sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User from [Product_Sub] where Bcode =@Code"
+                    sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User],[User_Name]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User,@User from [Product_Sub] where Bcode =@Code"
                     cmd = New SqlCommand(sqlstr, cn)
                     cmd.Parameters.AddWithValue("@Qty", temp_qty)
                     cmd.Parameters.AddWithValue("@GSTP", Val(txtgstp.Text))
@@ -373,7 +373,7 @@ Partial Public Class FF_POS
             If e.ColumnIndex = 4 Then
                 ' This matches on product name, so every line of this user with that name is
                 ' removed, not only the clicked row.
-                sqlstr = "Delete from [Temp_Bill] where Product =@Product and user =@User"
+                sqlstr = "Delete from [Temp_Bill] where Product =@Product and [User] =@User"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@Product", DataGridView3.CurrentRow.Cells(1).Value)
                 cmd.Parameters.AddWithValue("@User", uuser)
@@ -408,9 +408,9 @@ Partial Public Class FF_POS
         Try
             If MsgBox("Do you want to delete cancel bill", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
 
-                sqlstr = "Delete from [Temp_Bill] where user =@User"
+                sqlstr = "Delete from [Temp_Bill] where [User] =@User"
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@User", ToolStripuser.Text)
+                cmd.Parameters.AddWithValue("@User", uuser & "")
                 Call Connection()
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
@@ -455,7 +455,7 @@ Partial Public Class FF_POS
             str = "Insert into [Sales_Detail]([PCTCode],[Code],[Product],[Description],[Category],[QTY],[Discount],[GST],[GSTP],[S_Price],[R_Price],[Disc_Rate],[W_Price],[PR],[pTotal],[sTotal],[FB_No],[B_No],[Sale_Date],[Counter],[User],[User_Type],[Q_W],[Batch_No],[Time],[Ac_Status],[Schem],[Client_ID],[Client_Name],[C_Address],[C_Category],[Salesman],[Commission],[Supplier])" & _
                     "Select [PCTCode],[Code],[Product],[Description],[Category],IIF(([sTotal])<0,-([Qty]),[Qty]),[Discount],[GST],[GSTP],[S_Price],[R_Price],[Disc_Rate],[W_Price],[PR],[pTotal],[sTotal]" & _
                     ",@FB_No,@B_No,@Sale_Date,@Counter,@User" & _
-                    ",@User_Type,[Q_W],[Batch_No],@Time,@Ac_Status,[Schem],@Client_ID,@Client_Name,@C_Address,@C_Category,@User,[Commission],[Supplier] from [Temp_Bill] where User =@User"
+                    ",@User_Type,[Q_W],[Batch_No],@Time,@Ac_Status,[Schem],@Client_ID,@Client_Name,@C_Address,@C_Category,@User,[Commission],[Supplier] from [Temp_Bill] where [User] =@User"
             cmd = New SqlCommand(str, cn)
             cmd.Parameters.AddWithValue("@FB_No", str_fbr_no)
             cmd.Parameters.AddWithValue("@B_No", strb_no)
