@@ -8,10 +8,6 @@ Partial Public Class FF_POS
     ''' receipt (Post_bill), stock deduction, then the user's Temp_Bill is cleared for the next bill.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If reg_s Then
-            MsgBox("Software is not registered, Contact your Administrator", MsgBoxStyle.Critical)
-            Exit Sub
-        End If
         If txtpaid.Text = "" Then MsgBox("Please Enter Value", MsgBoxStyle.Information) : Exit Sub
         If DataGridView3.Rows.Count = 0 Then
             MsgBox("Bill could not be generated", MsgBoxStyle.Critical, "Bill Generating Error...")
