@@ -170,8 +170,6 @@ Partial Public Class FF_POS
 
     Private Sub BackMenuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackMenuToolStripMenuItem.Click
         deal = False
-        DataGridView1.Columns.Clear()
-        DataGridView2.Columns.Clear()
         Load_cate()
         Load_Pro()
     End Sub
