@@ -668,28 +668,28 @@ Partial Class Frmmain
         '
         'Chart1
         '
-        Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea() With {.Name = "ChartArea1"})
         Me.Chart1.Visible = False
         Me.Chart1.Location = New System.Drawing.Point(12, 210)
         Me.Chart1.Name = "Chart1"
-        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Daily Status"))
+        Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series() With {.Name = "Daily Status"})
         Me.Chart1.Size = New System.Drawing.Size(600, 260)
         '
         'Chart2
         '
-        Me.Chart2.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.Chart2.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea() With {.Name = "ChartArea1"})
         Me.Chart2.Visible = False
         Me.Chart2.Location = New System.Drawing.Point(624, 210)
         Me.Chart2.Name = "Chart2"
-        Me.Chart2.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Counter Sale"))
+        Me.Chart2.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series() With {.Name = "Counter Sale"})
         Me.Chart2.Size = New System.Drawing.Size(628, 260)
         '
         'Chart3
         '
-        Me.Chart3.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
+        Me.Chart3.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea() With {.Name = "ChartArea1"})
         Me.Chart3.Location = New System.Drawing.Point(12, 480)
         Me.Chart3.Name = "Chart3"
-        Me.Chart3.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Series1"))
+        Me.Chart3.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series() With {.Name = "Series1"})
         Me.Chart3.Size = New System.Drawing.Size(600, 190)
         '
         'lblscroll
