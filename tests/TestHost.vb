@@ -19,10 +19,10 @@ Public Module TestHost
     Public Const AdminUser As String = "admin"
     Public Const AdminPassword As String = "admin123"
 
-    Private ui As Control
+    Private uiControl As Control
     Private ReadOnly started As New ManualResetEvent(False)
 
-    Public ReadOnly Property F As Global.pellaBex.Net.My.MyProject.MyForms
+    Friend ReadOnly Property F As Global.pellaBex.Net.My.MyProject.MyForms
         Get
             Return Global.pellaBex.Net.My.MyProject.Forms
         End Get
@@ -30,9 +30,9 @@ Public Module TestHost
 
     ''' <summary>Runs body on the UI thread and waits for it; its exception is raised here.</summary>
     Public Sub Ui(body As Action)
-        If ui Is Nothing Then Start()
+        If uiControl Is Nothing Then Start()
         Dim failure As Exception = Nothing
-        ui.Invoke(New MethodInvoker(Sub()
+        uiControl.Invoke(New MethodInvoker(Sub()
                                         Try
                                             body()
                                         Catch ex As Exception
@@ -55,9 +55,9 @@ Public Module TestHost
         Dim t As New Thread(Sub()
                                 Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
                                 AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
-                                ui = New Control()
-                                ui.CreateControl()
-                                Dim h = ui.Handle
+                                uiControl = New Control()
+                                uiControl.CreateControl()
+                                Dim h = uiControl.Handle
                                 Dim answer As New System.Windows.Forms.Timer With {.Interval = 100}
                                 AddHandler answer.Tick, AddressOf AnswerDialogs
                                 answer.Start()
