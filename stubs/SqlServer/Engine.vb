@@ -686,8 +686,12 @@ Public Module Engine
             If dir <> "" AndAlso Not Regex.IsMatch(dir, "^[A-Za-z]:$") AndAlso Not Directory.Exists(dir) Then
                 Throw New TSqlException(3201, "Cannot open backup device '" & path & "'. Operating system error 3(The system cannot find the path specified.).").Add(3013, abnormal)
             End If
-            ' A backup onto an existing file is appended to its media set; RESTORE reads the first set.
-            If File.Exists(path) Then Return
+            ' Without WITH INIT/FORMAT a backup onto an existing file is appended to its media set,
+            ' and RESTORE reads the first set.
+            If File.Exists(path) Then
+                If Not words.Any(Function(t) t.Up = "INIT" OrElse t.Up = "FORMAT") Then Return
+                File.Delete(path)
+            End If
             Using dest = Connect(path, False)
                 Db.BackupDatabase(dest)
             End Using

@@ -2,7 +2,8 @@
 ' posdbase, login sa) on 127.0.0.1:1433. The data lives in the SQLite file named
 ' D:\pellaBex.Software\Data\posdbase.mdf in the working folder; when that file is new it is made
 ' from the schema script given as the first argument (default ../src/posdbase.sql).
-' Start: dotnet run --project stubs/SqlServer -- src/posdbase.sql   (from the program's working folder)
+' Start from the program's working folder run/:  dotnet ../stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll ../src/posdbase.sql
+' (after dotnet build stubs/SqlServer/SqlServer.vbproj).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
