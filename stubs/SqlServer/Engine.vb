@@ -414,17 +414,23 @@ Public Module Engine
         Return l
     End Function
 
-    Private Function IsTextColumn(t As Tok, tables As List(Of String)) As Boolean
-        If t.Kind = "s"c Then Return True
-        If Not t.IsName Then Return False
+    ''' <summary>Declared type of a column of the statement's tables (else of any table), or Nothing.</summary>
+    Private Function ColumnType(name As String, tables As List(Of String)) As String
         For Each pass In {True, False}
             For Each tb In If(pass, tables, Types.Keys.ToList())
                 Dim cols As Dictionary(Of String, String) = Nothing
                 Dim decl As String = Nothing
-                If Types.TryGetValue(tb, cols) AndAlso cols.TryGetValue(t.Name, decl) Then Return KindOf(decl) = "nvarchar"
+                If Types.TryGetValue(tb, cols) AndAlso cols.TryGetValue(name, decl) Then Return decl
             Next
         Next
-        Return False
+        Return Nothing
+    End Function
+
+    Private Function IsTextColumn(t As Tok, tables As List(Of String)) As Boolean
+        If t.Kind = "s"c Then Return True
+        If Not t.IsName Then Return False
+        Dim decl = ColumnType(t.Name, tables)
+        Return decl IsNot Nothing AndAlso KindOf(decl) = "nvarchar"
     End Function
 
     ''' <summary>Rewrites what SQLite reads otherwise: TOP, string +, dbo., USER, ISNULL, SCOPE_IDENTITY.</summary>
@@ -570,6 +576,11 @@ Public Module Engine
                         If Not isExpr AndAlso r("BaseTableName") IsNot DBNull.Value Then
                             Dim cols As Dictionary(Of String, String) = Nothing
                             If Types.TryGetValue(CStr(r("BaseTableName")), cols) Then cols.TryGetValue(CStr(r("BaseColumnName")), decl)
+                        End If
+                        If isExpr Then
+                            ' SUM/MIN/MAX/AVG of one column keep that column's type, as in SQL Server.
+                            Dim agg = Regex.Match(rd.GetName(i), "^(?:sum|min|max|avg) \( (?:\[([^\]]+)\]|(\w+)) \)$", RegexOptions.IgnoreCase)
+                            If agg.Success Then decl = ColumnType(agg.Groups(1).Value & agg.Groups(2).Value, Tables(Tokenize(sql).Where(Function(t) t.Kind <> " "c).ToList()))
                         End If
                         decls.Add(decl)
                         ' SQL Server leaves an expression without AS unnamed; SQLite names it by its text.
