@@ -638,6 +638,8 @@ Public Module Engine
         g = Regex.Match(msg, "^no such table: (?:main\.)?(.*)$")
         If g.Success Then Return New TSqlException(208, "Invalid object name '" & g.Groups(1).Value & "'.")
         g = Regex.Match(msg, "^(?:no such column: (?:.*\.)?|table \S+ has no column named )(.*)$")
+        ' 'dbo' stands where the statement had the USER function, which is no column name.
+        If g.Success AndAlso g.Groups(1).Value = "dbo" Then Return New TSqlException(156, "Incorrect syntax near the keyword 'User'.", 15)
         If g.Success Then Return New TSqlException(207, "Invalid column name '" & g.Groups(1).Value & "'.")
         g = Regex.Match(msg, "^ambiguous column name: (?:.*\.)?(.*)$")
         If g.Success Then Return New TSqlException(209, "Ambiguous column name '" & g.Groups(1).Value & "'.")
@@ -654,7 +656,7 @@ Public Module Engine
         If msg.StartsWith("table ") AndAlso msg.Contains(" values were supplied") Then Return New TSqlException(213, "Column name or number of supplied values does not match table definition.")
         g = Regex.Match(msg, "^near ""(.*)"": syntax error$")
         If g.Success Then
-            If g.Groups(1).Value = "'dbo'" Then Return New TSqlException(156, "Incorrect syntax near the keyword 'user'.", 15)
+            If g.Groups(1).Value = "'dbo'" Then Return New TSqlException(156, "Incorrect syntax near the keyword 'User'.", 15)
             Return New TSqlException(102, "Incorrect syntax near '" & g.Groups(1).Value.Trim("["c, "]"c) & "'.", 15)
         End If
         If msg.StartsWith("incomplete input") Then Return New TSqlException(102, "Incorrect syntax near the end of the statement.", 15)
