@@ -607,8 +607,11 @@ Public Module Engine
                         Else
                             c.Kind = "int"
                         End If
+                        ' nchar(n)/char(n) come back padded with spaces to n, as SQL Server stores them.
+                        Dim fixedLen = If(decls(i) Is Nothing, Nothing, Regex.Match(decls(i), "^n?char\((\d+)\)", RegexOptions.IgnoreCase))
                         For Each r In res.Rows
                             r(i) = ToKind(c.Kind, r(i))
+                            If fixedLen IsNot Nothing AndAlso fixedLen.Success AndAlso r(i) IsNot DBNull.Value Then r(i) = CStr(r(i)).PadRight(CInt(fixedLen.Groups(1).Value))
                         Next
                         If c.Kind = "int" AndAlso res.Rows.Any(Function(r) r(i) IsNot DBNull.Value AndAlso (CLng(r(i)) > Integer.MaxValue OrElse CLng(r(i)) < Integer.MinValue)) Then c.Kind = "bigint"
                         If c.Kind = "int" Then
