@@ -129,7 +129,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             For a = 0 To ChartAreas.Count - 1
                 Dim band As New Rectangle(0, a * Height \ ChartAreas.Count, Width, Height \ ChartAreas.Count)
                 DrawImage(g, ChartAreas(a).BackImage, band)
-                Dim inArea = Series.Where(Function(s) s.ChartArea = ChartAreas(a).Name OrElse (a = 0 AndAlso s.ChartArea = "")).ToList()
+                Dim areaName = ChartAreas(a).Name, first = (a = 0)
+                Dim inArea = Series.Where(Function(s) s.ChartArea = areaName OrElse (first AndAlso s.ChartArea = "")).ToList()
                 Dim points = inArea.SelectMany(Function(s) s.Points.Select(Function(p) New With {.Series = s, .Point = p})).ToList()
                 If points.Count = 0 Then Continue For
                 Dim max = Math.Max(points.Max(Function(p) p.Point.YValues(0)), 1)
@@ -147,9 +148,10 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     End If
                     Dim text As New RectangleF(CSng(band.X + i * slot), bar.Top - labelHeight, CSng(slot), labelHeight)
                     Dim under As New RectangleF(CSng(band.X + i * slot), band.Bottom - labelHeight, CSng(slot), labelHeight)
-                    Using format As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far}
-                        g.DrawString(value.ToString("0.##"), Font, Brushes.Black, text, format)
-                        g.DrawString(points(i).Point.AxisLabel, Font, Brushes.Black, under, format)
+                    Using above As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far},
+                          below As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+                        g.DrawString(value.ToString("0.##"), Font, Brushes.Black, text, above)
+                        g.DrawString(points(i).Point.AxisLabel, Font, Brushes.Black, under, below)
                     End Using
                 Next
             Next
