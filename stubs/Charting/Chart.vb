@@ -1,18 +1,10 @@
 ' Stands in for System.Windows.Forms.DataVisualization.Charting (the Chart control), whose Mono build
 ' throws NotImplementedException: a plain control holding chart areas and series, found by name or
-' index, that draws each series' points as plain bars with their labels. Built as its own assembly
-' (Charting.dll) so the program never loads Mono's assembly of the real name.
+' index, that draws its series' points as plain bars with their labels and values. Built as its own
+' assembly (Charting.dll) so the program never loads Mono's assembly of the real name.
 Imports System.Collections.ObjectModel
-Imports System.ComponentModel
 
 Namespace Global.System.Windows.Forms.DataVisualization.Charting
-
-    ''' <summary>How a series is drawn; every kind is drawn here as plain bars.</summary>
-    Public Enum SeriesChartType
-        Bar
-        Column
-        Pie
-    End Enum
 
     ''' <summary>A collection whose items are found by index or by name.</summary>
     Public Class NamedCollection(Of T As NamedElement)
@@ -31,34 +23,39 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub InsertItem(index As Integer, item As T)
             MyBase.InsertItem(index, item)
             item.Owner = Owner
-            If Owner IsNot Nothing Then Owner.Invalidate()
+            Owner.Invalidate()
         End Sub
     End Class
 
     ''' <summary>Base of the chart's named parts.</summary>
     Public MustInherit Class NamedElement
         Friend Owner As Chart
-        Public Property Name As String = ""
+        Public ReadOnly Property Name As String
+
+        Protected Sub New(name As String)
+            Me.Name = name
+        End Sub
     End Class
 
     Public Class ChartArea
         Inherits NamedElement
-        ''' <summary>File name of the picture drawn behind the area.</summary>
+        ''' <summary>File name of the picture drawn behind the plot.</summary>
         Public Property BackImage As String = ""
-    End Class
 
-    Public Class Legend
-        Inherits NamedElement
+        Public Sub New(name As String)
+            MyBase.New(name)
+        End Sub
     End Class
 
     Public Class Series
         Inherits NamedElement
-        Public Property ChartArea As String = ""
-        Public Property Legend As String = ""
-        Public Property ChartType As SeriesChartType = SeriesChartType.Column
         ''' <summary>File name of the picture the bars are filled with.</summary>
         Public Property BackImage As String = ""
         Public ReadOnly Property Points As New DataPointCollection(Me)
+
+        Public Sub New(name As String)
+            MyBase.New(name)
+        End Sub
     End Class
 
     Public Class DataPoint
@@ -93,10 +90,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class Chart
         Inherits Control
-        Implements ISupportInitialize
 
         Public ReadOnly Property ChartAreas As New NamedCollection(Of ChartArea) With {.Owner = Me}
-        Public ReadOnly Property Legends As New NamedCollection(Of Legend) With {.Owner = Me}
         Public ReadOnly Property Series As New NamedCollection(Of Series) With {.Owner = Me}
         ''' <summary>File name of the picture drawn behind the whole chart.</summary>
         Public Property BackImage As String = ""
@@ -106,13 +101,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             ResizeRedraw = True
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-            Invalidate()
-        End Sub
-
         Private Shared Sub DrawImage(g As Graphics, file As String, area As Rectangle)
             If file = "" OrElse Not IO.File.Exists(file) Then Return
             Using img = Image.FromFile(file)
@@ -120,41 +108,35 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             End Using
         End Sub
 
+        ''' <summary>Draws the pictures behind, then one outlined bar a point, all series side by side.</summary>
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
             DrawImage(g, BackImage, ClientRectangle)
-            ' Each chart area gets an equal band of the control; a series is drawn in its area
-            ' (the first area when it names none).
-            For a = 0 To ChartAreas.Count - 1
-                Dim band As New Rectangle(0, a * Height \ ChartAreas.Count, Width, Height \ ChartAreas.Count)
-                DrawImage(g, ChartAreas(a).BackImage, band)
-                Dim areaName = ChartAreas(a).Name, first = (a = 0)
-                Dim inArea = Series.Where(Function(s) s.ChartArea = areaName OrElse (first AndAlso s.ChartArea = "")).ToList()
-                Dim points = inArea.SelectMany(Function(s) s.Points.Select(Function(p) New With {.Series = s, .Point = p})).ToList()
-                If points.Count = 0 Then Continue For
-                Dim max = Math.Max(points.Max(Function(p) p.Point.YValues(0)), 1)
-                Dim labelHeight = Font.Height * 2
-                Dim slot = band.Width / points.Count
+            For Each area In ChartAreas
+                DrawImage(g, area.BackImage, ClientRectangle)
+            Next
+            Dim points = Series.SelectMany(Function(s) s.Points.Select(Function(p) New With {.Series = s, .Point = p})).ToList()
+            If points.Count = 0 Then Return
+            Dim max = Math.Max(points.Max(Function(p) p.Point.YValues(0)), 1)
+            Dim labelHeight = Font.Height * 2
+            Dim slot = Width / points.Count
+            Using above As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far},
+                  below As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
                 For i = 0 To points.Count - 1
                     Dim value = points(i).Point.YValues(0)
-                    Dim barHeight = CInt(Math.Max(value, 0) / max * (band.Height - labelHeight * 2))
-                    Dim bar As New Rectangle(CInt(band.X + i * slot + slot * 0.15), band.Bottom - labelHeight - barHeight, CInt(slot * 0.7), barHeight)
-                    Dim fill = points(i).Series.BackImage
-                    If fill <> "" AndAlso IO.File.Exists(fill) Then
-                        DrawImage(g, fill, bar)
+                    Dim barHeight = CInt(Math.Max(value, 0) / max * (Height - labelHeight * 2))
+                    Dim bar As New Rectangle(CInt(i * slot + slot * 0.15), Height - labelHeight - barHeight, CInt(slot * 0.7), barHeight)
+                    If points(i).Series.BackImage <> "" AndAlso IO.File.Exists(points(i).Series.BackImage) Then
+                        DrawImage(g, points(i).Series.BackImage, bar)
                     Else
                         g.FillRectangle(Brushes.SteelBlue, bar)
                     End If
-                    Dim text As New RectangleF(CSng(band.X + i * slot), bar.Top - labelHeight, CSng(slot), labelHeight)
-                    Dim under As New RectangleF(CSng(band.X + i * slot), band.Bottom - labelHeight, CSng(slot), labelHeight)
-                    Using above As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Far},
-                          below As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
-                        g.DrawString(value.ToString("0.##"), Font, Brushes.Black, text, above)
-                        g.DrawString(points(i).Point.AxisLabel, Font, Brushes.Black, under, below)
-                    End Using
+                    g.DrawRectangle(Pens.Black, bar)
+                    g.DrawString(value.ToString("0.##"), Font, Brushes.Black, New RectangleF(CSng(i * slot), bar.Top - labelHeight, CSng(slot), labelHeight), above)
+                    g.DrawString(points(i).Point.AxisLabel, Font, Brushes.Black, New RectangleF(CSng(i * slot), Height - labelHeight, CSng(slot), labelHeight), below)
                 Next
-            Next
+            End Using
         End Sub
     End Class
 
