@@ -30,21 +30,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     ''' <summary>Base of the chart's named parts.</summary>
     Public MustInherit Class NamedElement
         Friend Owner As Chart
-        Public ReadOnly Property Name As String
-
-        Protected Sub New(name As String)
-            Me.Name = name
-        End Sub
+        Public Property Name As String = ""
     End Class
 
     Public Class ChartArea
         Inherits NamedElement
         ''' <summary>File name of the picture drawn behind the plot.</summary>
         Public Property BackImage As String = ""
-
-        Public Sub New(name As String)
-            MyBase.New(name)
-        End Sub
     End Class
 
     Public Class Series
@@ -52,10 +44,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         ''' <summary>File name of the picture the bars are filled with.</summary>
         Public Property BackImage As String = ""
         Public ReadOnly Property Points As New DataPointCollection(Me)
-
-        Public Sub New(name As String)
-            MyBase.New(name)
-        End Sub
     End Class
 
     Public Class DataPoint
