@@ -17,20 +17,24 @@ Public Class DataSetTests
         Dim ta As New Sales_recTableAdapter()
         Dim bills As New posdbaseDataSet.Sales_recDataTable()
         Dim bill = NewBill(bills, "DS-1")
-        Assert.Equal(1, ta.Update(bills))
-        Assert.True(bill.SN > 0)
-        Dim read = ta.GetData().FindBySN(bill.SN)
-        Assert.Equal("DS-1", read.FB_No)
-        Assert.Equal(150.5D, read.Paid)
-        Assert.Equal(2.5, read.DiscP)
-        Assert.Equal(Today, read._Date)
-        Assert.Equal(New TimeSpan(10, 30, 0), read.Time)
-        read.Paid = 200D
-        Assert.Equal(1, ta.Update(read))
-        Assert.Equal(200D, CDec(Sql("SELECT Paid FROM Sales_rec WHERE SN = @sn", "@sn", bill.SN)))
-        read.Delete()
-        Assert.Equal(1, ta.Update(read))
-        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM Sales_rec WHERE SN = @sn", "@sn", bill.SN)))
+        Try
+            Assert.Equal(1, ta.Update(bills))
+            Assert.True(bill.SN > 0)
+            Dim read = ta.GetData().FindBySN(bill.SN)
+            Assert.Equal("DS-1", read.FB_No)
+            Assert.Equal(150.5D, read.Paid)
+            Assert.Equal(2.5, read.DiscP)
+            Assert.Equal(Today, read._Date)
+            Assert.Equal(New TimeSpan(10, 30, 0), read.Time)
+            read.Paid = 200D
+            Assert.Equal(1, ta.Update(read))
+            Assert.Equal(200D, CDec(Sql("SELECT Paid FROM Sales_rec WHERE SN = @sn", "@sn", bill.SN)))
+            read.Delete()
+            Assert.Equal(1, ta.Update(read))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM Sales_rec WHERE SN = @sn", "@sn", bill.SN)))
+        Finally
+            Sql("DELETE FROM Sales_rec WHERE FB_No = 'DS-1'")
+        End Try
     End Sub
 
     <Fact>
@@ -63,9 +67,9 @@ Public Class DataSetTests
             Assert.Equal(1, ta.Update(items))
             Dim read = ta.GetData().Select("Code = 'DS-P1'").Single()
             Assert.IsType(Of Long)(read("SN"))
-            Assert.Equal(12.75D, read("S_Price"))
-            Assert.Equal(4.5, read("Qty"))
-            Assert.Equal(True, read("exp_check"))
+            Assert.Equal(Of Object)(12.75D, read("S_Price"))
+            Assert.Equal(Of Object)(4.5, read("Qty"))
+            Assert.Equal(Of Object)(True, read("exp_check"))
             read("Qty") = 1.0
             Assert.Throws(Of InvalidOperationException)(Function() ta.Update(read))
             Assert.Equal(4.5, CDbl(Sql("SELECT Qty FROM Product WHERE Code = 'DS-P1'")))
@@ -85,16 +89,20 @@ Public Class DataSetTests
         user("Basic_Pay") = 1000D
         user("POS") = True
         ds.User.Rows.Add(user)
-        Assert.Equal(1, ta.Update(ds))
-        Dim sn = user("SN")
-        Dim read = ta.GetData().Select("SN = " & sn).Single()
-        Assert.Equal(1000D, read("Basic_Pay"))
-        Assert.Equal(True, read("POS"))
-        user("Level") = "Manager"
-        Assert.Equal(1, ta.Update(ds))
-        Assert.Equal("Manager", CStr(Sql("SELECT [Level] FROM [User] WHERE SN = @sn", "@sn", sn)))
-        user.Delete()
-        Assert.Equal(1, ta.Update(ds))
-        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM [User] WHERE SN = @sn", "@sn", sn)))
+        Try
+            Assert.Equal(1, ta.Update(ds))
+            Dim sn = user("SN")
+            Dim read = ta.GetData().Select("SN = " & sn).Single()
+            Assert.Equal(Of Object)(1000D, read("Basic_Pay"))
+            Assert.Equal(Of Object)(True, read("POS"))
+            user("Level") = "Manager"
+            Assert.Equal(1, ta.Update(ds))
+            Assert.Equal("Manager", CStr(Sql("SELECT [Level] FROM [User] WHERE SN = @sn", "@sn", sn)))
+            user.Delete()
+            Assert.Equal(1, ta.Update(ds))
+            Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM [User] WHERE SN = @sn", "@sn", sn)))
+        Finally
+            Sql("DELETE FROM [User] WHERE Name = 'DataSet tester'")
+        End Try
     End Sub
 End Class
