@@ -131,7 +131,7 @@ Partial Class FrmPOS
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton3, Me.ToolStripButton10, Me.ToolStripButton2, Me.ToolStripButton1, Me.ToolStripButton5, Me.ToolStripButton6, Me.ToolStripButton7, Me.ToolStripButton8, Me.ToolStripButton9, Me.ToolStripButton4, Me.ToolStripComboBox1})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
-        Me.ToolStrip1.Size = New System.Drawing.Size(1264, 25)
+        Me.ToolStrip1.Size = New System.Drawing.Size(1087, 22)
         Me.ToolStrip1.TabIndex = 0
         '
         'ToolStripButton3
@@ -201,15 +201,15 @@ Partial Class FrmPOS
         'lblname
         '
         Me.lblname.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblname.Location = New System.Drawing.Point(6, 30)
+        Me.lblname.Location = New System.Drawing.Point(5, 26)
         Me.lblname.Name = "lblname"
-        Me.lblname.Size = New System.Drawing.Size(600, 24)
+        Me.lblname.Size = New System.Drawing.Size(516, 21)
         Me.lblname.TabIndex = 1
         '
         'lbldate
         '
         Me.lbldate.AutoSize = True
-        Me.lbldate.Location = New System.Drawing.Point(620, 34)
+        Me.lbldate.Location = New System.Drawing.Point(533, 29)
         Me.lbldate.Name = "lbldate"
         Me.lbldate.Size = New System.Drawing.Size(80, 13)
         Me.lbldate.TabIndex = 2
@@ -217,7 +217,7 @@ Partial Class FrmPOS
         'lbltime
         '
         Me.lbltime.AutoSize = True
-        Me.lbltime.Location = New System.Drawing.Point(700, 34)
+        Me.lbltime.Location = New System.Drawing.Point(602, 29)
         Me.lbltime.Name = "lbltime"
         Me.lbltime.Size = New System.Drawing.Size(80, 13)
         Me.lbltime.TabIndex = 3
@@ -225,7 +225,7 @@ Partial Class FrmPOS
         'lblcuser
         '
         Me.lblcuser.AutoSize = True
-        Me.lblcuser.Location = New System.Drawing.Point(780, 34)
+        Me.lblcuser.Location = New System.Drawing.Point(671, 29)
         Me.lblcuser.Name = "lblcuser"
         Me.lblcuser.Size = New System.Drawing.Size(60, 13)
         Me.lblcuser.TabIndex = 4
@@ -233,7 +233,7 @@ Partial Class FrmPOS
         'lblcounter
         '
         Me.lblcounter.AutoSize = True
-        Me.lblcounter.Location = New System.Drawing.Point(850, 34)
+        Me.lblcounter.Location = New System.Drawing.Point(731, 29)
         Me.lblcounter.Name = "lblcounter"
         Me.lblcounter.Size = New System.Drawing.Size(60, 13)
         Me.lblcounter.TabIndex = 5
@@ -246,9 +246,9 @@ Partial Class FrmPOS
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView2.Visible = False
-        Me.DataGridView2.Location = New System.Drawing.Point(6, 90)
+        Me.DataGridView2.Location = New System.Drawing.Point(5, 77)
         Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(830, 300)
+        Me.DataGridView2.Size = New System.Drawing.Size(714, 258)
         Me.DataGridView2.TabIndex = 6
         '
         'DataGridView1
@@ -256,15 +256,15 @@ Partial Class FrmPOS
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(6, 60)
+        Me.DataGridView1.Location = New System.Drawing.Point(5, 52)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(830, 400)
+        Me.DataGridView1.Size = New System.Drawing.Size(714, 344)
         Me.DataGridView1.TabIndex = 7
         '
         'lblword
         '
         Me.lblword.AutoSize = True
-        Me.lblword.Location = New System.Drawing.Point(6, 466)
+        Me.lblword.Location = New System.Drawing.Point(5, 401)
         Me.lblword.Name = "lblword"
         Me.lblword.Size = New System.Drawing.Size(830, 13)
         Me.lblword.TabIndex = 8
@@ -272,7 +272,7 @@ Partial Class FrmPOS
         'lblbillstatus
         '
         Me.lblbillstatus.AutoSize = True
-        Me.lblbillstatus.Location = New System.Drawing.Point(6, 484)
+        Me.lblbillstatus.Location = New System.Drawing.Point(5, 416)
         Me.lblbillstatus.Name = "lblbillstatus"
         Me.lblbillstatus.Size = New System.Drawing.Size(400, 13)
         Me.lblbillstatus.TabIndex = 9
@@ -280,7 +280,7 @@ Partial Class FrmPOS
         'lbllastrate
         '
         Me.lbllastrate.AutoSize = True
-        Me.lbllastrate.Location = New System.Drawing.Point(420, 484)
+        Me.lbllastrate.Location = New System.Drawing.Point(361, 416)
         Me.lbllastrate.Name = "lbllastrate"
         Me.lbllastrate.Size = New System.Drawing.Size(200, 13)
         Me.lbllastrate.TabIndex = 10
@@ -289,7 +289,7 @@ Partial Class FrmPOS
         '
         Me.lblbup.AutoSize = True
         Me.lblbup.ForeColor = System.Drawing.Color.Red
-        Me.lblbup.Location = New System.Drawing.Point(6, 502)
+        Me.lblbup.Location = New System.Drawing.Point(5, 432)
         Me.lblbup.Name = "lblbup"
         Me.lblbup.Size = New System.Drawing.Size(400, 13)
         Me.lblbup.TabIndex = 11
@@ -297,7 +297,7 @@ Partial Class FrmPOS
         'lblsb_status
         '
         Me.lblsb_status.AutoSize = True
-        Me.lblsb_status.Location = New System.Drawing.Point(420, 502)
+        Me.lblsb_status.Location = New System.Drawing.Point(361, 432)
         Me.lblsb_status.Name = "lblsb_status"
         Me.lblsb_status.Size = New System.Drawing.Size(200, 13)
         Me.lblsb_status.TabIndex = 12
@@ -305,249 +305,248 @@ Partial Class FrmPOS
         'chkprint
         '
         Me.chkprint.AutoSize = True
-        Me.chkprint.Location = New System.Drawing.Point(6, 522)
+        Me.chkprint.Location = New System.Drawing.Point(5, 449)
         Me.chkprint.Name = "chkprint"
-        Me.chkprint.Size = New System.Drawing.Size(59, 17)
+        Me.chkprint.Size = New System.Drawing.Size(51, 15)
         Me.chkprint.TabIndex = 13
         Me.chkprint.Text = "Print"
         '
         'chkview
         '
         Me.chkview.AutoSize = True
-        Me.chkview.Location = New System.Drawing.Point(71, 522)
+        Me.chkview.Location = New System.Drawing.Point(61, 449)
         Me.chkview.Name = "chkview"
-        Me.chkview.Size = New System.Drawing.Size(73, 17)
+        Me.chkview.Size = New System.Drawing.Size(63, 15)
         Me.chkview.TabIndex = 14
         Me.chkview.Text = "Preview"
         '
         'chkA4
         '
         Me.chkA4.AutoSize = True
-        Me.chkA4.Location = New System.Drawing.Point(150, 522)
+        Me.chkA4.Location = New System.Drawing.Point(129, 449)
         Me.chkA4.Name = "chkA4"
-        Me.chkA4.Size = New System.Drawing.Size(38, 17)
+        Me.chkA4.Size = New System.Drawing.Size(33, 15)
         Me.chkA4.TabIndex = 15
         Me.chkA4.Text = "A4"
         '
         'chk80mm
         '
         Me.chk80mm.AutoSize = True
-        Me.chk80mm.Location = New System.Drawing.Point(194, 522)
+        Me.chk80mm.Location = New System.Drawing.Point(167, 449)
         Me.chk80mm.Name = "chk80mm"
-        Me.chk80mm.Size = New System.Drawing.Size(52, 17)
+        Me.chk80mm.Size = New System.Drawing.Size(45, 15)
         Me.chk80mm.TabIndex = 16
         Me.chk80mm.Text = "80mm"
         '
         'chkgst
         '
         Me.chkgst.AutoSize = True
-        Me.chkgst.Location = New System.Drawing.Point(252, 522)
+        Me.chkgst.Location = New System.Drawing.Point(217, 449)
         Me.chkgst.Name = "chkgst"
-        Me.chkgst.Size = New System.Drawing.Size(45, 17)
+        Me.chkgst.Size = New System.Drawing.Size(39, 15)
         Me.chkgst.TabIndex = 17
         Me.chkgst.Text = "GST"
         '
         'chkschm
         '
         Me.chkschm.AutoSize = True
-        Me.chkschm.Location = New System.Drawing.Point(303, 522)
+        Me.chkschm.Location = New System.Drawing.Point(261, 449)
         Me.chkschm.Name = "chkschm"
-        Me.chkschm.Size = New System.Drawing.Size(59, 17)
+        Me.chkschm.Size = New System.Drawing.Size(51, 15)
         Me.chkschm.TabIndex = 18
         Me.chkschm.Text = "Schem"
         '
         'chkdisc
         '
         Me.chkdisc.AutoSize = True
-        Me.chkdisc.Location = New System.Drawing.Point(368, 522)
+        Me.chkdisc.Location = New System.Drawing.Point(316, 449)
         Me.chkdisc.Name = "chkdisc"
-        Me.chkdisc.Size = New System.Drawing.Size(52, 17)
+        Me.chkdisc.Size = New System.Drawing.Size(45, 15)
         Me.chkdisc.TabIndex = 19
         Me.chkdisc.Text = "Disc"
         '
         'chkrp
         '
         Me.chkrp.AutoSize = True
-        Me.chkrp.Location = New System.Drawing.Point(426, 522)
+        Me.chkrp.Location = New System.Drawing.Point(366, 449)
         Me.chkrp.Name = "chkrp"
-        Me.chkrp.Size = New System.Drawing.Size(108, 17)
+        Me.chkrp.Size = New System.Drawing.Size(93, 15)
         Me.chkrp.TabIndex = 20
         Me.chkrp.Text = "Retail Price"
         '
         'chkwp
         '
         Me.chkwp.AutoSize = True
-        Me.chkwp.Location = New System.Drawing.Point(540, 522)
+        Me.chkwp.Location = New System.Drawing.Point(464, 449)
         Me.chkwp.Name = "chkwp"
-        Me.chkwp.Size = New System.Drawing.Size(129, 17)
+        Me.chkwp.Size = New System.Drawing.Size(111, 15)
         Me.chkwp.TabIndex = 21
         Me.chkwp.Text = "Wholesale Price"
         '
         'chkPrate
         '
         Me.chkPrate.AutoSize = True
-        Me.chkPrate.Location = New System.Drawing.Point(675, 522)
+        Me.chkPrate.Location = New System.Drawing.Point(580, 449)
         Me.chkPrate.Name = "chkPrate"
-        Me.chkPrate.Size = New System.Drawing.Size(87, 17)
+        Me.chkPrate.Size = New System.Drawing.Size(75, 15)
         Me.chkPrate.TabIndex = 22
         Me.chkPrate.Text = "Last Rate"
         '
         'chkurdu
         '
         Me.chkurdu.AutoSize = True
-        Me.chkurdu.Location = New System.Drawing.Point(768, 522)
+        Me.chkurdu.Location = New System.Drawing.Point(660, 449)
         Me.chkurdu.Name = "chkurdu"
-        Me.chkurdu.Size = New System.Drawing.Size(52, 17)
+        Me.chkurdu.Size = New System.Drawing.Size(45, 15)
         Me.chkurdu.TabIndex = 23
         Me.chkurdu.Text = "Urdu"
         '
         'chksms
         '
         Me.chksms.AutoSize = True
-        Me.chksms.Location = New System.Drawing.Point(6, 544)
+        Me.chksms.Location = New System.Drawing.Point(5, 468)
         Me.chksms.Name = "chksms"
-        Me.chksms.Size = New System.Drawing.Size(45, 17)
+        Me.chksms.Size = New System.Drawing.Size(39, 15)
         Me.chksms.TabIndex = 24
         Me.chksms.Text = "SMS"
         '
         'chkwa
         '
         Me.chkwa.AutoSize = True
-        Me.chkwa.Location = New System.Drawing.Point(57, 544)
+        Me.chkwa.Location = New System.Drawing.Point(49, 468)
         Me.chkwa.Name = "chkwa"
-        Me.chkwa.Size = New System.Drawing.Size(80, 17)
+        Me.chkwa.Size = New System.Drawing.Size(69, 15)
         Me.chkwa.TabIndex = 25
         Me.chkwa.Text = "WhatsApp"
         '
         'chktrd
         '
         Me.chktrd.AutoSize = True
-        Me.chktrd.Location = New System.Drawing.Point(143, 544)
+        Me.chktrd.Location = New System.Drawing.Point(123, 468)
         Me.chktrd.Name = "chktrd"
-        Me.chktrd.Size = New System.Drawing.Size(59, 17)
+        Me.chktrd.Size = New System.Drawing.Size(51, 15)
         Me.chktrd.TabIndex = 26
         Me.chktrd.Text = "Trade"
         '
         'chkntn
         '
         Me.chkntn.AutoSize = True
-        Me.chkntn.Location = New System.Drawing.Point(208, 544)
+        Me.chkntn.Location = New System.Drawing.Point(179, 468)
         Me.chkntn.Name = "chkntn"
-        Me.chkntn.Size = New System.Drawing.Size(45, 17)
+        Me.chkntn.Size = New System.Drawing.Size(39, 15)
         Me.chkntn.TabIndex = 27
         Me.chkntn.Text = "NTN"
         '
         'chkms
         '
         Me.chkms.AutoSize = True
-        Me.chkms.Location = New System.Drawing.Point(259, 544)
+        Me.chkms.Location = New System.Drawing.Point(223, 468)
         Me.chkms.Name = "chkms"
-        Me.chkms.Size = New System.Drawing.Size(52, 17)
+        Me.chkms.Size = New System.Drawing.Size(45, 15)
         Me.chkms.TabIndex = 28
         Me.chkms.Text = "Name"
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(6, 570)
+        Me.Button3.Location = New System.Drawing.Point(5, 490)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(110, 30)
+        Me.Button3.Size = New System.Drawing.Size(95, 26)
         Me.Button3.TabIndex = 29
         Me.Button3.Text = "Settings"
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(122, 570)
+        Me.Button4.Location = New System.Drawing.Point(105, 490)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(110, 30)
+        Me.Button4.Size = New System.Drawing.Size(95, 26)
         Me.Button4.TabIndex = 30
         Me.Button4.Text = "Summary"
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(238, 570)
+        Me.Button5.Location = New System.Drawing.Point(205, 490)
         Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(110, 30)
+        Me.Button5.Size = New System.Drawing.Size(95, 26)
         Me.Button5.TabIndex = 31
         Me.Button5.Text = "Printer"
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(354, 570)
+        Me.Button6.Location = New System.Drawing.Point(304, 490)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(110, 30)
+        Me.Button6.Size = New System.Drawing.Size(95, 26)
         Me.Button6.TabIndex = 32
         Me.Button6.Text = "Quotation"
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(470, 570)
+        Me.Button8.Location = New System.Drawing.Point(404, 490)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(110, 30)
+        Me.Button8.Size = New System.Drawing.Size(95, 26)
         Me.Button8.TabIndex = 33
         Me.Button8.Text = "Online Booking"
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(586, 570)
+        Me.Button15.Location = New System.Drawing.Point(504, 490)
         Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(110, 30)
+        Me.Button15.Size = New System.Drawing.Size(95, 26)
         Me.Button15.TabIndex = 34
         Me.Button15.Text = "Dispatch"
         '
         'btntitle
         '
-        Me.btntitle.Location = New System.Drawing.Point(702, 570)
+        Me.btntitle.Location = New System.Drawing.Point(604, 490)
         Me.btntitle.Name = "btntitle"
-        Me.btntitle.Size = New System.Drawing.Size(110, 30)
+        Me.btntitle.Size = New System.Drawing.Size(95, 26)
         Me.btntitle.TabIndex = 35
         Me.btntitle.Text = "Title"
         '
         'imgqr
         '
         Me.imgqr.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.imgqr.Location = New System.Drawing.Point(736, 580)
+        Me.imgqr.Location = New System.Drawing.Point(633, 521)
         Me.imgqr.Name = "imgqr"
-        Me.imgqr.Size = New System.Drawing.Size(100, 100)
+        Me.imgqr.Size = New System.Drawing.Size(60, 60)
         Me.imgqr.TabIndex = 36
         '
         'pb1
         '
         Me.pb1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.pb1.Location = New System.Drawing.Point(620, 580)
+        Me.pb1.Location = New System.Drawing.Point(559, 521)
         Me.pb1.Name = "pb1"
-        Me.pb1.Size = New System.Drawing.Size(100, 100)
+        Me.pb1.Size = New System.Drawing.Size(60, 60)
         Me.pb1.TabIndex = 37
         '
         'lblBNo
         '
         Me.lblBNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBNo.Location = New System.Drawing.Point(846, 60)
+        Me.lblBNo.Location = New System.Drawing.Point(728, 52)
         Me.lblBNo.Name = "lblBNo"
-        Me.lblBNo.Size = New System.Drawing.Size(200, 20)
+        Me.lblBNo.Size = New System.Drawing.Size(172, 17)
         Me.lblBNo.TabIndex = 38
         '
         'DateTimePicker2
         '
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(1056, 60)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(908, 52)
         Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(110, 20)
+        Me.DateTimePicker2.Size = New System.Drawing.Size(95, 17)
         Me.DateTimePicker2.TabIndex = 39
         '
         'lbltotal
         '
         Me.lbltotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbltotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.lbltotal.Location = New System.Drawing.Point(846, 84)
+        Me.lbltotal.Location = New System.Drawing.Point(728, 72)
         Me.lbltotal.Name = "lbltotal"
-        Me.lbltotal.Size = New System.Drawing.Size(406, 40)
+        Me.lbltotal.Size = New System.Drawing.Size(349, 34)
         Me.lbltotal.TabIndex = 40
-        Me.lbltotal.Text = "0"
         '
         'lbltqty
         '
         Me.lbltqty.AutoSize = True
-        Me.lbltqty.Location = New System.Drawing.Point(846, 130)
+        Me.lbltqty.Location = New System.Drawing.Point(728, 112)
         Me.lbltqty.Name = "lbltqty"
         Me.lbltqty.Size = New System.Drawing.Size(190, 13)
         Me.lbltqty.TabIndex = 41
@@ -556,7 +555,7 @@ Partial Class FrmPOS
         'lblnqty
         '
         Me.lblnqty.AutoSize = True
-        Me.lblnqty.Location = New System.Drawing.Point(1056, 130)
+        Me.lblnqty.Location = New System.Drawing.Point(908, 112)
         Me.lblnqty.Name = "lblnqty"
         Me.lblnqty.Size = New System.Drawing.Size(190, 13)
         Me.lblnqty.TabIndex = 42
@@ -565,7 +564,7 @@ Partial Class FrmPOS
         'lblgst
         '
         Me.lblgst.AutoSize = True
-        Me.lblgst.Location = New System.Drawing.Point(846, 148)
+        Me.lblgst.Location = New System.Drawing.Point(728, 127)
         Me.lblgst.Name = "lblgst"
         Me.lblgst.Size = New System.Drawing.Size(190, 13)
         Me.lblgst.TabIndex = 43
@@ -574,7 +573,7 @@ Partial Class FrmPOS
         'lbldisc
         '
         Me.lbldisc.AutoSize = True
-        Me.lbldisc.Location = New System.Drawing.Point(1056, 148)
+        Me.lbldisc.Location = New System.Drawing.Point(908, 127)
         Me.lbldisc.Name = "lbldisc"
         Me.lbldisc.Size = New System.Drawing.Size(190, 13)
         Me.lbldisc.TabIndex = 44
@@ -583,7 +582,7 @@ Partial Class FrmPOS
         'lbltdisc
         '
         Me.lbltdisc.AutoSize = True
-        Me.lbltdisc.Location = New System.Drawing.Point(846, 166)
+        Me.lbltdisc.Location = New System.Drawing.Point(728, 143)
         Me.lbltdisc.Name = "lbltdisc"
         Me.lbltdisc.Size = New System.Drawing.Size(190, 13)
         Me.lbltdisc.TabIndex = 45
@@ -592,7 +591,7 @@ Partial Class FrmPOS
         'lblcarige
         '
         Me.lblcarige.AutoSize = True
-        Me.lblcarige.Location = New System.Drawing.Point(1056, 166)
+        Me.lblcarige.Location = New System.Drawing.Point(908, 143)
         Me.lblcarige.Name = "lblcarige"
         Me.lblcarige.Size = New System.Drawing.Size(190, 13)
         Me.lblcarige.TabIndex = 46
@@ -601,7 +600,7 @@ Partial Class FrmPOS
         'lbladvtax
         '
         Me.lbladvtax.AutoSize = True
-        Me.lbladvtax.Location = New System.Drawing.Point(846, 184)
+        Me.lbladvtax.Location = New System.Drawing.Point(728, 158)
         Me.lbladvtax.Name = "lbladvtax"
         Me.lbladvtax.Size = New System.Drawing.Size(190, 13)
         Me.lbladvtax.TabIndex = 47
@@ -610,7 +609,7 @@ Partial Class FrmPOS
         'lbladvhtax
         '
         Me.lbladvhtax.AutoSize = True
-        Me.lbladvhtax.Location = New System.Drawing.Point(1056, 184)
+        Me.lbladvhtax.Location = New System.Drawing.Point(908, 158)
         Me.lbladvhtax.Name = "lbladvhtax"
         Me.lbladvhtax.Size = New System.Drawing.Size(190, 13)
         Me.lbladvhtax.TabIndex = 48
@@ -619,7 +618,7 @@ Partial Class FrmPOS
         'lblfurtax
         '
         Me.lblfurtax.AutoSize = True
-        Me.lblfurtax.Location = New System.Drawing.Point(846, 202)
+        Me.lblfurtax.Location = New System.Drawing.Point(728, 174)
         Me.lblfurtax.Name = "lblfurtax"
         Me.lblfurtax.Size = New System.Drawing.Size(190, 13)
         Me.lblfurtax.TabIndex = 49
@@ -628,7 +627,7 @@ Partial Class FrmPOS
         'lblsm_amount
         '
         Me.lblsm_amount.AutoSize = True
-        Me.lblsm_amount.Location = New System.Drawing.Point(1056, 202)
+        Me.lblsm_amount.Location = New System.Drawing.Point(908, 174)
         Me.lblsm_amount.Name = "lblsm_amount"
         Me.lblsm_amount.Size = New System.Drawing.Size(190, 13)
         Me.lblsm_amount.TabIndex = 50
@@ -636,38 +635,38 @@ Partial Class FrmPOS
         '
         'txtadvtax
         '
-        Me.txtadvtax.Location = New System.Drawing.Point(846, 220)
+        Me.txtadvtax.Location = New System.Drawing.Point(728, 189)
         Me.txtadvtax.Name = "txtadvtax"
-        Me.txtadvtax.Size = New System.Drawing.Size(60, 20)
+        Me.txtadvtax.Size = New System.Drawing.Size(52, 17)
         Me.txtadvtax.TabIndex = 51
         '
         'txtadvhtax
         '
-        Me.txtadvhtax.Location = New System.Drawing.Point(916, 220)
+        Me.txtadvhtax.Location = New System.Drawing.Point(788, 189)
         Me.txtadvhtax.Name = "txtadvhtax"
-        Me.txtadvhtax.Size = New System.Drawing.Size(60, 20)
+        Me.txtadvhtax.Size = New System.Drawing.Size(52, 17)
         Me.txtadvhtax.TabIndex = 52
         '
         'txtfurtax
         '
-        Me.txtfurtax.Location = New System.Drawing.Point(986, 220)
+        Me.txtfurtax.Location = New System.Drawing.Point(848, 189)
         Me.txtfurtax.Name = "txtfurtax"
-        Me.txtfurtax.Size = New System.Drawing.Size(60, 20)
+        Me.txtfurtax.Size = New System.Drawing.Size(52, 17)
         Me.txtfurtax.TabIndex = 53
         '
         'cmbstatus
         '
         Me.cmbstatus.Items.AddRange(New Object() {"Invoice", "Quotation", "Recipe"})
         Me.cmbstatus.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbstatus.Location = New System.Drawing.Point(846, 246)
+        Me.cmbstatus.Location = New System.Drawing.Point(728, 212)
         Me.cmbstatus.Name = "cmbstatus"
-        Me.cmbstatus.Size = New System.Drawing.Size(150, 21)
+        Me.cmbstatus.Size = New System.Drawing.Size(129, 18)
         Me.cmbstatus.TabIndex = 54
         '
         'lblsaletype
         '
         Me.lblsaletype.AutoSize = True
-        Me.lblsaletype.Location = New System.Drawing.Point(1006, 250)
+        Me.lblsaletype.Location = New System.Drawing.Point(865, 215)
         Me.lblsaletype.Name = "lblsaletype"
         Me.lblsaletype.Size = New System.Drawing.Size(100, 13)
         Me.lblsaletype.TabIndex = 55
@@ -676,102 +675,100 @@ Partial Class FrmPOS
         '
         Me.cmbpaymode.Items.AddRange(New Object() {"Cash", "Bank Transfer", "Easypaisa", "Credit", "Refund"})
         Me.cmbpaymode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cmbpaymode.Location = New System.Drawing.Point(846, 273)
+        Me.cmbpaymode.Location = New System.Drawing.Point(728, 235)
         Me.cmbpaymode.Name = "cmbpaymode"
-        Me.cmbpaymode.Size = New System.Drawing.Size(150, 21)
+        Me.cmbpaymode.Size = New System.Drawing.Size(129, 18)
         Me.cmbpaymode.TabIndex = 56
         '
         'cmbrefund
         '
-        Me.cmbrefund.Location = New System.Drawing.Point(1006, 273)
+        Me.cmbrefund.Location = New System.Drawing.Point(865, 235)
         Me.cmbrefund.Name = "cmbrefund"
-        Me.cmbrefund.Size = New System.Drawing.Size(150, 21)
+        Me.cmbrefund.Size = New System.Drawing.Size(129, 18)
         Me.cmbrefund.TabIndex = 57
         '
         'txtonline
         '
-        Me.txtonline.Location = New System.Drawing.Point(846, 300)
+        Me.txtonline.Location = New System.Drawing.Point(728, 258)
         Me.txtonline.Name = "txtonline"
-        Me.txtonline.Size = New System.Drawing.Size(150, 20)
+        Me.txtonline.Size = New System.Drawing.Size(129, 17)
         Me.txtonline.TabIndex = 58
         '
         'TextBox2
         '
         Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox2.Location = New System.Drawing.Point(846, 326)
+        Me.TextBox2.Location = New System.Drawing.Point(728, 280)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(150, 26)
+        Me.TextBox2.Size = New System.Drawing.Size(129, 22)
         Me.TextBox2.TabIndex = 59
-        Me.TextBox2.Text = "0"
         '
         'TextBox3
         '
         Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox3.Location = New System.Drawing.Point(1006, 326)
+        Me.TextBox3.Location = New System.Drawing.Point(865, 280)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(150, 26)
+        Me.TextBox3.Size = New System.Drawing.Size(129, 22)
         Me.TextBox3.TabIndex = 60
-        Me.TextBox3.Text = "0"
         '
         'chkautototal
         '
         Me.chkautototal.AutoSize = True
-        Me.chkautototal.Location = New System.Drawing.Point(846, 358)
+        Me.chkautototal.Location = New System.Drawing.Point(728, 308)
         Me.chkautototal.Name = "chkautototal"
-        Me.chkautototal.Size = New System.Drawing.Size(94, 17)
+        Me.chkautototal.Size = New System.Drawing.Size(81, 15)
         Me.chkautototal.TabIndex = 61
         Me.chkautototal.Text = "Auto Total"
         '
         'Button1
         '
         Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(846, 382)
+        Me.Button1.Location = New System.Drawing.Point(728, 329)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(120, 36)
+        Me.Button1.Size = New System.Drawing.Size(103, 31)
         Me.Button1.TabIndex = 62
         Me.Button1.Text = "Paid"
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(972, 382)
+        Me.Button9.Location = New System.Drawing.Point(836, 329)
         Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(120, 36)
+        Me.Button9.Size = New System.Drawing.Size(103, 31)
         Me.Button9.TabIndex = 63
         Me.Button9.Text = "Update"
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(1098, 382)
+        Me.Button2.Location = New System.Drawing.Point(944, 329)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(120, 36)
+        Me.Button2.Size = New System.Drawing.Size(103, 31)
         Me.Button2.TabIndex = 64
         Me.Button2.Text = "Refund"
         '
         'txtsearch
         '
-        Me.txtsearch.Location = New System.Drawing.Point(846, 424)
+        Me.txtsearch.Location = New System.Drawing.Point(728, 365)
         Me.txtsearch.Name = "txtsearch"
-        Me.txtsearch.Size = New System.Drawing.Size(150, 20)
+        Me.txtsearch.Size = New System.Drawing.Size(129, 17)
         Me.txtsearch.TabIndex = 65
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(1006, 424)
+        Me.ComboBox1.Location = New System.Drawing.Point(865, 365)
         Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(150, 21)
+        Me.ComboBox1.Size = New System.Drawing.Size(129, 18)
         Me.ComboBox1.TabIndex = 66
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(846, 452)
+        Me.TextBox5.Location = New System.Drawing.Point(728, 389)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox5.Size = New System.Drawing.Size(215, 17)
         Me.TextBox5.TabIndex = 67
         '
         'lblid
         '
         Me.lblid.AutoSize = True
-        Me.lblid.Location = New System.Drawing.Point(1106, 456)
+        Me.lblid.Location = New System.Drawing.Point(951, 392)
         Me.lblid.Name = "lblid"
         Me.lblid.Size = New System.Drawing.Size(60, 13)
         Me.lblid.TabIndex = 68
@@ -780,7 +777,7 @@ Partial Class FrmPOS
         'lblarea
         '
         Me.lblarea.AutoSize = True
-        Me.lblarea.Location = New System.Drawing.Point(1176, 456)
+        Me.lblarea.Location = New System.Drawing.Point(1011, 392)
         Me.lblarea.Name = "lblarea"
         Me.lblarea.Size = New System.Drawing.Size(60, 13)
         Me.lblarea.TabIndex = 69
@@ -789,7 +786,7 @@ Partial Class FrmPOS
         'lblCName
         '
         Me.lblCName.AutoSize = True
-        Me.lblCName.Location = New System.Drawing.Point(846, 478)
+        Me.lblCName.Location = New System.Drawing.Point(728, 411)
         Me.lblCName.Name = "lblCName"
         Me.lblCName.Size = New System.Drawing.Size(190, 13)
         Me.lblCName.TabIndex = 70
@@ -797,7 +794,7 @@ Partial Class FrmPOS
         'lblcbal
         '
         Me.lblcbal.AutoSize = True
-        Me.lblcbal.Location = New System.Drawing.Point(1056, 478)
+        Me.lblcbal.Location = New System.Drawing.Point(908, 411)
         Me.lblcbal.Name = "lblcbal"
         Me.lblcbal.Size = New System.Drawing.Size(190, 13)
         Me.lblcbal.TabIndex = 71
@@ -805,7 +802,7 @@ Partial Class FrmPOS
         'lblcadd
         '
         Me.lblcadd.AutoSize = True
-        Me.lblcadd.Location = New System.Drawing.Point(846, 496)
+        Me.lblcadd.Location = New System.Drawing.Point(728, 427)
         Me.lblcadd.Name = "lblcadd"
         Me.lblcadd.Size = New System.Drawing.Size(190, 13)
         Me.lblcadd.TabIndex = 72
@@ -813,7 +810,7 @@ Partial Class FrmPOS
         'lblcmob
         '
         Me.lblcmob.AutoSize = True
-        Me.lblcmob.Location = New System.Drawing.Point(1056, 496)
+        Me.lblcmob.Location = New System.Drawing.Point(908, 427)
         Me.lblcmob.Name = "lblcmob"
         Me.lblcmob.Size = New System.Drawing.Size(190, 13)
         Me.lblcmob.TabIndex = 73
@@ -821,7 +818,7 @@ Partial Class FrmPOS
         'lblcntn
         '
         Me.lblcntn.AutoSize = True
-        Me.lblcntn.Location = New System.Drawing.Point(846, 514)
+        Me.lblcntn.Location = New System.Drawing.Point(728, 442)
         Me.lblcntn.Name = "lblcntn"
         Me.lblcntn.Size = New System.Drawing.Size(190, 13)
         Me.lblcntn.TabIndex = 74
@@ -829,7 +826,7 @@ Partial Class FrmPOS
         'lblreg
         '
         Me.lblreg.AutoSize = True
-        Me.lblreg.Location = New System.Drawing.Point(1056, 514)
+        Me.lblreg.Location = New System.Drawing.Point(908, 442)
         Me.lblreg.Name = "lblreg"
         Me.lblreg.Size = New System.Drawing.Size(190, 13)
         Me.lblreg.TabIndex = 75
@@ -837,7 +834,7 @@ Partial Class FrmPOS
         'lblprovince
         '
         Me.lblprovince.AutoSize = True
-        Me.lblprovince.Location = New System.Drawing.Point(846, 532)
+        Me.lblprovince.Location = New System.Drawing.Point(728, 458)
         Me.lblprovince.Name = "lblprovince"
         Me.lblprovince.Size = New System.Drawing.Size(190, 13)
         Me.lblprovince.TabIndex = 76
@@ -845,7 +842,7 @@ Partial Class FrmPOS
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Location = New System.Drawing.Point(1056, 532)
+        Me.Label8.Location = New System.Drawing.Point(908, 458)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(190, 13)
         Me.Label8.TabIndex = 77
@@ -862,88 +859,88 @@ Partial Class FrmPOS
         Me.GroupBox4.Controls.Add(Me.Button14)
         Me.GroupBox4.Controls.Add(Me.Button11)
         Me.GroupBox4.Visible = False
-        Me.GroupBox4.Location = New System.Drawing.Point(846, 550)
+        Me.GroupBox4.Location = New System.Drawing.Point(728, 473)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(406, 150)
+        Me.GroupBox4.Size = New System.Drawing.Size(349, 129)
         Me.GroupBox4.TabIndex = 78
         Me.GroupBox4.Text = "Hold"
         '
         'ComboBox2
         '
-        Me.ComboBox2.Location = New System.Drawing.Point(6, 19)
+        Me.ComboBox2.Location = New System.Drawing.Point(5, 16)
         Me.ComboBox2.Name = "ComboBox2"
-        Me.ComboBox2.Size = New System.Drawing.Size(150, 21)
+        Me.ComboBox2.Size = New System.Drawing.Size(129, 18)
         Me.ComboBox2.TabIndex = 0
         '
         'DateTimePicker1
         '
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(162, 19)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(139, 16)
         Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Size = New System.Drawing.Size(110, 20)
+        Me.DateTimePicker1.Size = New System.Drawing.Size(95, 17)
         Me.DateTimePicker1.TabIndex = 1
         '
         'ListBox1
         '
-        Me.ListBox1.Location = New System.Drawing.Point(6, 46)
+        Me.ListBox1.Location = New System.Drawing.Point(5, 40)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(150, 95)
+        Me.ListBox1.Size = New System.Drawing.Size(129, 82)
         Me.ListBox1.TabIndex = 2
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(162, 46)
+        Me.Button7.Location = New System.Drawing.Point(139, 40)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(75, 28)
+        Me.Button7.Size = New System.Drawing.Size(64, 24)
         Me.Button7.TabIndex = 3
         Me.Button7.Text = "Hold"
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(242, 46)
+        Me.Button10.Location = New System.Drawing.Point(208, 40)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(75, 28)
+        Me.Button10.Size = New System.Drawing.Size(64, 24)
         Me.Button10.TabIndex = 4
         Me.Button10.Text = "Recall"
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(322, 46)
+        Me.Button12.Location = New System.Drawing.Point(277, 40)
         Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(75, 28)
+        Me.Button12.Size = New System.Drawing.Size(64, 24)
         Me.Button12.TabIndex = 5
         Me.Button12.Text = "View"
         '
         'Button13
         '
-        Me.Button13.Location = New System.Drawing.Point(162, 78)
+        Me.Button13.Location = New System.Drawing.Point(139, 67)
         Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(75, 28)
+        Me.Button13.Size = New System.Drawing.Size(64, 24)
         Me.Button13.TabIndex = 6
         Me.Button13.Text = "Report"
         '
         'Button14
         '
-        Me.Button14.Location = New System.Drawing.Point(242, 78)
+        Me.Button14.Location = New System.Drawing.Point(208, 67)
         Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(75, 28)
+        Me.Button14.Size = New System.Drawing.Size(64, 24)
         Me.Button14.TabIndex = 7
         Me.Button14.Text = "Delete"
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(322, 78)
+        Me.Button11.Location = New System.Drawing.Point(277, 67)
         Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(75, 28)
+        Me.Button11.Size = New System.Drawing.Size(64, 24)
         Me.Button11.TabIndex = 8
         Me.Button11.Text = "Close"
         '
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripcounter, Me.ToolStripuser, Me.ToolStriplevel, Me.ToolStripStatusLabel8, Me.ToolStripfbr, Me.ToolStripTCA, Me.ToolStripCA, Me.ToolStripcommission, Me.ToolStripStatusLabel10})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 678)
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 583)
         Me.StatusStrip1.Name = "StatusStrip1"
-        Me.StatusStrip1.Size = New System.Drawing.Size(1264, 22)
+        Me.StatusStrip1.Size = New System.Drawing.Size(1087, 19)
         Me.StatusStrip1.TabIndex = 79
         '
         'ToolStripcounter
@@ -990,7 +987,7 @@ Partial Class FrmPOS
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1264, 700)
+        Me.ClientSize = New System.Drawing.Size(1087, 602)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.Label8)

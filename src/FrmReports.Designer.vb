@@ -48,15 +48,15 @@ Partial Class FrmReports
         'lblname
         '
         Me.lblname.AutoSize = True
-        Me.lblname.Location = New System.Drawing.Point(358, 8)
+        Me.lblname.Location = New System.Drawing.Point(358, 12)
         Me.lblname.Name = "lblname"
-        Me.lblname.Size = New System.Drawing.Size(53, 13)
+        Me.lblname.Size = New System.Drawing.Size(60, 13)
         Me.lblname.TabIndex = 2
         Me.lblname.Text = ""
         '
         'ComboBox3
         '
-        Me.ComboBox3.Location = New System.Drawing.Point(417, 8)
+        Me.ComboBox3.Location = New System.Drawing.Point(424, 8)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(170, 21)
         Me.ComboBox3.TabIndex = 3
@@ -64,7 +64,7 @@ Partial Class FrmReports
         'DateTimePicker1
         '
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(593, 8)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(6, 36)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(110, 20)
         Me.DateTimePicker1.TabIndex = 4
@@ -72,7 +72,7 @@ Partial Class FrmReports
         'DateTimePicker2
         '
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(709, 8)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(122, 36)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(110, 20)
         Me.DateTimePicker2.TabIndex = 5
@@ -80,7 +80,7 @@ Partial Class FrmReports
         'chkgst
         '
         Me.chkgst.AutoSize = True
-        Me.chkgst.Location = New System.Drawing.Point(825, 8)
+        Me.chkgst.Location = New System.Drawing.Point(238, 38)
         Me.chkgst.Name = "chkgst"
         Me.chkgst.Size = New System.Drawing.Size(45, 17)
         Me.chkgst.TabIndex = 6
@@ -88,7 +88,7 @@ Partial Class FrmReports
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(876, 8)
+        Me.Button1.Location = New System.Drawing.Point(300, 34)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 7
@@ -96,7 +96,7 @@ Partial Class FrmReports
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(957, 8)
+        Me.Button2.Location = New System.Drawing.Point(381, 34)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 8
@@ -104,7 +104,7 @@ Partial Class FrmReports
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(6, 37)
+        Me.Button3.Location = New System.Drawing.Point(462, 34)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(75, 23)
         Me.Button3.TabIndex = 9
@@ -112,7 +112,7 @@ Partial Class FrmReports
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(87, 37)
+        Me.Button4.Location = New System.Drawing.Point(543, 34)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(75, 23)
         Me.Button4.TabIndex = 10
@@ -121,7 +121,7 @@ Partial Class FrmReports
         'lblstatus
         '
         Me.lblstatus.AutoSize = True
-        Me.lblstatus.Location = New System.Drawing.Point(6, 40)
+        Me.lblstatus.Location = New System.Drawing.Point(6, 64)
         Me.lblstatus.Name = "lblstatus"
         Me.lblstatus.Size = New System.Drawing.Size(300, 13)
         Me.lblstatus.TabIndex = 11
@@ -130,7 +130,7 @@ Partial Class FrmReports
         'lblclient
         '
         Me.lblclient.AutoSize = True
-        Me.lblclient.Location = New System.Drawing.Point(320, 40)
+        Me.lblclient.Location = New System.Drawing.Point(320, 64)
         Me.lblclient.Name = "lblclient"
         Me.lblclient.Size = New System.Drawing.Size(300, 13)
         Me.lblclient.TabIndex = 12
@@ -143,9 +143,9 @@ Partial Class FrmReports
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(6, 60)
+        Me.DataGridView1.Location = New System.Drawing.Point(6, 84)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(1052, 500)
+        Me.DataGridView1.Size = New System.Drawing.Size(1052, 476)
         Me.DataGridView1.TabIndex = 13
         '
         'lblqty

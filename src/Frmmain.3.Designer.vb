@@ -123,7 +123,7 @@ Partial Class Frmmain
         Me.MainMenu.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MainMenu.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu.Name = "MainMenu"
-        Me.MainMenu.Size = New System.Drawing.Size(1264, 25)
+        Me.MainMenu.Size = New System.Drawing.Size(1087, 22)
         Me.MainMenu.TabIndex = 0
         '
         'Data
@@ -532,9 +532,9 @@ Partial Class Frmmain
         'StatusStrip1
         '
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel2, Me.ToolStripStatusLabel4, Me.ToolStripStatusLabel6, Me.ToolStripStatusLabel7, Me.ToolStripStatusLabel10})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 678)
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 583)
         Me.StatusStrip1.Name = "StatusStrip1"
-        Me.StatusStrip1.Size = New System.Drawing.Size(1264, 22)
+        Me.StatusStrip1.Size = New System.Drawing.Size(1087, 19)
         Me.StatusStrip1.TabIndex = 1
         '
         'ToolStripStatusLabel2
@@ -560,99 +560,104 @@ Partial Class Frmmain
         'lbllogo
         '
         Me.lbllogo.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.lbllogo.Location = New System.Drawing.Point(12, 40)
+        Me.lbllogo.Location = New System.Drawing.Point(10, 34)
         Me.lbllogo.Name = "lbllogo"
-        Me.lbllogo.Size = New System.Drawing.Size(150, 100)
+        Me.lbllogo.Size = New System.Drawing.Size(129, 86)
         Me.lbllogo.TabIndex = 2
         '
         'lblbusiness
         '
         Me.lblbusiness.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblbusiness.Location = New System.Drawing.Point(180, 40)
+        Me.lblbusiness.Location = New System.Drawing.Point(155, 34)
         Me.lblbusiness.Name = "lblbusiness"
-        Me.lblbusiness.Size = New System.Drawing.Size(700, 32)
+        Me.lblbusiness.Size = New System.Drawing.Size(602, 28)
         Me.lblbusiness.TabIndex = 3
         '
         'lbladdress
         '
-        Me.lbladdress.Location = New System.Drawing.Point(182, 78)
+        Me.lbladdress.AutoSize = True
+        Me.lbladdress.Location = New System.Drawing.Point(157, 67)
         Me.lbladdress.Name = "lbladdress"
-        Me.lbladdress.Size = New System.Drawing.Size(500, 15)
+        Me.lbladdress.Size = New System.Drawing.Size(430, 13)
         Me.lbladdress.TabIndex = 4
         '
         'lblcontact
         '
-        Me.lblcontact.Location = New System.Drawing.Point(182, 94)
+        Me.lblcontact.AutoSize = True
+        Me.lblcontact.Location = New System.Drawing.Point(157, 81)
         Me.lblcontact.Name = "lblcontact"
-        Me.lblcontact.Size = New System.Drawing.Size(500, 15)
+        Me.lblcontact.Size = New System.Drawing.Size(430, 13)
         Me.lblcontact.TabIndex = 5
         '
         'lblNTN
         '
-        Me.lblNTN.Location = New System.Drawing.Point(182, 110)
+        Me.lblNTN.AutoSize = True
+        Me.lblNTN.Location = New System.Drawing.Point(157, 95)
         Me.lblNTN.Name = "lblNTN"
-        Me.lblNTN.Size = New System.Drawing.Size(500, 15)
+        Me.lblNTN.Size = New System.Drawing.Size(430, 13)
         Me.lblNTN.TabIndex = 6
         '
         'lblprovince
         '
-        Me.lblprovince.Location = New System.Drawing.Point(182, 126)
+        Me.lblprovince.AutoSize = True
+        Me.lblprovince.Location = New System.Drawing.Point(157, 108)
         Me.lblprovince.Name = "lblprovince"
-        Me.lblprovince.Size = New System.Drawing.Size(500, 15)
+        Me.lblprovince.Size = New System.Drawing.Size(430, 13)
         Me.lblprovince.TabIndex = 7
         '
         'lblbranch
         '
-        Me.lblbranch.Location = New System.Drawing.Point(182, 142)
+        Me.lblbranch.AutoSize = True
+        Me.lblbranch.Location = New System.Drawing.Point(157, 122)
         Me.lblbranch.Name = "lblbranch"
-        Me.lblbranch.Size = New System.Drawing.Size(500, 15)
+        Me.lblbranch.Size = New System.Drawing.Size(430, 13)
         Me.lblbranch.TabIndex = 8
         '
         'pic_status
         '
         Me.pic_status.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.pic_status.Location = New System.Drawing.Point(1216, 40)
+        Me.pic_status.Location = New System.Drawing.Point(1046, 34)
         Me.pic_status.Name = "pic_status"
-        Me.pic_status.Size = New System.Drawing.Size(32, 32)
+        Me.pic_status.Size = New System.Drawing.Size(28, 28)
         Me.pic_status.TabIndex = 9
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 170)
+        Me.Button2.Location = New System.Drawing.Point(10, 146)
         Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(110, 30)
+        Me.Button2.Size = New System.Drawing.Size(95, 26)
         Me.Button2.TabIndex = 10
         Me.Button2.Text = "POS"
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(128, 170)
+        Me.Button3.Location = New System.Drawing.Point(110, 146)
         Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(110, 30)
+        Me.Button3.Size = New System.Drawing.Size(95, 26)
         Me.Button3.TabIndex = 11
         Me.Button3.Text = "Product"
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(244, 170)
+        Me.Button1.Location = New System.Drawing.Point(210, 146)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(110, 30)
+        Me.Button1.Size = New System.Drawing.Size(95, 26)
         Me.Button1.TabIndex = 12
         Me.Button1.Text = "Data Collection"
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(360, 170)
+        Me.Button6.Location = New System.Drawing.Point(310, 146)
         Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(110, 30)
+        Me.Button6.Size = New System.Drawing.Size(95, 26)
         Me.Button6.TabIndex = 13
         Me.Button6.Text = "Checker"
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(476, 170)
+        Me.Button4.Location = New System.Drawing.Point(409, 146)
         Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(110, 30)
+        Me.Button4.Size = New System.Drawing.Size(95, 26)
         Me.Button4.TabIndex = 14
         Me.Button4.Text = "Agent"
         '
@@ -660,9 +665,9 @@ Partial Class Frmmain
         '
         Me.CheckBox1.AutoSize = True
         Me.CheckBox1.Visible = False
-        Me.CheckBox1.Location = New System.Drawing.Point(602, 176)
+        Me.CheckBox1.Location = New System.Drawing.Point(518, 151)
         Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(66, 17)
+        Me.CheckBox1.Size = New System.Drawing.Size(57, 15)
         Me.CheckBox1.TabIndex = 15
         Me.CheckBox1.Text = "Charts"
         '
@@ -670,32 +675,32 @@ Partial Class Frmmain
         '
         Me.Chart1.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
         Me.Chart1.Visible = False
-        Me.Chart1.Location = New System.Drawing.Point(12, 210)
+        Me.Chart1.Location = New System.Drawing.Point(10, 181)
         Me.Chart1.Name = "Chart1"
         Me.Chart1.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Daily Status"))
-        Me.Chart1.Size = New System.Drawing.Size(600, 260)
+        Me.Chart1.Size = New System.Drawing.Size(516, 224)
         '
         'Chart2
         '
         Me.Chart2.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
         Me.Chart2.Visible = False
-        Me.Chart2.Location = New System.Drawing.Point(624, 210)
+        Me.Chart2.Location = New System.Drawing.Point(537, 181)
         Me.Chart2.Name = "Chart2"
         Me.Chart2.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Counter Sale"))
-        Me.Chart2.Size = New System.Drawing.Size(628, 260)
+        Me.Chart2.Size = New System.Drawing.Size(540, 224)
         '
         'Chart3
         '
         Me.Chart3.ChartAreas.Add(New System.Windows.Forms.DataVisualization.Charting.ChartArea("ChartArea1"))
-        Me.Chart3.Location = New System.Drawing.Point(12, 480)
+        Me.Chart3.Location = New System.Drawing.Point(10, 413)
         Me.Chart3.Name = "Chart3"
         Me.Chart3.Series.Add(New System.Windows.Forms.DataVisualization.Charting.Series("Series1"))
-        Me.Chart3.Size = New System.Drawing.Size(600, 190)
+        Me.Chart3.Size = New System.Drawing.Size(516, 163)
         '
         'lblscroll
         '
         Me.lblscroll.AutoSize = True
-        Me.lblscroll.Location = New System.Drawing.Point(1440, 660)
+        Me.lblscroll.Location = New System.Drawing.Point(1238, 568)
         Me.lblscroll.Name = "lblscroll"
         Me.lblscroll.Size = New System.Drawing.Size(40, 13)
         Me.lblscroll.TabIndex = 19
@@ -709,7 +714,7 @@ Partial Class Frmmain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1264, 700)
+        Me.ClientSize = New System.Drawing.Size(1087, 602)
         Me.Controls.Add(Me.lblscroll)
         Me.Controls.Add(Me.Chart3)
         Me.Controls.Add(Me.Chart2)
