@@ -639,6 +639,7 @@ Partial Class FrmPOS
         Me.txtadvtax.Name = "txtadvtax"
         Me.txtadvtax.Size = New System.Drawing.Size(52, 17)
         Me.txtadvtax.TabIndex = 51
+        Me.txtadvtax.Text = "0"
         '
         'txtadvhtax
         '
@@ -646,6 +647,7 @@ Partial Class FrmPOS
         Me.txtadvhtax.Name = "txtadvhtax"
         Me.txtadvhtax.Size = New System.Drawing.Size(52, 17)
         Me.txtadvhtax.TabIndex = 52
+        Me.txtadvhtax.Text = "0"
         '
         'txtfurtax
         '
@@ -653,6 +655,7 @@ Partial Class FrmPOS
         Me.txtfurtax.Name = "txtfurtax"
         Me.txtfurtax.Size = New System.Drawing.Size(52, 17)
         Me.txtfurtax.TabIndex = 53
+        Me.txtfurtax.Text = "0"
         '
         'cmbstatus
         '
@@ -798,6 +801,7 @@ Partial Class FrmPOS
         Me.lblcbal.Name = "lblcbal"
         Me.lblcbal.Size = New System.Drawing.Size(190, 13)
         Me.lblcbal.TabIndex = 71
+        Me.lblcbal.Text = "0"
         '
         'lblcadd
         '
