@@ -520,10 +520,11 @@ Partial Class FrmPOS
         '
         'lblBNo
         '
+        Me.lblBNo.AutoSize = True
         Me.lblBNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblBNo.Location = New System.Drawing.Point(728, 52)
         Me.lblBNo.Name = "lblBNo"
-        Me.lblBNo.Size = New System.Drawing.Size(172, 17)
+        Me.lblBNo.Size = New System.Drawing.Size(43, 17)
         Me.lblBNo.TabIndex = 38
         '
         'DateTimePicker2
@@ -538,9 +539,9 @@ Partial Class FrmPOS
         '
         Me.lbltotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lbltotal.TextAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.lbltotal.Location = New System.Drawing.Point(728, 72)
+        Me.lbltotal.Location = New System.Drawing.Point(728, 69)
         Me.lbltotal.Name = "lbltotal"
-        Me.lbltotal.Size = New System.Drawing.Size(349, 34)
+        Me.lbltotal.Size = New System.Drawing.Size(349, 41)
         Me.lbltotal.TabIndex = 40
         '
         'lbltqty

@@ -567,10 +567,11 @@ Partial Class Frmmain
         '
         'lblbusiness
         '
+        Me.lblbusiness.AutoSize = True
         Me.lblbusiness.Font = New System.Drawing.Font("Microsoft Sans Serif", 20.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblbusiness.Location = New System.Drawing.Point(155, 34)
         Me.lblbusiness.Name = "lblbusiness"
-        Me.lblbusiness.Size = New System.Drawing.Size(602, 28)
+        Me.lblbusiness.Size = New System.Drawing.Size(125, 27)
         Me.lblbusiness.TabIndex = 3
         '
         'lbladdress
