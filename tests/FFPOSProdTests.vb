@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports Microsoft.Reporting.WinForms
 
 ''' <summary>
 ''' The restaurant sale screen FF_POS and the product and stock entry FrmProd, driven through their
@@ -28,9 +29,11 @@ Public Class FFPOSProdTests
                Next
            End Sub)
     End Sub
+    Private Shared Function Receipt() As LocalReport
+        Return CType(F.frmPOSReceipt.Controls.Find("ReportViewer1", True)(0), ReportViewer).LocalReport
+    End Function
     Private Shared Function ReceiptRows() As Integer
-        Dim source = F.frmPOSReceipt.ReportViewer1.LocalReport.DataSources(0)
-        Return CType(source.Value, DataTable).Rows.Count
+        Return CType(Receipt().DataSources.First(Function(s) s.Name = "DataSet1").Value, DataTable).Rows.Count
     End Function
 
     <Fact>
@@ -78,7 +81,7 @@ Public Class FFPOSProdTests
         Order("FFT Burger", "FFT Fries")
         Ui(Sub()
                F.FF_POS.Button2.PerformClick()
-               Assert.EndsWith("Food_Token.rdlc", F.frmPOSReceipt.ReportViewer1.LocalReport.ReportPath)
+               Assert.EndsWith("Food_Token.rdlc", Receipt().ReportPath)
                Assert.Equal(2, ReceiptRows())
            End Sub)
     End Sub
@@ -153,7 +156,7 @@ Public Class FFPOSProdTests
         Ui(Sub()
                F.FrmProd.TextBox16.Text = "INV-9"
                F.FrmProd.Button3.PerformClick()
-               Assert.EndsWith("Pur_Bill.rdlc", F.frmPOSReceipt.ReportViewer1.LocalReport.ReportPath)
+               Assert.EndsWith("Pur_Bill.rdlc", Receipt().ReportPath)
                Assert.Equal(2, ReceiptRows())
            End Sub)
     End Sub
