@@ -7,6 +7,7 @@ set -e
 cd "$(dirname "$0")"
 root=$PWD
 dotnet build src/pellaBexNet.vbproj -nologo -v q -clp:ErrorsOnly
+dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:ErrorsOnly
 [ "$1" = test ] && dotnet build tests/pellaBexNet.Tests.vbproj -nologo -v q -clp:ErrorsOnly
 
 # The working folder: D:\pellaBex.Software\... and net48\... are the names the program opens.
@@ -26,6 +27,10 @@ grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
 
 pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
+# SQL Server stand-in: keeps posdbase in D:\pellaBex.Software\Data\posdbase.mdf, made from the schema when new.
+dotnet "$root/stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll" "$root/src/posdbase.sql" > sqlserver.log 2>&1 &
+pids+=($!)
+until (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; do kill -0 $! || { cat sqlserver.log; exit 1; }; sleep 0.2; done
 
 exe="$root/src/bin/Debug/net48/pellaBexNet.exe"
 if [ "$1" = test ]; then

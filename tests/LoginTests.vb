@@ -4,7 +4,7 @@ Public Class LoginTests
     <Fact>
     Public Sub ProgramStartsAtItsLogin()
         Dim exe = GetType(Global.pellaBex.Net.frmlogin).Assembly.Location
-        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False})
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
             Try
                 Dim windows = ""
                 For i = 1 To 60

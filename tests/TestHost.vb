@@ -19,6 +19,9 @@ Public Module TestHost
     Public Const AdminUser As String = "admin"
     Public Const AdminPassword As String = "admin123"
 
+    ''' <summary>The program's working folder, run/, made the current folder of the tests.</summary>
+    Public ReadOnly RunFolder As String = EnterRunFolder()
+
     Private uiControl As Control
     Private ReadOnly started As New ManualResetEvent(False)
 
@@ -50,6 +53,12 @@ Public Module TestHost
             Thread.Sleep(20)
         End While
     End Sub
+
+    Private Function EnterRunFolder() As String
+        Dim folder = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TestHost).Assembly.Location), "../../../../run"))
+        Environment.CurrentDirectory = folder
+        Return folder
+    End Function
 
     Private Sub Start()
         Dim t As New Thread(Sub()
