@@ -5,6 +5,9 @@
 #   bash run.sh test   builds and runs all tests
 set -e
 cd "$(dirname "$0")"
+# One run at a time on this machine: the stand-ins listen on fixed ports.
+exec 9>/tmp/pellabex-run.lock
+flock 9
 root=$PWD
 dotnet build src/pellaBexNet.vbproj -nologo -v q -clp:ErrorsOnly
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:ErrorsOnly
