@@ -60,6 +60,8 @@ Public Class LayoutTests
 
     <Fact>
     Public Sub SaleScreenOpensWithABillNumberAndAnEmptyBill()
+        ' No lines left pending for the user from an earlier sale.
+        Sql("Delete from [Temp_Bill] where User_name=@u", "@u", AdminUser)
         LogIn()
         Ui(Sub()
                F.FrmPOS.Show()
