@@ -39,14 +39,16 @@ exe="$root/src/bin/Debug/net48/pellaBexNet.exe"
 if [ "$1" = test ]; then
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
   set +e
+  rm -f "$root/run/results.xml"
   xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml"
-  status=$?
-  python3 - "$root/run/results.xml" <<'PY' || true
+  # Judged by the results, not by mono's exit code: Mono may crash while it tears windows down at exit.
+  python3 - "$root/run/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
-print(f"{int(a.get('passed'))} passed, {int(a.get('failed')) + int(a.get('errors', 0))} failed, {a.get('skipped')} skipped")
+failed = int(a.get('failed')) + int(a.get('errors', 0))
+print(f"{int(a.get('passed'))} passed, {failed} failed, {a.get('skipped')} skipped")
+sys.exit(1 if failed or not int(a.get('total')) else 0)
 PY
-  exit $status
 elif [ -n "$DISPLAY" ]; then
   mono "$exe"
 else
