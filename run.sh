@@ -27,6 +27,12 @@ touch "$d\\Remarks.txt"
 
 # This machine answers for the servers the program names.
 grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
+for h in gw.fbr.gov.pk w1.sqlhost.example; do
+  grep -q " $h\$" /etc/hosts || echo "127.0.0.1 $h" >> /etc/hosts
+done
+# The backup agent (Frm_Agent) works only on the server, the machine named POS-SERVER: the program and
+# the tests run under that host name, in a UTS namespace of their own (the machine keeps its name).
+[ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$root/run.sh" "$@"
 
 pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
@@ -34,6 +40,25 @@ trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
 dotnet "$root/stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll" "$root/src/posdbase.sql" > sqlserver.log 2>&1 &
 pids+=($!)
 until (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; do kill -0 $! || { cat sqlserver.log; exit 1; }; sleep 0.2; done
+# The fiscal service (:8524), the digital-invoicing gateway (https://gw.fbr.gov.pk) and the SMS gateway
+# (:8090, records messages in sms.txt). The gateway's certificate is made once and trusted by Mono.
+dotnet build "$root/stubs/WebServices/WebServices.vbproj" -nologo -v q -clp:ErrorsOnly
+if [ ! -f gw.fbr.gov.pk.key ]; then
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=gw.fbr.gov.pk -addext subjectAltName=DNS:gw.fbr.gov.pk \
+    -addext basicConstraints=critical,CA:TRUE -keyout gw.fbr.gov.pk.key -out gw.fbr.gov.pk.pem 2>/dev/null
+fi
+cert-sync --quiet --user gw.fbr.gov.pk.pem
+dotnet "$root/stubs/WebServices/bin/Debug/net10.0/WebServices.dll" gw.fbr.gov.pk.pem gw.fbr.gov.pk.key > webservices.log 2>&1 &
+pids+=($!)
+# FTP server for the report uploads (Debian's python3-pyftpdlib): user pos, password pos123, files in ftp/.
+mkdir -p ftp
+/usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -w -d ftp -u pos -P pos123 > ftp.log 2>&1 &
+pids+=($!)
+# SMS gateway named by the program's SMS_Settings.txt (host, user, password).
+[ -f "$d\\SMS_Settings.txt" ] || printf 'pos-server\npos\npos123\n' > "$d\\SMS_Settings.txt"
+for port in 8524 443 8090 21; do
+  until (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null; do kill -0 "${pids[@]}" || { cat webservices.log ftp.log; exit 1; }; sleep 0.2; done
+done
 
 exe="$root/src/bin/Debug/net48/pellaBexNet.exe"
 if [ "$1" = test ]; then

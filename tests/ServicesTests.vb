@@ -1,0 +1,165 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' The services the program calls over the network, each answered by its stand-in on this machine
+''' (run.sh starts them): the fiscal service, the digital-invoicing gateway, the SMS gateway, the FTP
+''' server, the backup agent and the online booking database.
+''' </summary>
+Public Class ServicesTests
+    Private Const D As String = "D:\pellaBex.Software\"
+
+    ''' <summary>One pending bill line of the logged-in user, as the sale screen keeps it.</summary>
+    Private Shared Sub PendingLine(product As String, total As Double)
+        Sql("Delete from [Temp_Bill] where User_Name=@u", "@u", AdminUser)
+        Sql("Insert into [Temp_Bill]([Code],[Product],[PCTCode],[GSTP],[GST],[S_price],[Disc_Rate],[R_price],[sTotal],[Discount],[Qty],[Q_W],[Fur_Tax],[Sale_Type],[SRO_ScheduleNo],[SRO_SerialNo],[User],[User_Name]) " &
+            "Values('SV1',@p,'0101.1000',17,0,@t,@t,@t,@t,0,1,'Numbers, pieces, units',0,'Goods at standard rate (default)','','',@u,@u)", "@p", product, "@t", total, "@u", AdminUser)
+    End Sub
+
+    <Fact>
+    Public Sub SaleWithFbrIntegrationGetsItsFiscalNumber()
+        LogIn()
+        Sql("Delete from [Temp_Bill] where [User]=@u", "@u", AdminUser)
+        Sql("Delete from [Product] where BCode='SVF1'")
+        Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('SVF1','SVF Tea','SVF',80,10)")
+        ' FBR integration is the user's setting that the log-in of the first commit does not read.
+        ufbr = True
+        POS_ID = "812"
+        Try
+            Dim bno As String = Nothing
+            Ui(Sub()
+                   F.Frmmain.Hide()
+                   F.FF_POS.Show()
+                   F.FF_POS.txtsearch.Text = "SVF Tea"
+                   GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.FF_POS.txtsearch, {New KeyPressEventArgs(Chr(13))})
+                   bno = F.FF_POS.ToolStripStatusLabel8.Text
+                   F.FF_POS.txtpaid.Text = "100"
+                   F.FF_POS.Button1.PerformClick()
+                   ' POS ID, the invoice's date and time, then the digits of the bill number (USIN).
+                   Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(bno, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
+                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select FB_No from [Sales_rec] where B_No=@b", "@b", bno)))
+                   F.FF_POS.Close()
+               End Sub)
+        Finally
+            ufbr = False
+            POS_ID = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DigitalInvoicePostsAndGetsItsInvoiceNumber()
+        LogIn()
+        ' A registered seller: NTN and province of the business.
+        Sql("Update [company_info] Set [NTN]='1234567', [Ref]='Punjab'")
+        PendingLine("SV Soap", 150)
+        ' The seller's token for the gateway is a setting the log-in of the first commit does not read.
+        token_key = "pos-token"
+        Try
+            Ui(Sub()
+                   F.Frmmain.Load_info()
+                   F.FrmPOS.Show()
+                   F.FrmPOS.Digital_invoice_data()
+                   Assert.Matches("^1234567DI\d{16}$", F.FrmPOS.ToolStripfbr.Text)
+                   F.FrmPOS.Close()
+               End Sub)
+            Assert.Empty(Messages)
+        Finally
+            token_key = Nothing
+            Sql("Update [company_info] Set [NTN]='', [Ref]=''")
+            Sql("Delete from [Temp_Bill] where User_Name=@u", "@u", AdminUser)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SmsIsSentToTheGatewayWithTheBillsTotal()
+        LogIn()
+        Dim sent = Path.Combine(RunFolder, "sms.txt")
+        Dim before = If(File.Exists(sent), File.ReadAllLines(sent).Length, 0)
+        Ui(Sub()
+               F.FrmPOS.Show()
+               F.FrmPOS.lblCName.Text = "Ali"
+               F.FrmPOS.lblcmob.Text = "03001234567"
+               F.FrmPOS.lbltotal.Text = "1250"
+               F.FrmPOS.SMS()
+               F.FrmPOS.Close()
+           End Sub)
+        Dim lines = File.ReadAllLines(sent)
+        Assert.Equal(before + 1, lines.Length)
+        Assert.Contains(vbTab & "03001234567" & vbTab & "Mr.Ali Total Bill:1250 ", lines.Last())
+    End Sub
+
+    <Fact>
+    Public Sub ReportPdfIsUploadedToTheFtpServer()
+        LogIn()
+        Sql("Delete from [FTP_Settings]")
+        Sql("Insert into [FTP_Settings]([FTP_Server],[FTP_User],[FTP_Password]) Values('pos-server','pos','pos123')")
+        Directory.CreateDirectory(D & "Online_rpt")
+        Dim pdf = System.Text.Encoding.ASCII.GetBytes("%PDF-1.4 report " & Now.Ticks)
+        File.WriteAllBytes(D & "Online_rpt\srpt.pdf", pdf)
+        Try
+            Ui(Sub()
+                   F.FrmReports.Show()
+                   F.FrmReports.Button3.PerformClick()
+                   Assert.Equal("Uploaded Success", F.FrmReports.lblstatus.Text)
+                   F.FrmReports.Close()
+               End Sub)
+            Assert.Equal(pdf, File.ReadAllBytes(Path.Combine(RunFolder, "ftp", "srpt.pdf")))
+        Finally
+            Sql("Delete from [FTP_Settings]")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Button4StartsTheAgentWhoseBackupWritesAFile()
+        LogIn()
+        Dim backup = D & "dbbkup\bkup" & Format(Date.Now, "yyyy-M-d HH")
+        If Directory.Exists(backup) Then Directory.Delete(backup, True)
+        Ui(Sub() F.Frmmain.Button4.PerformClick())
+        Try
+            Dim file = backup & "\posdbase-" & Format(Date.Now, "yyyy-M-d HH.Bak")
+            For i = 1 To 100
+                If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
+                Threading.Thread.Sleep(200)
+            Next
+            Assert.True(New FileInfo(file).Length > 0)
+        Finally
+            ' The agent runs on until it is ended: end the one this test started (a child of this process).
+            Dim self = Process.GetCurrentProcess().Id.ToString()
+            For Each stat In Directory.GetDirectories("/proc").Where(Function(x) IsNumeric(Path.GetFileName(x)))
+                Try
+                    If IO.File.ReadAllText(stat & "/stat").Split(")"c).Last().Split(" "c)(2) = self AndAlso IO.File.ReadAllText(stat & "/cmdline").Contains("Agent.exe") Then
+                        Process.GetProcessById(CInt(Path.GetFileName(stat))).Kill()
+                    End If
+                Catch ex As IOException
+                End Try
+            Next
+        End Try
+    End Sub
+    <Fact>
+    Public Sub OnlineBookingsLoadFromTheSecondConnection()
+        LogIn()
+        ' The online booking database: server, database, user and password (Serverid.txt); the
+        ' second connection reaches it at w1.sqlhost.example, which this machine answers for.
+        File.WriteAllLines(D & "Serverid.txt", {"pos-server", "posdbase", "sa", "DB_PASSWORD_PLACEHOLDER"})
+        Sql("Insert into [User]([User_Name],[Name],[Counter],[Level]) Values('svbooker','SV Booker','Mobile','User')")
+        Sql("Insert into [Online_Booking]([client],[Booker],[Status],[Book_Date],[total]) Values('SV Client','svbooker','Booked',@d,700)", "@d", Today)
+        Try
+            Ui(Sub()
+                   Read_dbpath()
+                   Dbs()
+                   ' Dbs gives the second connection its string only after a request to
+                   ' https://www.google.com succeeds, which never happens on this machine (no outside
+                   ' network): the test gives scn the string Dbs gives it then.
+                   scn.ConnectionString = "Server=w1.sqlhost.example;Initial Catalog=" & onlinedb & ";Integrated Security=False;UId=" & onlineuser & ";Password=" & onlinepwd
+                   F.Frmmain.Load_online_booking()
+                   Assert.Equal(700.0, F.Frmmain.Chart3.Series(0).Points.Single(Function(p) p.AxisLabel = "SV Booker").YValues(0))
+               End Sub)
+        Finally
+            File.Delete(D & "Serverid.txt")
+            server_online = Nothing : server_host = Nothing : onlinedb = Nothing : onlineuser = Nothing : onlinepwd = Nothing
+            scn.ConnectionString = ""
+            Sql("Delete from [User] where User_Name='svbooker'")
+            Sql("Delete from [Online_Booking] where Booker='svbooker'")
+        End Try
+    End Sub
+End Class
