@@ -32,7 +32,7 @@ for h in gw.fbr.gov.pk w1.sqlhost.example; do
 done
 # The backup agent (Frm_Agent) works only on the server, the machine named POS-SERVER: the program and
 # the tests run under that host name, in a UTS namespace of their own (the machine keeps its name).
-[ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$root/run.sh" "$@"
+[ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$root/$(basename "$0")" "$@"
 
 pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT

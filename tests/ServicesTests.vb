@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' The services the program calls over the network, each answered by its stand-in on this machine
@@ -19,25 +18,21 @@ Public Class ServicesTests
     <Fact>
     Public Sub SaleWithFbrIntegrationGetsItsFiscalNumber()
         LogIn()
-        Sql("Delete from [Temp_Bill] where [User]=@u", "@u", AdminUser)
-        Sql("Delete from [Product] where BCode='SVF1'")
-        Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('SVF1','SVF Tea','SVF',80,10)")
+        PendingLine("SV Tea", 80)
         ' FBR integration is the user's setting that the log-in of the first commit does not read.
         ufbr = True
         POS_ID = "812"
         Try
-            Dim bno As String = Nothing
             Ui(Sub()
                    F.Frmmain.Hide()
                    F.FF_POS.Show()
-                   F.FF_POS.txtsearch.Text = "SVF Tea"
-                   GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.FF_POS.txtsearch, {New KeyPressEventArgs(Chr(13))})
-                   bno = F.FF_POS.ToolStripStatusLabel8.Text
+                   F.FF_POS.Load_bill()
+                   Dim usin = F.FF_POS.ToolStripStatusLabel8.Text
                    F.FF_POS.txtpaid.Text = "100"
                    F.FF_POS.Button1.PerformClick()
                    ' POS ID, the invoice's date and time, then the digits of the bill number (USIN).
-                   Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(bno, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
-                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select FB_No from [Sales_rec] where B_No=@b", "@b", bno)))
+                   Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(usin, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
+                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select FB_No from [Sales_rec] where B_No=@b", "@b", usin)))
                    F.FF_POS.Close()
                End Sub)
         Finally
@@ -109,32 +104,63 @@ Public Class ServicesTests
         End Try
     End Sub
 
+    ''' <summary>Runs xdotool on the tests' display; returns what it prints.</summary>
+    Private Shared Function X(args As String) As String
+        Using tool = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = tool.StandardOutput.ReadToEnd()
+            tool.WaitForExit()
+            Return text.Trim()
+        End Using
+    End Function
+
+    ''' <summary>The id of the shown window whose title is title, waiting for it up to 30 s.</summary>
+    Private Shared Function Window(title As String) As String
+        For i = 1 To 60
+            Dim id = X("search --onlyvisible --name ""^" & title.Replace(".", "\.") & "$""")
+            If id <> "" Then Return id.Split(CChar(vbLf))(0)
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New TimeoutException("No window " & title)
+    End Function
+
+    ''' <summary>
+    ''' The agent is a program beside the program (Application.StartupPath), so this runs the program
+    ''' itself and works its windows as a user does: log in, close the licence notice, press Agent.
+    ''' </summary>
     <Fact>
     Public Sub Button4StartsTheAgentWhoseBackupWritesAFile()
-        LogIn()
         Dim backup = D & "dbbkup\bkup" & Format(Date.Now, "yyyy-M-d HH")
         If Directory.Exists(backup) Then Directory.Delete(backup, True)
-        Ui(Sub() F.Frmmain.Button4.PerformClick())
-        Try
-            Dim file = backup & "\posdbase-" & Format(Date.Now, "yyyy-M-d HH.Bak")
-            For i = 1 To 100
-                If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
-                Threading.Thread.Sleep(200)
-            Next
-            Assert.True(New FileInfo(file).Length > 0)
-        Finally
-            ' The agent runs on until it is ended: end the one this test started (a child of this process).
-            Dim self = Process.GetCurrentProcess().Id.ToString()
-            For Each stat In Directory.GetDirectories("/proc").Where(Function(x) IsNumeric(Path.GetFileName(x)))
-                Try
-                    If IO.File.ReadAllText(stat & "/stat").Split(")"c).Last().Split(" "c)(2) = self AndAlso IO.File.ReadAllText(stat & "/cmdline").Contains("Agent.exe") Then
-                        Process.GetProcessById(CInt(Path.GetFileName(stat))).Kill()
-                    End If
-                Catch ex As IOException
-                End Try
-            Next
-        End Try
+        Dim exe = GetType(Global.pellaBex.Net.frmlogin).Assembly.Location
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
+            Try
+                X("windowfocus --sync " & Window("Login") & " type " & AdminUser)
+                X("key Tab type " & AdminPassword)
+                X("key Return")
+                X("windowfocus --sync " & Window("pellaBexNet") & " key Return")
+                ' Button4 "Agent" sits at (409, 146) in the main window, 95 x 26.
+                X("mousemove --window " & Window("pellaBex.Net") & " 450 159 click 1")
+                Dim file = backup & "\posdbase-" & Format(Date.Now, "yyyy-M-d HH.Bak")
+                For i = 1 To 100
+                    If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
+                    Threading.Thread.Sleep(200)
+                Next
+                Assert.True(New FileInfo(file).Length > 0)
+            Finally
+                ' The agent runs on until it is ended: end the one the program started, then the program.
+                For Each stat In Directory.GetDirectories("/proc").Where(Function(x) IsNumeric(Path.GetFileName(x)))
+                    Try
+                        If IO.File.ReadAllText(stat & "/stat").Split(")"c).Last().Split(" "c)(2) = program.Id.ToString() AndAlso IO.File.ReadAllText(stat & "/cmdline").Contains("Agent.exe") Then
+                            Process.GetProcessById(CInt(Path.GetFileName(stat))).Kill()
+                        End If
+                    Catch ex As IOException
+                    End Try
+                Next
+                If Not program.HasExited Then program.Kill()
+            End Try
+        End Using
     End Sub
+
     <Fact>
     Public Sub OnlineBookingsLoadFromTheSecondConnection()
         LogIn()
