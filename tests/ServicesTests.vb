@@ -53,6 +53,7 @@ Public Class ServicesTests
             Ui(Sub()
                    F.Frmmain.Load_info()
                    F.FrmPOS.Show()
+                   Messages.Clear()
                    F.FrmPOS.Digital_invoice_data()
                    Assert.Matches("^1234567DI\d{16}$", F.FrmPOS.ToolStripfbr.Text)
                    F.FrmPOS.Close()
@@ -65,22 +66,32 @@ Public Class ServicesTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' CreateObject finds the program's classes by ProgId in the folder of the program it runs in,
+    ''' which for these tests is the test runner's: so the bill's SMS goes out from a second
+    ''' application domain based in the program's folder, with its own default form instances.
+    ''' </summary>
     <Fact>
     Public Sub SmsIsSentToTheGatewayWithTheBillsTotal()
-        LogIn()
         Dim sent = Path.Combine(RunFolder, "sms.txt")
         Dim before = If(File.Exists(sent), File.ReadAllLines(sent).Length, 0)
-        Ui(Sub()
-               F.FrmPOS.Show()
-               F.FrmPOS.lblCName.Text = "Ali"
-               F.FrmPOS.lblcmob.Text = "03001234567"
-               F.FrmPOS.lbltotal.Text = "1250"
-               F.FrmPOS.SMS()
-               F.FrmPOS.Close()
-           End Sub)
+        Dim program = AppDomain.CreateDomain("program", Nothing, New AppDomainSetup With {.ApplicationBase = Path.GetDirectoryName(GetType(Global.pellaBex.Net.FrmPOS).Assembly.Location)})
+        Dim sms As New Threading.Thread(Sub() program.DoCallBack(AddressOf SendBillSms))
+        sms.IsBackground = True
+        sms.Start()
+        ' A failure shows a message box that nobody in that domain answers.
+        Assert.True(sms.Join(30000), "FrmPOS.SMS did not return")
         Dim lines = File.ReadAllLines(sent)
         Assert.Equal(before + 1, lines.Length)
         Assert.Contains(vbTab & "03001234567" & vbTab & "Mr.Ali Total Bill:1250 ", lines.Last())
+    End Sub
+
+    Private Shared Sub SendBillSms()
+        F.FrmPOS.Read_txtfile()
+        F.FrmPOS.lblCName.Text = "Ali"
+        F.FrmPOS.lblcmob.Text = "03001234567"
+        F.FrmPOS.lbltotal.Text = "1250"
+        F.FrmPOS.SMS()
     End Sub
 
     <Fact>
@@ -109,6 +120,7 @@ Public Class ServicesTests
         Using tool = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Dim text = tool.StandardOutput.ReadToEnd()
             tool.WaitForExit()
+            Console.WriteLine("DEBUG xdotool " & args & " -> " & text.Trim())
             Return text.Trim()
         End Using
     End Function
@@ -131,15 +143,24 @@ Public Class ServicesTests
     Public Sub Button4StartsTheAgentWhoseBackupWritesAFile()
         Dim backup = D & "dbbkup\bkup" & Format(Date.Now, "yyyy-M-d HH")
         If Directory.Exists(backup) Then Directory.Delete(backup, True)
-        Dim exe = GetType(Global.pellaBex.Net.frmlogin).Assembly.Location
-        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
+        ' Where Button4 "Agent" is in the main window, laid out as here.
+        Dim agent As Point
+        LogIn()
+        Ui(Sub()
+               agent = F.Frmmain.Button4.Location + New Size(F.Frmmain.Button4.Width \ 2, F.Frmmain.Button4.Height \ 2)
+               F.Frmmain.Hide()
+           End Sub)
+        ' The program as run.sh builds it, with the agent beside it.
+        Dim exe = Path.Combine(RunFolder, "..", "src", "bin", "Debug", "net48", "pellaBexNet.exe")
+        Using program = Process.Start(New ProcessStartInfo("sh", "-c 'exec mono """ & exe & """ > agent-test.log 2>&1'") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
             Try
                 X("windowfocus --sync " & Window("Login") & " type " & AdminUser)
                 X("key Tab type " & AdminPassword)
                 X("key Return")
                 X("windowfocus --sync " & Window("pellaBexNet") & " key Return")
-                ' Button4 "Agent" sits at (409, 146) in the main window, 95 x 26.
-                X("mousemove --window " & Window("pellaBex.Net") & " 450 159 click 1")
+                X("mousemove --window " & Window("pellaBex.Net") & " " & agent.X & " " & agent.Y & " click 1")
+                Threading.Thread.Sleep(3000)
+                Process.Start("import", "-window root agent1.png").WaitForExit()
                 Dim file = backup & "\posdbase-" & Format(Date.Now, "yyyy-M-d HH.Bak")
                 For i = 1 To 100
                     If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
