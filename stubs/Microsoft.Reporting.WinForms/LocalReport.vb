@@ -38,8 +38,9 @@ Namespace Global.Microsoft.Reporting.WinForms
     Public Class Warning
     End Class
 
+    ''' <summary>The page the report is laid out on: here always A4 portrait (see PageWriter).</summary>
     Public Class ReportPageSettings
-        Public ReadOnly Property IsLandscape As Boolean
+        Public ReadOnly Property IsLandscape As Boolean = False
     End Class
 
     ''' <summary>What local and server reports share: their parameters.</summary>
