@@ -28,6 +28,13 @@ touch "$d\\Remarks.txt"
 # This machine answers for the servers the program names.
 grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
 
+# A PDF printer as the default printer: printed receipts land in ~/PDF.
+if command -v cupsd >/dev/null; then
+  lpstat -r 2>/dev/null | grep -q 'is running' || cupsd
+  for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q 'is running' && break; sleep 0.5; done
+  lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+fi
+
 pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
 # SQL Server stand-in: keeps posdbase in D:\pellaBex.Software\Data\posdbase.mdf, made from the schema when new.
