@@ -23,6 +23,7 @@ Public Class FormsTests
                Assert.Equal("Mall Road", F.FrmPOS.lblcadd.Text)
                Assert.Equal(250.0, Val(F.FrmPOS.lblcbal.Text))
                Assert.True(F.FrmPOS.Enabled)
+               F.FrmPOS.Del_Bill()
            End Sub)
     End Sub
 
