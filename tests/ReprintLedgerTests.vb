@@ -137,7 +137,7 @@ Public Class ReprintLedgerTests
         For Each c In cases
             Ui(Sub()
                    F.FrmReport_Preview.cw_rp = c.Item2 = "Counter_Sales"
-                   c.Item1()
+                   c.Item1.Invoke()
                    F.FrmReport_Preview.Show()
                    ratelist = False
                    Dim got = Shown(F.FrmReport_Preview, c.Item3)
