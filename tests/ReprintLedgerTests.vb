@@ -37,8 +37,8 @@ Public Class ReprintLedgerTests
             Sql("Insert into [Sales_Detail]([B_No],[Counter],[Sale_Date],[Code],[Product],[Qty],[R_price],[sTotal]) Values('R901','C9',@d,'P1',@p,1,750,750)", "@d", Day, "@p", p)
         Next
         Ui(Sub()
-               ' The POS settings' receipt choice: thermal, no GST.
-               thrml_rcp = True : A4_rcp = False : A5_rcp = False : ffpos = False : gst = False
+               ' The receipt layout of the user's POS settings: thermal, no GST.
+               POS_Settings("Select * from [POS_Setting] where user_Name ='admin'")
                F.Frm_dupbill.Show()
                F.Frm_dupbill.DateTimePicker1.Value = Today
                Pick(F.Frm_dupbill.DataGridView1, 0, "R901")
@@ -58,8 +58,8 @@ Public Class ReprintLedgerTests
         Sql("Delete from [Customer_acc] where Business='Ledger Client'")
         Sql("Delete from [Supplier_Acc] where Supplier='Ledger Supplier'")
         Sql("Delete from [Product_rec] where Supplier='Ledger Supplier'")
-        For Each amount In {300, 200}
-            Sql("Insert into [Customer_acc]([Business],[Client],[Category],[Client_Status],[Date],[B_No],[Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance]) Values('Ledger Client','Ali','North','admin',@d,'B1','Credit',0,@a,0,@a)", "@d", Day, "@a", amount)
+        For Each bill In {"L1", "L2"}
+            Sql("Insert into [Customer_acc]([Business],[Client],[Category],[Client_Status],[Date],[B_No],[Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance]) Values('Ledger Client','Ali','North','admin',@d,@b,'Credit',0,300,0,300)", "@d", Day, "@b", bill)
         Next
         Sql("Insert into [Supplier_Acc]([Supplier],[Company],[Invoice],[Date],[Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance]) Values('Ledger Supplier','LS Co','INV7',@d,'Cash',0,900,900,0)", "@d", Day)
         Sql("Insert into [Product_rec]([BCode],[Product],[Date],[Qty],[pTotal],[S_Price],[Invoice],[Supplier]) Values('B7','Soap',@d,9,100,120,'INV7','Ledger Supplier')", "@d", Day)
@@ -67,7 +67,7 @@ Public Class ReprintLedgerTests
                F.frmClient_Legder.Show()
                Pick(F.frmClient_Legder.DataGridView1, 1, "Ledger Client")
                F.frmClient_Legder.Button1.PerformClick()
-               Assert.Equal("Client_Ledger_Rpt.rdlc:300,200", Shown(F.FrmClient_Supplier_Print, "Credit").Replace(".0000", ""))
+               Assert.Equal("Client_Ledger_Rpt.rdlc:L1,L2", Shown(F.FrmClient_Supplier_Print, "B_No"))
                Assert.Equal("Ledger Client(Ali)", Param(F.FrmClient_Supplier_Print, "subj"))
                F.FrmClient_Supplier_Print.Close()
                F.frmClient_Legder.Close()
