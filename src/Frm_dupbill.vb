@@ -15,7 +15,7 @@ Public Class Frm_dupbill
     Sub Load_bills()
         Dim dt As New DataTable
         Try
-            ' Sales_rec keeps the client's mobile in C_Category and NTN in Status (FrmPOS.Save_bill); the
+            ' Sales_rec keeps the client's mobile in C_Category and NTN in Status (FrmPOS.Bill_rec); the
             ' address comes from Customer_Data.
             sqlstr = "Select [B_No],[Sale_Date],[Time],[Client_Name],[sTotal],[Payment_Mode],[Counter],[User_name],[Paid],[Change],[C_Bal],[Discount],[Adv_Tax],[FB_No],[Q_W],[C_Category],[Pre_Bal],[Status]," &
                      "(Select Max([Address]) from [Customer_Data] where [Business] = [Sales_rec].[Client_Name]) As Address from [Sales_rec] where Sale_Date = @sdate Order by SN"
