@@ -478,7 +478,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, BCode, Product, Description, Category, Supplier, Date, Exp_Date, GSTP"& _ 
                 ", GST, DiscP, S_Price, w_price, R_Price, sTotal, Discount, Qty, Ol_Wr, Reorder, "& _ 
-                "User, User_Type, C_Sign, Batch_No, Location, Invoice, Q_W, comp_No, Revise_Whous"& _ 
+                "[User], User_Type, C_Sign, Batch_No, Location, Invoice, Q_W, comp_No, Revise_Whous"& _ 
                 "e, Schem, schm_GST, exp_level, exp_check, uproduct FROM dbo.Bill_Hold"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -141,7 +141,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Cheque_Payment] WHERE (([Id] = @Original_Id) AND ((@IsNull_Che"& _ 
-                "que_No = 1 AND [Checque_No] IS NULL) OR ([Checque_No] = @Original_Checque_No)) A"& _ 
+                "cque_No = 1 AND [Checque_No] IS NULL) OR ([Checque_No] = @Original_Checque_No)) A"& _ 
                 "ND ((@IsNull_Account_No = 1 AND [Account_No] IS NULL) OR ([Account_No] = @Origin"& _ 
                 "al_Account_No)) AND ((@IsNull_Amount = 1 AND [Amount] IS NULL) OR ([Amount] = @O"& _ 
                 "riginal_Amount)) AND ((@IsNull_Title = 1 AND [Title] IS NULL) OR ([Title] = @Ori"& _ 

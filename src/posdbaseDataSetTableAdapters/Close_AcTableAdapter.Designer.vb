@@ -359,7 +359,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Id, T_Bill, T_Amount, T_Cost, Online_Amount, esaypaisa_Amount, Cash_Amount"& _ 
-                ", Close_Time, Close_Date, User, Counter, Status, Opening_Bal, r5000, r1000, r500"& _ 
+                ", Close_Time, Close_Date, [User], Counter, Status, Opening_Bal, r5000, r1000, r500"& _ 
                 ", r100, r50, r20, r10, r5 FROM dbo.Close_Ac"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -394,7 +394,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Id, BCode, Product, Description, Category, Sale_Date, R_Price, Qty, Sale_"& _ 
-                "Price, Discount, S_discount, Total, Paid, Change, User, Counter, B_No, User_Type"& _ 
+                "Price, Discount, S_discount, Total, Paid, Change, [User], Counter, B_No, User_Type"& _ 
                 ", Currency, Client_ID, Client_Name, C_Category, C_Bal, uproduct FROM dbo.Dup_pri"& _ 
                 "nt"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text

@@ -283,7 +283,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Id, Bcode, Product, Description, Category, Total_Qty, Issue_Qty, Remain, D"& _ 
-                "ate, Status, Order_No, User, Schem FROM dbo.Issue_product"
+                "ate, Status, Order_No, [User], Schem FROM dbo.Issue_product"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

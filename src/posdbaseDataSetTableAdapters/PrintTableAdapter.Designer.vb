@@ -208,7 +208,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, BCode, Product, Description, Category, Sale_Date, S_Price, R_Price, Q"& _ 
-                "ty, Sale_Price, Discount, GST, S_discount, Total, Paid, Change, User, Counter, B"& _ 
+                "ty, Sale_Price, Discount, GST, S_discount, Total, Paid, Change, [User], Counter, B"& _ 
                 "_No, User_Type, Currency, Client_ID, Client_Name, C_Category, C_Bal, uproduct, S"& _ 
                 "chem FROM dbo.[Print]"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text

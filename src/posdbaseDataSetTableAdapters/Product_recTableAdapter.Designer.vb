@@ -258,7 +258,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, Code, BCode, Product, Description, Category, Supplier, Date, Exp_Date"& _ 
                 ", Sale_GST, Pur_GST, Pur_Disc, S_Price, w_Price, R_Price, pTotal, sTotal, Discoun"& _ 
-                "t, Qty, W_Qty, Ol_Wr, Sale_Price, GST, S_discount, User, User_Type, C_Sign, Batc"& _ 
+                "t, Qty, W_Qty, Ol_Wr, Sale_Price, GST, S_discount, [User], User_Type, C_Sign, Batc"& _ 
                 "h_No, Location, Invoice, Q_W, Comp_No, Revise_outlet, Revise_whouse, Schem, Exp_"& _ 
                 "level, exp_check, uproduct, Branch1, Qty1, Branch2, Qty2, Branch3, Qty3, Branch4"& _ 
                 ", Qty4, Branch5, Qty5, PCTCode FROM dbo.Product_rec"

@@ -465,7 +465,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, MS, Code, Product, Description, Category, Date, Exp_Date, GSTP, GST, D"& _ 
-                "iscP, S_price, R_price, pTotal, sTotal, Discount, Qty, Ol_Wr, Recorder, User, Us"& _ 
+                "iscP, S_price, R_price, pTotal, sTotal, Discount, Qty, Ol_Wr, Recorder, [User], Us"& _ 
                 "er_Type, C_Sign, Batch_No, Location, Invoice, Q_W, Comp_No, Schem, exp_level, ex"& _ 
                 "p_check, Salesman, Commission FROM dbo.Quotation"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text

@@ -326,7 +326,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Id, B_No, BCode, Product, Description, Category, Qty, Price, Discount, Tot"& _ 
-                "al, Refund, Date, Time, User, Type, reason, store_in, Supplier FROM dbo.Refund"
+                "al, Refund, Date, Time, [User], Type, reason, store_in, Supplier FROM dbo.Refund"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -626,7 +626,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, FB_No, Code, Product, Description, Category, Qty, Discount, DiscP, GST"& _ 
                 ", GSTP, S_price, R_price, Disc_Rate, W_price, pTotal, Sale_Date, sTotal, Paid, C"& _ 
-                "hange, User, Counter, B_No, User_Type, Currency, Client_ID, Client_Name, C_Categ"& _ 
+                "hange, [User], Counter, B_No, User_Type, Currency, Client_ID, Client_Name, C_Categ"& _ 
                 "ory, C_Bal, Q_W, Batch_No, Exp_Date, Location, time, Ac_Status, Schem, Schm_GST,"& _ 
                 " Supplier, uproduct, C_Address, pre_Bal, Salesman, Commission, PR, M_No, PCTCode,"& _ 
                 " Branch, Ol_Wr FROM dbo.Sales_Detail"

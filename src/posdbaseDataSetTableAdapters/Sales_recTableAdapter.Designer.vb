@@ -590,7 +590,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, FB_No, B_No, Discount, DiscP, sGST, GSTP, sTotal, pTotal, Paid, Change"& _ 
-                ", [Save], User, Counter, User_Type, Currency, Client_ID, Client_Name, C_Category,"& _ 
+                ", [Save], [User], Counter, User_Type, Currency, Client_ID, Client_Name, C_Category,"& _ 
                 " Pre_Bal, C_Bal, Sale_Date, Q_W, Date, Status, Method, Card_Into, AC_Status, Time"& _ 
                 ", Schem, Schm_GST, Supplier, uproduct, Re_Amount, Payment_Mode, Balance, Salesman"& _ 
                 ", Commission, Carriage, G_Total, Serial_No, Adv_Tax,Adv_Tax_per, Branch, Online F"& _ 

@@ -304,7 +304,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Num, ID, Company, Supplier, Pre_Bal, Credit, Debit, Balance, Date, Remakrs"& _ 
-                ", User, Invoice, Inv_No, Cash_Status, Counter, Remarks FROM dbo.Supplier_Acc"
+                ", [User], Invoice, Inv_No, Cash_Status, Counter, Remarks FROM dbo.Supplier_Acc"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
         

@@ -486,7 +486,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, Code, Product, Description, Category, Supplier, Date, Exp_Date, GSTP,"& _ 
                 " GST, DiscP, S_price, w_price, Disc_Rate, R_price, pTotal, sTotal, Discount, Qty"& _ 
-                ", Ol_Wr, Reorder, User, User_Type, C_Sign, Batch_No, Location, Invoice, Q_W, Com"& _ 
+                ", Ol_Wr, Reorder, [User], User_Type, C_Sign, Batch_No, Location, Invoice, Q_W, Com"& _ 
                 "p_No, Schem, Schm_GST, uproduct, Salesman, PCTCode FROM Temp_Bill"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub

@@ -619,7 +619,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT SN, Code, Bcode, Product, Description, Category, Supplier, Date, Exp_Date"& _ 
                 ", Sale_GST, Pur_GST, Pur_Disc, S_price, w_price, R_Price, Discount, pTotal, sTot"& _ 
-                "al, Qty, W_Qty, Ol_Wr, Reorder, User, User_Type, C_Sign, Batch_No, Location, Inv"& _ 
+                "al, Qty, W_Qty, Ol_Wr, Reorder, [User], User_Type, C_Sign, Batch_No, Location, Inv"& _ 
                 "oice, Q_W, comp_No, Revise_outlet, Revise_whouse, Schem, exp_level, exp_check, u"& _ 
                 "Proudct, Branch1, Qty1, Branch2, Qty2, Branch3, Qty3, Branch4, Qty4, Branch5, Qt"& _ 
                 "y5, PCTCode FROM dbo.Temp_Stock"

@@ -541,7 +541,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT SN, User, Password, Con_Password, Remember, [Level], Counter, Name, FName,"& _ 
+            Me._commandCollection(0).CommandText = "SELECT SN, [User], Password, Con_Password, Remember, [Level], Counter, Name, FName,"& _ 
                 " CNIC, Contact, Address, Reference, Designation_op, Basic_Pay, Allownce, Convey"& _ 
                 "ance, Grass_Pay, POS, Control, Set_Rate, Bill_Edit, Refund, Discount, Add_Pro, D"& _ 
                 "el_Pro, Edit_Pro, List_View, Client, Supplier, Account, User_Settings, Barcode, "& _ 

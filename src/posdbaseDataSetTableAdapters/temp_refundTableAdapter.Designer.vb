@@ -327,7 +327,7 @@ Namespace posdbaseDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT Id, B_No, Bcode, Product, Description, Category, qty, Price, Discount, Tot"& _ 
-                "al, Refund, Date, time, User, Type, Reason, Store_in, Supplier FROM dbo.temp_ref"& _ 
+                "al, Refund, Date, time, [User], Type, Reason, Store_in, Supplier FROM dbo.temp_ref"& _ 
                 "und"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
         End Sub
