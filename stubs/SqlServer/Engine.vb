@@ -482,6 +482,8 @@ Public Module Engine
                             If nxt IsNot Nothing AndAlso nxt.Text = "(" Then text = "IFNULL"
                         Case "SCOPE_IDENTITY"
                             text = "last_insert_rowid"
+                        Case "LIMIT"
+                            text = "[" & t.Text & "]"
                     End Select
                 Case "p"c
                     If t.Up = "@@IDENTITY" Then text = "last_insert_rowid()"
