@@ -282,7 +282,14 @@ Partial Public Class FrmPOS
             Connection()
             dr = cmd.ExecuteReader
             cmd.Dispose()
+            ' The customers are read first: the inserts below run on the same connection, which
+            ' takes no command while a reader is open.
+            Dim businesses As New List(Of Object)
             Do While dr.Read
+                businesses.Add(dr("Business"))
+            Loop
+            dr.Close()
+            For Each business In businesses
 
                 ' With no salesman selected, all of today's bills for the customer on this counter
                 ' are included. Otherwise only that salesman's bills are included.
@@ -294,13 +301,13 @@ Partial Public Class FrmPOS
                     sqlstr = "Insert Into[Print] ([B_No],[R_price],[C_Bal],[Total],[Client_Name],[S_price],[Sale_Date]) Select [B_No],[sTotal],[Pre_bal],[sTotal]+[Pre_Bal],(Select [Client] + [Sub_Area] from [Customer_Data] where Business =@business),(Select [Debit] from [Customer_Data] where Business =@business),(Select [Paid_Date] from [Customer_Data] where Business =@business) from [Sales_rec] where Sale_Date =@date and Counter =@counter and Client_Name =@business and Salesman =@salesman"
                 End If
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@business", dr("Business"))
+                cmd.Parameters.AddWithValue("@business", business)
                 cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString())
                 cmd.Parameters.AddWithValue("@counter", ToolStripcounter.Text)
                 cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-            Loop
+            Next
             dr.Close()
             cn.Close()
             frmPOSReceipt.b_summary = True

@@ -213,6 +213,7 @@ Partial Public Class frmPOSReceipt
     Private Sub FrmfbrReceipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' TopMost keeps the receipt above the POS screen that opened it.
         Me.TopMost = True
+        If b_summary Then Bill_summary()
         Me.ReportViewer1.RefreshReport()
     End Sub
     Private Sub FrmPOSReceipt_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
