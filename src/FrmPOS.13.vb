@@ -103,7 +103,7 @@ Partial Public Class FrmPOS
 
                     sqlstr = "Select [Code],[Qty],[Product],[R_Price],[Schem],[Discount],([DiscP])/100,[W_Price],[PR],[sTotal] from [Sales_Detail] where B_No =@B_No Order by SN"
                 ElseIf pro_sno And ufbr Then
-                    sqlstr = "Select [Code],[Qty],[Product],[Descripiton],[R_Price],[Discount],[Disc_Rate],[GST],([GSTP])/100,[W_Price],[PR],[sTotal] from [Sales_Detail] where B_No =@B_No Order by SN"
+                    sqlstr = "Select [Code],[Qty],[Product],[Description],[R_Price],[Discount],[Disc_Rate],[GST],([GSTP])/100,[W_Price],[PR],[sTotal] from [Sales_Detail] where B_No =@B_No Order by SN"
                 Else
 
 
