@@ -168,16 +168,20 @@ Partial Public Class FrmPOS
             cmd.Parameters.AddWithValue("@salesman", sman)
             Connection()
             dr = cmd.ExecuteReader
-            While dr.Read
+            ' The rates are read first: the updates below run on the same connection, which takes
+            ' no command while a reader is open.
+            Dim rates As New DataTable
+            rates.Load(dr)
+            For Each rate As DataRow In rates.Rows
                 sqlstr = "Update [Temp_Bill] Set[Salesman]=@salesman,[Commission]=[QTY] * @comm where Code =@code and User_name =@user"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@salesman", sman)
-                cmd.Parameters.AddWithValue("@comm", dr("Comm_Rs"))
-                cmd.Parameters.AddWithValue("@code", dr("Code").ToString)
+                cmd.Parameters.AddWithValue("@comm", rate("Comm_Rs"))
+                cmd.Parameters.AddWithValue("@code", rate("Code").ToString)
                 cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-            End While
+            Next
             dr.Close()
 
             sqlstr = "Select Sum(Commission) from [Temp_Bill] where User_name =@user"
