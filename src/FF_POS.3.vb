@@ -252,6 +252,7 @@ Partial Public Class FF_POS
                 dr.Read()
                 cmd.Dispose()
                 TT = Val(dr.Item("R_Price")) * Val(txtgstp.Text) / 100
+                dr.Close()
 
                 sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User],[User_Name]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User,@User from [Product] where Product =@Product"
                 cmd = New SqlCommand(sqlstr, cn)
@@ -296,6 +297,8 @@ Partial Public Class FF_POS
             If dr.HasRows Then
                 temp_qty = dr.Item("Qty").ToString
                 temp_qty += 1
+                ' The reader is closed before the next command: a connection runs one command at a time.
+                dr.Close()
                 ' TT is the per-unit tax from the rate shown in DataGridView2, times the new
                 ' quantity. For example, rate 250 at 16% and an existing qty of 2 gives qty 3,
                 ' sTotal 750 and GST 40 * 3 = 120.
@@ -308,6 +311,7 @@ Partial Public Class FF_POS
                 cmd.Parameters.AddWithValue("@User", uuser)
                 cmd.ExecuteNonQuery()
             Else
+                dr.Close()
                 If deal = False Then
                     sqlstr = "Insert into [Temp_Bill] ([Code],[Product],[Qty],[R_Price],[GSTP],[GST],[sTotal],[User],[User_Name]) Select [Bcode],[Product],@Qty,[R_Price],@GSTP,@GST,[R_Price],@User,@User from [Product] where Bcode =@Code"
                     cmd = New SqlCommand(sqlstr, cn)
