@@ -29,8 +29,8 @@ Partial Public Class FF_POS
     End Sub
     Sub Bill_rec()
         Try
-            sqlstr = "Insert into [Sales_rec]([FB_No],[B_No],[sGST],[Adv_Tax],[Discount],[pTotal],[sTotal],[Paid],[Change],[Sale_Date],[Date],[Time],[Counter],[User_name],[User_Type],[Ac_Status],[Client_Name],[Payment_Mode],[Salesman],[Commission],[Save],[Method])" _
-            & "Values(@FB_No,@B_No,@sGST,@Adv_Tax,@Discount,@pTotal,@sTotal,@Paid,@Change,@Sale_Date,@Date,@Time,@Counter,@User_name,@User_Type,'OPEN',@Client_Name,@Payment_Mode,@Salesman,@Commission,@Save,@Method)"
+            sqlstr = "Insert into [Sales_rec]([FB_No],[B_No],[sGST],[Adv_Tax],[Discount],[pTotal],[sTotal],[Paid],[Change],[Sale_Date],[Date],[Time],[Counter],[User_name],[User_Type],[Ac_Status],[Client_Name],[Payment_Mode],[Commission],[Save],[Method])" _
+            & "Values(@FB_No,@B_No,@sGST,@Adv_Tax,@Discount,@pTotal,@sTotal,@Paid,@Change,@Sale_Date,@Date,@Time,@Counter,@User_name,@User_Type,'OPEN',@Client_Name,@Payment_Mode,@Commission,@Save,@Method)"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@FB_No", ToolStripfbr.Text)
             cmd.Parameters.AddWithValue("@B_No", ToolStripTextBox1.Text)
@@ -50,7 +50,6 @@ Partial Public Class FF_POS
             cmd.Parameters.AddWithValue("@User_Type", ToolStriplevel.Text)
             cmd.Parameters.AddWithValue("@Client_Name", txtcustomer.Text)
             cmd.Parameters.AddWithValue("@Payment_Mode", cmbpaymode.Text)
-            cmd.Parameters.AddWithValue("@Salesman", IIf(ComboBox1.Text = String.Empty, ToolStripuser.Text, ComboBox1.Text))
             cmd.Parameters.AddWithValue("@Commission", Val(ToolStripcommission.Text))
             cmd.Parameters.AddWithValue("@Save", IIf(gst = False, 0, 1))
             cmd.Parameters.AddWithValue("@Method", IIf(gst = True, "GST", "NGST"))

@@ -13,7 +13,7 @@ Public Class FFPOSProdTests
     ''' <summary>Opens FF_POS on an empty order, with the products FFT Burger (250) and FFT Fries (100).</summary>
     Private Shared Sub OpenFF()
         LogIn()
-        Sql("Delete from [Temp_Bill] where [User]=@u", "@u", AdminUser)
+        Sql("Delete from [Temp_Bill] where [User]=@u or User_Name=@u", "@u", AdminUser)
         Sql("Delete from [Product] where BCode like 'FFT%'")
         Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('FFT1','FFT Burger','FFT',250,10),('FFT2','FFT Fries','FFT',100,10)")
         Ui(Sub()
