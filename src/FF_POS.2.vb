@@ -55,7 +55,7 @@ Partial Public Class FF_POS
         End If
         sqlstr = "Select * from [Temp_Bill] where [User] =@user"
         cmd = New SqlClient.SqlCommand(sqlstr, cn)
-        cmd.Parameters.AddWithValue("@user", uuser & "")
+        cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
         Connection()
         dr = cmd.ExecuteReader
         Do While dr.Read
@@ -101,7 +101,7 @@ Partial Public Class FF_POS
         Try
             Dim sqlstr As String = "Select Sum([Qty]),Sum([R_Price] * [Qty]),Sum([GST]),Sum([Discount]) from [Temp_Bill] where [User] =@user"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@user", uuser & "")
+            cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
             Connection()
             dr = cmd.ExecuteReader
 

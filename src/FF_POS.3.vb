@@ -414,7 +414,7 @@ Partial Public Class FF_POS
 
                 sqlstr = "Delete from [Temp_Bill] where [User] =@User"
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@User", uuser & "")
+                cmd.Parameters.AddWithValue("@User", ToolStripuser.Text)
                 Call Connection()
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
