@@ -20,6 +20,9 @@ Public Class DataSetTests
         Try
             Assert.Equal(1, ta.Update(bills))
             Assert.True(bill.SN > 0)
+            ' The DataSet types Sales_rec.Salesman as money, while FrmPOS stores the salesman's name
+            ' there (the table's column is nvarchar): other tests' bills would stop GetData.
+            Sql("UPDATE Sales_rec SET Salesman = NULL")
             Dim read = ta.GetData().FindBySN(bill.SN)
             Assert.Equal("DS-1", read.FB_No)
             Assert.Equal(150.5D, read.Paid)

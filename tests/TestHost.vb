@@ -80,8 +80,8 @@ Public Module TestHost
     End Sub
 
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
-        For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not box.Modal OrElse Not box.Visible Then Continue For
+        ' A message box over one of the program's dialogs is answered first.
+        For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).OrderBy(Function(f) f.GetType().Namespace = "pellaBex.Net").ToList()
             Dim kind = box.GetType()
             If kind.Name = "MessageBoxForm" Then
                 Dim text = kind.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -114,6 +114,8 @@ Public Module TestHost
     ''' <summary>Logs in through the start form, as a user does.</summary>
     Public Sub LogIn(Optional user As String = AdminUser, Optional password As String = AdminPassword)
         Ui(Sub()
+               ' A fresh main window, as at a start of the program: its Load reads the new user's branch and rights.
+               F.Frmmain.Dispose()
                F.frmlogin.Show()
                F.frmlogin.TextBox1.Text = user
                F.frmlogin.TextBox2.Text = password

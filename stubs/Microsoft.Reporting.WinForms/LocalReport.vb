@@ -53,7 +53,7 @@ Namespace Global.Microsoft.Reporting.WinForms
         End Sub
 
         Public Sub SetParameters(parameters As IEnumerable(Of ReportParameter))
-            For Each parameter In parameters
+            For Each parameter In parameters.Where(Function(p) p IsNot Nothing)
                 SetParameters(parameter)
             Next
         End Sub
