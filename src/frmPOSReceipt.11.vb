@@ -147,7 +147,7 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.SetParameters(fdisc)
 
             Dim myds As DataSet = New DataSet
-            sqlstr = "Select * from [Sales_Detail] where B_No =@bno and User =@user"
+            sqlstr = "Select * from [Sales_Detail] where B_No =@bno and [User] =@user"
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", dpno)
             adp.SelectCommand.Parameters.AddWithValue("@user", dpcount)

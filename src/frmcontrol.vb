@@ -166,7 +166,8 @@ Public Class frmcontrol
                   "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                   False & "'," & 20 & ",'" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
-                    False & "','" & False & "','" & False & "','" & False & "')"
+                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
+                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "')"
                 cmd = New SqlCommand(sSql, cn)
                 cmd.Parameters.AddWithValue("@user", If(uuser, ""))
                 cmd.Parameters.AddWithValue("@level", If(level, ""))
