@@ -1312,4 +1312,12 @@ Public Class frmSearch
     Private Sub DataGridView1_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellLeave
         DataGridView1.ReadOnly = True
     End Sub
+
+    ''' <summary>
+    ''' Mono's grid makes no column for a Byte() field, where .NET makes an image column; the Pic
+    ''' column the code reads as cell 19 is added here.
+    ''' </summary>
+    Private Sub DataGridView1_DataSourceChanged(sender As Object, e As EventArgs) Handles DataGridView1.DataSourceChanged
+        If DataGridView1.DataSource IsNot Nothing AndAlso DataGridView1.Columns("Pic") Is Nothing Then DataGridView1.Columns.Add(New DataGridViewImageColumn With {.Name = "Pic", .DataPropertyName = "Pic"})
+    End Sub
 End Class
