@@ -88,6 +88,7 @@ Public Class frmbkup
             ' take exclusive access.
             sqlstr = "ALTER DATABASE [" & DBName & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
+            Connection()
             cmd.ExecuteNonQuery()
             cmd.Dispose()
 
@@ -114,10 +115,9 @@ Public Class frmbkup
         Try
             OpenFileDialog1.Filter = "DBbkup | *.Bak"
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' SafeFileName is the file name without its folder; the full path goes only to
-                ' lblrestore.
+                ' The server opens the backup by its full path.
                 restorefilepath = OpenFileDialog1.SafeFileName
-                ListBox2.Items.Add(OpenFileDialog1.SafeFileName)
+                ListBox2.Items.Add(OpenFileDialog1.FileName)
                 lblrestore.Text = OpenFileDialog1.FileName
             End If
         Catch myerr As Exception
