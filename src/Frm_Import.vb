@@ -82,15 +82,16 @@ Public Class Frm_Import
 
                 ' Rows with an empty item name in column 2 are skipped.
                 If xrange.Cells(i, 2).Text <> String.Empty Then
-                    ' A row is inserted only when this lookup through cnn finds no Product row
-                    ' with the same name.
-                    sqlstr = "Select * from [Product] where Product = ?"
-                    cmdd = New OleDbCommand(sqlstr, cnn)
-                    cmdd.Parameters.AddWithValue("@Product", xrange.Cells(i, 2).Text)
-                    drr = cmdd.ExecuteReader
-                    drr.Read()
+                    ' A row is inserted only when this lookup finds no Product row with the same
+                    ' name in the database being filled (an .xlsx source has no old database).
+                    sqlstr = "Select * from [Product] where Product = @Product"
+                    cmd = New SqlCommand(sqlstr, cn)
+                    cmd.Parameters.AddWithValue("@Product", xrange.Cells(i, 2).Text)
+                    dr = cmd.ExecuteReader
+                    dr.Read()
                     cmd.Dispose()
-                    If drr.HasRows = False Then
+                    Dim found As Boolean = dr.HasRows : dr.Close()
+                    If found = False Then
 
                         ' Cells 1 to 13 follow the column order of the grid on this form, so Cost
                         ' goes to S_Price, Sale Rate to R_Price and Sale Disc to Discount.
@@ -112,7 +113,6 @@ Public Class Frm_Import
                 End If
 
             Next
-            drr.Close()
             Me.UseWaitCursor = False
             cn.Close()
 
@@ -257,13 +257,14 @@ Public Class Frm_Import
 
             lblitem.Text = "Item's category is being transfer...."
             ' Category codes are renumbered 1, 2, 3 in read order from the distinct names in
-            ' Product. A null category gives one row with empty text.
+            ' the Product rows just copied. A null category gives one row with empty text.
             sqlstr = "Select Distinct(Category) from [Product]"
-            cmdd = New OleDbCommand(sqlstr, cnn)
-            Connection_old()
-            drr = cmdd.ExecuteReader
+            Dim cates As New DataTable
+            adp = New SqlDataAdapter(sqlstr, cn)
+            Connection()
+            adp.Fill(cates)
             Dim cnt As Integer
-            Do While drr.Read = True
+            For Each cate As DataRow In cates.Rows
                 cnt += 1
 
 
@@ -272,10 +273,10 @@ Public Class Frm_Import
                 sqlstr = "Insert into[Product_Cate] ([Code],[Category])Values('" & cnt & "',@p0)"
 
                 cmd = New SqlCommand(sqlstr, cn)
-                AddValues(cmd, drr.Item("Category").ToString)
+                AddValues(cmd, cate("Category").ToString)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-            Loop
+            Next
 
             cmd.Dispose()
             drr.Close()
