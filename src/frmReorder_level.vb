@@ -27,16 +27,21 @@ Public Class frmReorder_level
                     ' Values go in by position and must follow the grid's column order, so S_Price
                     ' lands under Cost and R_Price under Sale Rate.
                     DataGridView1.Rows.Add(dr("Bcode"), dr("Product"), dr("Qty"), dr("S_Price"), dr("R_Price"), dr("Supplier"), dr("Reorder"))
+                End If
+            End While
+            ' The listed rows are written once the reader is closed: the connection runs one
+            ' command at a time.
+            dr.Close()
+            For Each row As DataGridViewRow In DataGridView1.Rows
 
                     ' Report_Print columns are reused: Qty is stored in Category, Reorder in
                     ' Supplier and S_Price in S_rate.
                     sqlstr = "Insert into[Report_Print] ([B_No],[Product],[Category],[Supplier],[S_rate])Select [Bcode],[Product],[Qty],[Reorder],[S_Price] from [Product] where Bcode = @Bcode"
 
                     cmd = New SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@Bcode", dr("Bcode").ToString)
+                    cmd.Parameters.AddWithValue("@Bcode", row.Cells(0).Value.ToString)
                     cmd.ExecuteNonQuery()
-                End If
-            End While
+            Next
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
