@@ -312,7 +312,7 @@ Partial Public Class FrmReports
             .Where(Function(row) row.Cells(2).FormattedValue.ToString() <> String.Empty) _
             .Select(Function(row) Convert.ToDouble(row.Cells(2).FormattedValue)).Sum().ToString()
 
-            txtamount.Text = Format(Val(txtamount.Text), "',##0")
+            txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Expenses"
         Catch ex As Exception
 
@@ -339,7 +339,7 @@ Partial Public Class FrmReports
             .Where(Function(row) row.Cells(5).FormattedValue.ToString() <> String.Empty) _
             .Select(Function(row) Convert.ToInt32(row.Cells(5).FormattedValue)).Sum().ToString()
 
-            txtamount.Text = Format(Val(txtamount.Text), "',##0")
+            txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Credit"
 
 
