@@ -67,6 +67,7 @@ Partial Public Class FrmReports
             sqlstr = "Select IIF(Sum([sTotal]) IS NULL,0,Sum([sTotal])) As SumsTotal,IIF(Sum([Online]) IS Null,0,Sum([Online])) as SumOnline from [Sales_rec] where Sale_Date Between @FromDate and  @ToDate and Payment_Mode <> 'Refund'"
             cmd = New SqlCommand(sqlstr, cn)
             Add_date_params(cmd)
+            Connection()
             dr = cmd.ExecuteReader
             dr.Read()
             ' Online takes-ins are subtracted from sales, and refunds are already excluded by the
@@ -329,6 +330,8 @@ Partial Public Class FrmReports
             Add_date_params(adp.SelectCommand)
             Connection()
             adp.Fill(dt).ToString()
+            ' The daily report's unbound columns go first, or Current_Bal is not cell 5.
+            DataGridView1.Columns.Clear()
             DataGridView1.DataSource = dt.DefaultView
             adp.Dispose()
             cn.Close()
@@ -337,7 +340,7 @@ Partial Public Class FrmReports
                 .Cast(Of Object) _
                 .[Select](Function(row) DirectCast(row, DataGridViewRow)) _
             .Where(Function(row) row.Cells(5).FormattedValue.ToString() <> String.Empty) _
-            .Select(Function(row) Convert.ToInt32(row.Cells(5).FormattedValue)).Sum().ToString()
+            .Select(Function(row) Convert.ToDouble(row.Cells(5).FormattedValue)).Sum().ToString()
 
             txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Credit"
