@@ -168,16 +168,20 @@ Partial Public Class FrmPOS
             cmd.Parameters.AddWithValue("@salesman", sman)
             Connection()
             dr = cmd.ExecuteReader
-            While dr.Read
+            ' The rates are read first: the updates below run on the same connection, which takes
+            ' no command while a reader is open.
+            Dim rates As New DataTable
+            rates.Load(dr)
+            For Each rate As DataRow In rates.Rows
                 sqlstr = "Update [Temp_Bill] Set[Salesman]=@salesman,[Commission]=[QTY] * @comm where Code =@code and User_name =@user"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@salesman", sman)
-                cmd.Parameters.AddWithValue("@comm", dr("Comm_Rs"))
-                cmd.Parameters.AddWithValue("@code", dr("Code").ToString)
+                cmd.Parameters.AddWithValue("@comm", rate("Comm_Rs"))
+                cmd.Parameters.AddWithValue("@code", rate("Code").ToString)
                 cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-            End While
+            Next
             dr.Close()
 
             sqlstr = "Select Sum(Commission) from [Temp_Bill] where User_name =@user"
@@ -282,7 +286,14 @@ Partial Public Class FrmPOS
             Connection()
             dr = cmd.ExecuteReader
             cmd.Dispose()
+            ' The customers are read first: the inserts below run on the same connection, which
+            ' takes no command while a reader is open.
+            Dim businesses As New List(Of Object)
             Do While dr.Read
+                businesses.Add(dr("Business"))
+            Loop
+            dr.Close()
+            For Each business In businesses
 
                 ' With no salesman selected, all of today's bills for the customer on this counter
                 ' are included. Otherwise only that salesman's bills are included.
@@ -294,13 +305,13 @@ Partial Public Class FrmPOS
                     sqlstr = "Insert Into[Print] ([B_No],[R_price],[C_Bal],[Total],[Client_Name],[S_price],[Sale_Date]) Select [B_No],[sTotal],[Pre_bal],[sTotal]+[Pre_Bal],(Select [Client] + [Sub_Area] from [Customer_Data] where Business =@business),(Select [Debit] from [Customer_Data] where Business =@business),(Select [Paid_Date] from [Customer_Data] where Business =@business) from [Sales_rec] where Sale_Date =@date and Counter =@counter and Client_Name =@business and Salesman =@salesman"
                 End If
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@business", dr("Business"))
+                cmd.Parameters.AddWithValue("@business", business)
                 cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString())
                 cmd.Parameters.AddWithValue("@counter", ToolStripcounter.Text)
                 cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-            Loop
+            Next
             dr.Close()
             cn.Close()
             frmPOSReceipt.b_summary = True

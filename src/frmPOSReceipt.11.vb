@@ -147,7 +147,7 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.SetParameters(fdisc)
 
             Dim myds As DataSet = New DataSet
-            sqlstr = "Select * from [Sales_Detail] where B_No =@bno and User =@user"
+            sqlstr = "Select * from [Sales_Detail] where B_No =@bno and [User] =@user"
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", dpno)
             adp.SelectCommand.Parameters.AddWithValue("@user", dpcount)
@@ -213,6 +213,7 @@ Partial Public Class frmPOSReceipt
     Private Sub FrmfbrReceipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' TopMost keeps the receipt above the POS screen that opened it.
         Me.TopMost = True
+        If b_summary Then Bill_summary()
         Me.ReportViewer1.RefreshReport()
     End Sub
     Private Sub FrmPOSReceipt_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
