@@ -236,7 +236,7 @@ Public Class FrmClient_Supplier_Print
             ' The query is chosen only inside this test of ComboBox2. "All" in ComboBox3 drops the
             ' area filter. Bill_Date < @d1 keeps customers whose last bill is before
             ' DateTimePicker1.
-            If FrmReports.ComboBox2.Text = "Silent Client Report" Then
+            If FrmReports.ComboBox2.Text = "Dormant Client Report" Then
                 If FrmReports.ComboBox3.Text = "All" Then
                     sqlstr = "Select [Business],[Sub_Area],[Contact],[Bill_Date],[Credit],[Current_Bal],[Credit_Limit],[Paid_Date],[Last_Paid] from [Customer_Data] where Bill_Date < @d1 Order by Bill_Date, Area"
                 Else

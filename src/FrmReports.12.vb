@@ -41,7 +41,7 @@ Partial Public Class FrmReports
             FrmReport_Preview.shm_rpt = True
             FrmReport_Preview.Show()
             FrmReport_Preview.shm_rpt = False
-        ElseIf ComboBox1.Text = "Active/Silent Clients" Then
+        ElseIf ComboBox1.Text = "Active/Dormant Clients" Then
             FrmClient_Supplier_Print.Slient_active_client_rpt()
             FrmClient_Supplier_Print.Show()
         ElseIf ComboBox2.Text = "Salesman Wise Client Report" Then
