@@ -1320,4 +1320,9 @@ Public Class frmSearch
     Private Sub DataGridView1_DataSourceChanged(sender As Object, e As EventArgs) Handles DataGridView1.DataSourceChanged
         If DataGridView1.DataSource IsNot Nothing AndAlso DataGridView1.Columns("Pic") Is Nothing Then DataGridView1.Columns.Add(New DataGridViewImageColumn With {.Name = "Pic", .DataPropertyName = "Pic"})
     End Sub
+
+    ''' <summary>Mono's image cell cannot show a null picture: it is shown empty.</summary>
+    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+        If IsDBNull(e.Value) AndAlso TypeOf DataGridView1.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then e.Value = Nothing : e.FormattingApplied = True
+    End Sub
 End Class
