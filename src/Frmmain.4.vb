@@ -116,9 +116,9 @@ Partial Public Class Frmmain
         ' The summary report opens only when the counter is "None"; for any other counter the
         ' click does nothing.
         If counter = "None" Then
-            ' The admin report is prepared before the form is shown.
-            FrmReports.Admin_report()
+            ' The form is shown first, so its Load's daily report does not replace the admin report.
             FrmReports.Show()
+            FrmReports.Admin_report()
         End If
 
     End Sub
