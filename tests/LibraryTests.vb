@@ -116,6 +116,8 @@ Public Class LibraryTests
                F.FrmPOS.Qrcode()
                Assert.Equal("POS-LIB-42", Decoded(F.FrmPOS.imgqr.Image))
            End Sub)
+        ' The admin's own category would narrow the product lists of later tests.
+        Sql("Delete from [Cust_Cate] where Category='LibCat'")
     End Sub
 
     <Fact>
