@@ -34,6 +34,13 @@ done
 # the tests run under that host name, in a UTS namespace of their own (the machine keeps its name).
 [ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$root/$(basename "$0")" "$@"
 
+# A PDF printer as the default printer: printed receipts land in ~/PDF.
+if command -v cupsd >/dev/null; then
+  lpstat -r 2>/dev/null | grep -q 'is running' || cupsd
+  for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q 'is running' && break; sleep 0.5; done
+  lpstat -d 2>/dev/null | grep -q PDF || { lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd && lpadmin -d PDF; }
+fi
+
 pids=()
 trap 'kill ${pids[@]} 2>/dev/null || true' EXIT
 # SQL Server stand-in: keeps posdbase in D:\pellaBex.Software\Data\posdbase.mdf, made from the schema when new.
@@ -65,7 +72,7 @@ if [ "$1" = test ]; then
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
   set +e
   rm -f "$root/run/results.xml"
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml"
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml" "${@:2}"
   # Judged by the results, not by mono's exit code: Mono may crash while it tears windows down at exit.
   python3 - "$root/run/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
