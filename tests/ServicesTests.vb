@@ -120,7 +120,6 @@ Public Class ServicesTests
         Using tool = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Dim text = tool.StandardOutput.ReadToEnd()
             tool.WaitForExit()
-            Console.WriteLine("DEBUG xdotool " & args & " -> " & text.Trim())
             Return text.Trim()
         End Using
     End Function
@@ -152,15 +151,13 @@ Public Class ServicesTests
            End Sub)
         ' The program as run.sh builds it, with the agent beside it.
         Dim exe = Path.Combine(RunFolder, "..", "src", "bin", "Debug", "net48", "pellaBexNet.exe")
-        Using program = Process.Start(New ProcessStartInfo("sh", "-c 'exec mono """ & exe & """ > agent-test.log 2>&1'") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
+        Using program = Process.Start(New ProcessStartInfo("mono", """" & exe & """") With {.UseShellExecute = False, .WorkingDirectory = RunFolder})
             Try
                 X("windowfocus --sync " & Window("Login") & " type " & AdminUser)
                 X("key Tab type " & AdminPassword)
                 X("key Return")
                 X("windowfocus --sync " & Window("pellaBexNet") & " key Return")
                 X("mousemove --window " & Window("pellaBex.Net") & " " & agent.X & " " & agent.Y & " click 1")
-                Threading.Thread.Sleep(3000)
-                Process.Start("import", "-window root agent1.png").WaitForExit()
                 Dim file = backup & "\posdbase-" & Format(Date.Now, "yyyy-M-d HH.Bak")
                 For i = 1 To 100
                     If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
