@@ -5,6 +5,9 @@
 #   bash run.sh test   builds and runs all tests
 set -e
 cd "$(dirname "$0")"
+# The backup agent (Frm_Agent) works only on the server, the machine named POS-SERVER: the program and
+# the tests run under that host name, in a UTS namespace of their own (the machine keeps its name).
+[ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$PWD/$(basename "$0")" "$@"
 # One run at a time on this machine: the stand-ins listen on fixed ports.
 exec 9>/tmp/pellabex-run.lock
 flock 9
@@ -30,9 +33,6 @@ grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
 for h in gw.fbr.gov.pk w1.sqlhost.example; do
   grep -q " $h\$" /etc/hosts || echo "127.0.0.1 $h" >> /etc/hosts
 done
-# The backup agent (Frm_Agent) works only on the server, the machine named POS-SERVER: the program and
-# the tests run under that host name, in a UTS namespace of their own (the machine keeps its name).
-[ "$(hostname)" = POS-SERVER ] || exec unshare --uts sh -c 'hostname POS-SERVER && exec bash "$0" "$@"' "$root/$(basename "$0")" "$@"
 
 # A PDF printer as the default printer: printed receipts land in ~/PDF.
 if command -v cupsd >/dev/null; then

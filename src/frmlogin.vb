@@ -20,6 +20,7 @@ Public Class frmlogin
                 level = dr("Level").ToString
                 counter = dr("Counter").ToString
                 branch = dr("Branch").ToString
+                ufbr = dr("FBR").Equals(True)
                 dr.Close()
                 cn.Close()
                 Frmmain.Show()
