@@ -54,6 +54,10 @@ if [ ! -f gw.fbr.gov.pk.key ]; then
   openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=gw.fbr.gov.pk -addext subjectAltName=DNS:gw.fbr.gov.pk \
     -addext basicConstraints=critical,CA:TRUE -keyout gw.fbr.gov.pk.key -out gw.fbr.gov.pk.pem 2>/dev/null
 fi
+# Only this certificate is trusted for that name: an older one under the same name would be taken instead.
+for c in ~/.config/.mono/certs/Trust/*.cer; do
+  [ -f "$c" ] && openssl x509 -inform der -in "$c" -noout -subject | grep -q '= gw.fbr.gov.pk$' && rm -f "$c"
+done
 cert-sync --quiet --user gw.fbr.gov.pk.pem
 dotnet "$root/stubs/WebServices/bin/Debug/net10.0/WebServices.dll" gw.fbr.gov.pk.pem gw.fbr.gov.pk.key > webservices.log 2>&1 &
 pids+=($!)

@@ -32,7 +32,7 @@ Public Class ServicesTests
                    F.FF_POS.Button1.PerformClick()
                    ' POS ID, the invoice's date and time, then the digits of the bill number (USIN).
                    Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(usin, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
-                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select FB_No from [Sales_rec] where B_No=@b", "@b", usin)))
+                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select TOP 1 FB_No from [Sales_rec] where B_No=@b Order by SN desc", "@b", usin)))
                    F.FF_POS.Close()
                End Sub)
         Finally
