@@ -58,6 +58,9 @@ fi
 for c in ~/.config/.mono/certs/Trust/*.cer; do
   [ -f "$c" ] && openssl x509 -inform der -in "$c" -noout -subject | grep -q '= gw.fbr.gov.pk$' && rm -f "$c"
 done
+# Its BTLS copy is named by the subject's hash: cert-sync writes the new one under the old one's name, then
+# removes the old one by that name, leaving none, unless the old one is gone first.
+rm -f ~/.config/.mono/new-certs/Trust/$(openssl x509 -in gw.fbr.gov.pk.pem -noout -subject_hash).0
 cert-sync --quiet --user gw.fbr.gov.pk.pem
 dotnet "$root/stubs/WebServices/bin/Debug/net10.0/WebServices.dll" gw.fbr.gov.pk.pem gw.fbr.gov.pk.key > webservices.log 2>&1 &
 pids+=($!)
