@@ -25,6 +25,9 @@ Public Class ServicesTests
         Try
             Ui(Sub()
                    F.Frmmain.Hide()
+                   ' A fresh sale screen, as when it is opened: its Load numbers the bill. One left open by
+                   ' another test keeps that test's bill number (which Bill_rec saves) and is not loaded again.
+                   F.FF_POS.Dispose()
                    F.FF_POS.Show()
                    F.FF_POS.Load_bill()
                    Dim usin = F.FF_POS.ToolStripStatusLabel8.Text
@@ -33,9 +36,9 @@ Public Class ServicesTests
                    ' POS ID, the invoice's date and time, then the digits of the bill number (USIN).
                    Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(usin, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
                    Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select TOP 1 FB_No from [Sales_rec] where B_No=@b Order by SN desc", "@b", usin)))
-                   F.FF_POS.Close()
                End Sub)
         Finally
+            Ui(Sub() F.FF_POS.Close())
             ufbr = False
             POS_ID = Nothing
         End Try
@@ -56,10 +59,11 @@ Public Class ServicesTests
                    Messages.Clear()
                    F.FrmPOS.Digital_invoice_data()
                    Assert.Matches("^1234567DI\d{16}$", F.FrmPOS.ToolStripfbr.Text)
-                   F.FrmPOS.Close()
                End Sub)
             Assert.Empty(Messages)
         Finally
+            ' Closed also on a failure: the sale screen left open would be the next test's.
+            Ui(Sub() F.FrmPOS.Close())
             token_key = Nothing
             Sql("Update [company_info] Set [NTN]='', [Ref]=''")
             Sql("Delete from [Temp_Bill] where User_Name=@u", "@u", AdminUser)
