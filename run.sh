@@ -79,6 +79,8 @@ if [ "$1" = test ]; then
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
   set +e
   rm -f "$root/run/results.xml"
+  # Mono's file dialogs open in the folder remembered from an earlier run, which may be gone: start clean.
+  rm -f ~/.mono/mwf_config
   xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml" "${@:2}"
   # Judged by the results, not by mono's exit code: Mono may crash while it tears windows down at exit.
   python3 - "$root/run/results.xml" <<'PY'
