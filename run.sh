@@ -93,5 +93,6 @@ PY
 elif [ -n "$DISPLAY" ]; then
   mono "$exe"
 else
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe"
+  # A window manager on that display (openbox), as on a desktop: without one Mono raises no Form.Activated.
+  xvfb-run -a -s "-screen 0 1280x1024x24" sh -c 'openbox & wm=$!; mono "$0"; kill $wm' "$exe"
 fi
