@@ -30,6 +30,7 @@ Public Class FrmCate
             cmd.Dispose()
             cn.Close()
             TextBox1.Clear()
+            TextBox1.Focus()
             Load_grid()
         Catch ex As Exception
             MsgBox(ex.Message)
