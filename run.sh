@@ -30,7 +30,7 @@ touch "$d\\Remarks.txt"
 
 # This machine answers for the servers the program names.
 grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts
-for h in gw.fbr.gov.pk w1.sqlhost.example; do
+for h in gw.fbr.gov.pk w1.sqlhost.example www.google.com; do
   grep -q " $h\$" /etc/hosts || echo "127.0.0.1 $h" >> /etc/hosts
 done
 
@@ -50,8 +50,9 @@ until (exec 3<>/dev/tcp/127.0.0.1/1433) 2>/dev/null; do kill -0 $! || { cat sqls
 # The fiscal service (:8524), the digital-invoicing gateway (https://gw.fbr.gov.pk) and the SMS gateway
 # (:8090, records messages in sms.txt). The gateway's certificate is made once and trusted by Mono.
 dotnet build "$root/stubs/WebServices/WebServices.vbproj" -nologo -v q -clp:ErrorsOnly
-if [ ! -f gw.fbr.gov.pk.key ]; then
-  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=gw.fbr.gov.pk -addext subjectAltName=DNS:gw.fbr.gov.pk \
+# It also names www.google.com, whose GET answers the program's internet check (condb.CheckForInternetConnection).
+if ! openssl x509 -in gw.fbr.gov.pk.pem -noout -ext subjectAltName 2>/dev/null | grep -q www.google.com; then
+  openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=gw.fbr.gov.pk -addext subjectAltName=DNS:gw.fbr.gov.pk,DNS:www.google.com \
     -addext basicConstraints=critical,CA:TRUE -keyout gw.fbr.gov.pk.key -out gw.fbr.gov.pk.pem 2>/dev/null
 fi
 # Only this certificate is trusted for that name: an older one under the same name would be taken instead.

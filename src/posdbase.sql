@@ -775,6 +775,7 @@ CREATE TABLE [dbo].[Sales_Detail] (
     [Fur_Tax_Per] float NULL
 );
 
+-- Pre_Bal and C_Bal are 0 where a bill leaves them out (FF_POS's Bill_rec): the reprints convert them.
 CREATE TABLE [dbo].[Sales_rec] (
     [SN] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [FB_No] nvarchar(50) NULL,
@@ -796,8 +797,8 @@ CREATE TABLE [dbo].[Sales_rec] (
     [Client_ID] nvarchar(50) NULL,
     [Client_Name] nvarchar(50) NULL,
     [C_Category] nvarchar(50) NULL,
-    [Pre_Bal] money NULL,
-    [C_Bal] money NULL,
+    [Pre_Bal] money NULL DEFAULT 0,
+    [C_Bal] money NULL DEFAULT 0,
     [Sale_Date] datetime NULL,
     [Q_W] nvarchar(50) NULL,
     [Date] datetime NULL,
@@ -920,6 +921,8 @@ CREATE TABLE [dbo].[Supplier_Acc] (
     [Remarks] nvarchar(255) NULL
 );
 
+-- The money columns that the program's inserts leave out are 0, as FF_POS's fiscal invoice and
+-- its receipts read them.
 CREATE TABLE [dbo].[Temp_Bill] (
     [SN] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     [Code] nvarchar(50) NULL,
@@ -932,13 +935,13 @@ CREATE TABLE [dbo].[Temp_Bill] (
     [GSTP] float NULL,
     [GST] money NULL,
     [DiscP] float NULL,
-    [S_price] money NULL,
-    [w_price] money NULL,
-    [Disc_Rate] money NULL,
+    [S_price] money NULL DEFAULT 0,
+    [w_price] money NULL DEFAULT 0,
+    [Disc_Rate] money NULL DEFAULT 0,
     [R_price] money NULL,
-    [pTotal] money NULL,
+    [pTotal] money NULL DEFAULT 0,
     [sTotal] money NULL,
-    [Discount] money NULL,
+    [Discount] money NULL DEFAULT 0,
     [Qty] float NULL,
     [Ol_Wr] float NULL,
     [Reorder] int NULL,
@@ -952,13 +955,13 @@ CREATE TABLE [dbo].[Temp_Bill] (
     [Q_W] nvarchar(50) NULL,
     [Comp_No] nvarchar(50) NULL,
     [Schem] int NULL,
-    [Schm_GST] money NULL,
+    [Schm_GST] money NULL DEFAULT 0,
     [uproduct] nvarchar(50) NULL,
     [Salesman] nvarchar(50) NULL,
     [PCTCode] nvarchar(50) NULL,
-    [Commission] money NULL,
-    [PR] money NULL,
-    [Fur_Tax] money NULL,
+    [Commission] money NULL DEFAULT 0,
+    [PR] money NULL DEFAULT 0,
+    [Fur_Tax] money NULL DEFAULT 0,
     [Fur_Tax_Per] float NULL,
     [Sale_Type] nvarchar(50) NULL,
     [SRO_ScheduleNo] nvarchar(50) NULL,

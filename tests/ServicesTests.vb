@@ -15,32 +15,59 @@ Public Class ServicesTests
             "Values('SV1',@p,'0101.1000',17,0,@t,@t,@t,@t,0,1,'Numbers, pieces, units',0,'Goods at standard rate (default)','','',@u,@u)", "@p", product, "@t", total, "@u", AdminUser)
     End Sub
 
+    ''' <summary>The value the report shown in form gives parameter name.</summary>
+    Private Shared Function Param(form As Form, name As String) As String
+        Dim list = CType(form.Controls.Find("Parameters", True)(0), ListView)
+        Return list.Items.Cast(Of ListViewItem).First(Function(i) i.Text = name).SubItems(1).Text
+    End Function
+
+    ''' <summary>
+    ''' A restaurant sale (FF_POS) by a user whose FBR flag is on, with bills shown: the line added from the search
+    ''' box goes to the fiscal service, whose number shows on the receipt and is saved with the bill; the bill's
+    ''' reprint through Frm_dupbill lists its line.
+    ''' </summary>
     <Fact>
-    Public Sub SaleWithFbrIntegrationGetsItsFiscalNumber()
-        LogIn()
-        PendingLine("SV Tea", 80)
-        ' FBR integration is the user's setting that the log-in of the first commit does not read.
-        ufbr = True
-        POS_ID = "812"
+    Public Sub RestaurantSaleWithTheUsersFbrFlagGetsItsFiscalNumber()
+        Sql("Update [User] Set [FBR]=1 where User_Name=@u", "@u", AdminUser)
+        Sql("Update [POS_Setting] Set [Bill_View]=1 where user_Name=@u", "@u", AdminUser)
+        Sql("Delete from [Temp_Bill] where [User]=@u", "@u", AdminUser)
+        Sql("Delete from [Product] where BCode='SVF1'")
+        Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('SVF1','SVF Tea','SVF',80,10)")
         Try
+            LogIn()
             Ui(Sub()
                    F.Frmmain.Hide()
                    ' A fresh sale screen, as when it is opened: its Load numbers the bill. One left open by
                    ' another test keeps that test's bill number (which Bill_rec saves) and is not loaded again.
                    F.FF_POS.Dispose()
                    F.FF_POS.Show()
-                   F.FF_POS.Load_bill()
-                   Dim usin = F.FF_POS.ToolStripStatusLabel8.Text
+                   F.FF_POS.txtsearch.Text = "SVF Tea"
+                   GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F.FF_POS.txtsearch, {New KeyPressEventArgs(Chr(13))})
+                   Dim bno = F.FF_POS.ToolStripTextBox1.Text
                    F.FF_POS.txtpaid.Text = "100"
                    F.FF_POS.Button1.PerformClick()
-                   ' POS ID, the invoice's date and time, then the digits of the bill number (USIN).
-                   Assert.Matches("^812\d{12}" & System.Text.RegularExpressions.Regex.Replace(usin, "\D", "") & "$", F.FF_POS.ToolStripfbr.Text)
-                   Assert.Equal(F.FF_POS.ToolStripfbr.Text, CStr(Sql("Select TOP 1 FB_No from [Sales_rec] where B_No=@b Order by SN desc", "@b", usin)))
+                   ' The invoice's date and time, then the digits of the bill number (USIN).
+                   Dim fbr = F.FF_POS.ToolStripfbr.Text
+                   Assert.Matches("^\d{12}" & System.Text.RegularExpressions.Regex.Replace(bno, "\D", "") & "$", fbr)
+                   Assert.Equal("FBR Inv#: " & fbr, Param(F.frmPOSReceipt, "fbrno"))
+                   Assert.Equal(fbr, CStr(Sql("Select TOP 1 FB_No from [Sales_rec] where B_No=@b Order by SN desc", "@b", bno)))
+                   F.frmPOSReceipt.Hide()
+                   F.Frm_dupbill.Show()
+                   F.Frm_dupbill.DateTimePicker1.Value = Today
+                   F.Frm_dupbill.DataGridView1.CurrentCell = F.Frm_dupbill.DataGridView1.Rows.Cast(Of DataGridViewRow).Last(Function(r) r.Cells(0).Value.ToString = bno).Cells(0)
+                   F.Frm_dupbill.Button1.PerformClick()
+                   Dim lines = CType(F.frmPOSReceipt.Controls.Find("DataSet1", True)(0), DataGridView)
+                   Assert.Contains("SVF Tea", lines.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Product").Value.ToString))
                End Sub)
         Finally
-            Ui(Sub() F.FF_POS.Close())
-            ufbr = False
-            POS_ID = Nothing
+            Ui(Sub()
+                   F.Frm_dupbill.Close()
+                   F.frmPOSReceipt.Hide()
+                   F.FF_POS.Close()
+               End Sub)
+            Sql("Update [User] Set [FBR]=0 where User_Name=@u", "@u", AdminUser)
+            Sql("Update [POS_Setting] Set [Bill_View]=0 where user_Name=@u", "@u", AdminUser)
+            Sql("Delete from [Product] where BCode='SVF1'")
         End Try
     End Sub
 
@@ -183,29 +210,48 @@ Public Class ServicesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The online booking database entered in SMS > Cloud Settings (Serverid.txt) is reached from the next
+    ''' log-in on, through the second connection at w1.sqlhost.example, once the program sees it is online
+    ''' (www.google.com answers): a booking of today shows in the bookers' chart and in the sale screen's
+    ''' Online Booking window, whose Select hands it to the bill.
+    ''' </summary>
     <Fact>
-    Public Sub OnlineBookingsLoadFromTheSecondConnection()
-        LogIn()
-        ' The online booking database: server, database, user and password (Serverid.txt); the
-        ' second connection reaches it at w1.sqlhost.example, which this machine answers for.
-        File.WriteAllLines(D & "Serverid.txt", {"pos-server", "posdbase", "sa", "DB_PASSWORD_PLACEHOLDER"})
+    Public Sub CloudSettingsBringTheOnlineBookingsFromTheLogIn()
+        File.Delete(D & "Serverid.txt")
+        Sql("Delete from [User] where User_Name='svbooker'")
+        Sql("Delete from [Online_Booking] where Booker='svbooker'")
         Sql("Insert into [User]([User_Name],[Name],[Counter],[Level]) Values('svbooker','SV Booker','Mobile','User')")
         Sql("Insert into [Online_Booking]([client],[Booker],[Status],[Book_Date],[total]) Values('SV Client','svbooker','Booked',@d,700)", "@d", Today)
         Try
+            LogIn()
             Ui(Sub()
-                   Read_dbpath()
-                   Dbs()
-                   ' Dbs gives the second connection its string only after a request to
-                   ' https://www.google.com succeeds, which never happens on this machine (no outside
-                   ' network): the test gives scn the string Dbs gives it then.
-                   scn.ConnectionString = "Server=w1.sqlhost.example;Initial Catalog=" & onlinedb & ";Integrated Security=False;UId=" & onlineuser & ";Password=" & onlinepwd
-                   F.Frmmain.Load_online_booking()
+                   F.Frmmain.CloudSettingsToolStripMenuItem.PerformClick()
+                   F.frm_online.TextBox1.Text = "pos-server"
+                   F.frm_online.TextBox2.Text = "posdbase"
+                   F.frm_online.TextBox3.Text = "sa"
+                   F.frm_online.TextBox4.Text = "DB_PASSWORD_PLACEHOLDER"
+                   F.frm_online.Button1.PerformClick()
+               End Sub)
+            LogIn()
+            Ui(Sub()
+                   Assert.StartsWith("Server=w1.sqlhost.example;Initial Catalog=posdbase;", scn.ConnectionString)
                    Assert.Equal(700.0, F.Frmmain.Chart3.Series(0).Points.Single(Function(p) p.AxisLabel = "SV Booker").YValues(0))
+                   F.Frmmain.Hide()
+                   F.FrmPOS.Show()
+                   F.FrmPOS.Button8.PerformClick()
+                   Dim grid = F.frm_online_booking.DataGridView1
+                   grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells("Booker").Value.ToString = "svbooker").Cells(0)
+                   F.frm_online_booking.Button1.PerformClick()
+                   Assert.Equal("SV Client", F.FrmPOS.TextBox5.Text)
+                   Assert.Equal("svbooker", gplist.Single().gatepass_item)
                End Sub)
         Finally
+            Ui(Sub() F.FrmPOS.Close())
             File.Delete(D & "Serverid.txt")
             server_online = Nothing : server_host = Nothing : onlinedb = Nothing : onlineuser = Nothing : onlinepwd = Nothing
             scn.ConnectionString = ""
+            gplist.Clear()
             Sql("Delete from [User] where User_Name='svbooker'")
             Sql("Delete from [Online_Booking] where Booker='svbooker'")
         End Try
