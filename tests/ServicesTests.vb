@@ -33,6 +33,7 @@ Public Class ServicesTests
         Sql("Delete from [Temp_Bill] where [User]=@u", "@u", AdminUser)
         Sql("Delete from [Product] where BCode='SVF1'")
         Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('SVF1','SVF Tea','SVF',80,10)")
+        Dim fbr As String = Nothing
         Try
             LogIn()
             Ui(Sub()
@@ -47,7 +48,7 @@ Public Class ServicesTests
                    F.FF_POS.txtpaid.Text = "100"
                    F.FF_POS.Button1.PerformClick()
                    ' The invoice's date and time, then the digits of the bill number (USIN).
-                   Dim fbr = F.FF_POS.ToolStripfbr.Text
+                   fbr = F.FF_POS.ToolStripfbr.Text
                    Assert.Matches("^\d{12}" & System.Text.RegularExpressions.Regex.Replace(bno, "\D", "") & "$", fbr)
                    Assert.Equal("FBR Inv#: " & fbr, Param(F.frmPOSReceipt, "fbrno"))
                    Assert.Equal(fbr, CStr(Sql("Select TOP 1 FB_No from [Sales_rec] where B_No=@b Order by SN desc", "@b", bno)))
@@ -68,6 +69,8 @@ Public Class ServicesTests
             Sql("Update [User] Set [FBR]=0 where User_Name=@u", "@u", AdminUser)
             Sql("Update [POS_Setting] Set [Bill_View]=0 where user_Name=@u", "@u", AdminUser)
             Sql("Delete from [Product] where BCode='SVF1'")
+            Sql("Delete from [Sales_rec] where FB_No=@f", "@f", fbr & "")
+            Sql("Delete from [Sales_Detail] where FB_No=@f", "@f", fbr & "")
         End Try
     End Sub
 
