@@ -27,6 +27,8 @@ for f in online.jpg offline.jpg; do
   [ -f "../src/bin/Debug/net48\\$f" ] || convert -size 16x16 xc:white "png:../src/bin/Debug/net48\\$f"
 done
 touch "$d\\Remarks.txt"
+# The advance-tax (AdvTax.txt) and GST (PTax.txt) percentages FrmPOS and FF_POS's GST read, a number a line: 0.
+for f in AdvTax.txt PTax.txt; do [ -f "$d\\$f" ] || echo 0 > "$d\\$f"; done
 
 # This machine answers for the servers the program names.
 grep -q ' pos-server$' /etc/hosts || echo '127.0.0.1 pos-server' >> /etc/hosts

@@ -551,6 +551,7 @@ Partial Public Class FrmPOS
                 If pro_sno = True Then
                     frm_Sr_MNo.lblcode.Text = DataGridView1.CurrentRow.Cells(0).Value
                     frm_Sr_MNo.lblpro.Text = DataGridView1.CurrentRow.Cells(2).Value
+                    DataGridView1.EndEdit()
                     frm_Sr_MNo.Show()
                 End If
             End If

@@ -307,7 +307,7 @@ Public Class FrmProd
                     sqlstr = "Update [Product] Set [Qty]=IIF([Qty] IS Null,0,[Qty]) + @qty,[Schem]=IIF([Schem] IS Null,0,[Schem]) + @schem,[S_Price]=@sprice,[R_Price]=@rprice,[w_Price]=@wprice,[Exp_Date]=@exp where BCode =@code"
                 Else
                     sqlstr = "Insert into [Product]([Code],[BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_Price],[w_Price],[R_Price],[pTotal],[sTotal],[Qty],[Schem],[Reorder],[Batch_No],[Invoice],[Q_W])" _
-                    & " Select [Code],[Bcode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_price],[w_price],[R_Price],[pTotal],[sTotal],[Qty],[Schem],[Reorder],[Batch_No],[Invoice],[Q_W] from [Temp_Stock] where SN =@sn"
+                    & " Select [Code],[Bcode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_price],[w_price],[R_Price],[pTotal],[sTotal],[Qty],[Schem],[Reorder],[Batch_No],@invoice,[Q_W] from [Temp_Stock] where SN =@sn"
                 End If
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@qty", row("Qty"))
@@ -318,13 +318,15 @@ Public Class FrmProd
                 cmd.Parameters.AddWithValue("@exp", row("Exp_Date"))
                 cmd.Parameters.AddWithValue("@code", row("Bcode").ToString)
                 cmd.Parameters.AddWithValue("@sn", row("SN"))
+                cmd.Parameters.AddWithValue("@invoice", TextBox16.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
             Next
             sqlstr = "Insert into [Product_rec]([Code],[BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_Price],[w_Price],[R_Price],[Discount],[pTotal],[sTotal],[Qty],[Schem],[Batch_No],[Invoice],[Q_W],[User])" _
-            & " Select [Code],[Bcode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_price],[w_price],[R_Price],[Discount],[pTotal],[sTotal],[Qty],[Schem],[Batch_No],[Invoice],[Q_W],[User_name] from [Temp_Stock] where User_name =@user"
+            & " Select [Code],[Bcode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_GST],[Pur_GST],[Pur_Disc],[S_price],[w_price],[R_Price],[Discount],[pTotal],[sTotal],[Qty],[Schem],[Batch_No],@invoice,[Q_W],[User_name] from [Temp_Stock] where User_name =@user"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@user", uname & "")
+            cmd.Parameters.AddWithValue("@invoice", TextBox16.Text)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             cmd = New SqlCommand("Delete from [Temp_Stock] where User_name =@user", cn)

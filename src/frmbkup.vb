@@ -113,7 +113,7 @@ Public Class frmbkup
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            OpenFileDialog1.Filter = "DBbkup | *.Bak"
+            OpenFileDialog1.Filter = "DBbkup | *.Bak;*.bak"
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The server opens the backup by its full path.
                 restorefilepath = OpenFileDialog1.SafeFileName

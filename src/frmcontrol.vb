@@ -142,7 +142,7 @@ Public Class frmcontrol
         Try
             FrmPOS.ToolStripcounter.Text = lblcounter.Text
             FrmPOS.ToolStripuser.Text = lbluser.Text
-            FrmPOS.ToolStripuser.Text = lbllevel.Text
+            FrmPOS.ToolStriplevel.Text = lbllevel.Text
             ' The existence check and the default insert both use uuser, the logged-in user. The
             ' updates below use lbllogin, the user picked in the list.
             Dim sSql As String = "Select * from [POS_Setting] where User_Name =@user"
@@ -166,7 +166,7 @@ Public Class frmcontrol
                   "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                   False & "'," & 20 & ",'" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
-                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
+                    False & "','" & False & "','" & False & "'," & 0 & ",'" & False & "','" & False & "','" & False & "','" &
                     False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "')"
                 cmd = New SqlCommand(sSql, cn)
                 cmd.Parameters.AddWithValue("@user", If(uuser, ""))

@@ -1,6 +1,6 @@
 ' Stands in for Microsoft.Reporting.WinForms.ReportViewer (the Report Viewer control): shows its
 ' LocalReport in plain controls, the report's name in a label, its parameters in a list and each data
-' source's rows in a grid, rebuilt by RefreshReport and emptied by Clear.
+' source's rows in a grid, rebuilt by RefreshReport and emptied by Clear; its toolbar has a Print button.
 Namespace Global.Microsoft.Reporting.WinForms
 
     Public Enum ZoomMode
@@ -22,6 +22,29 @@ Namespace Global.Microsoft.Reporting.WinForms
 
         Public Sub New()
             Controls.Add(page)
+            Dim tools As New ToolStrip With {.Name = "Toolbar"}
+            tools.Items.Add("Print", Nothing, AddressOf PrintReport).Name = "Print"
+            Controls.Add(tools)
+        End Sub
+
+        ''' <summary>The toolbar's Print: prints the shown report to the default printer, as
+        ''' LocalReportExtensions.Print does, each page rendered as a picture filling a printed page.</summary>
+        Private Sub PrintReport(sender As Object, e As EventArgs)
+            Dim pages As New List(Of Image)
+            Do
+                Dim png = LocalReport.Render("IMAGE", "<DeviceInfo><OutputFormat>PNG</OutputFormat><StartPage>" & (pages.Count + 1) & "</StartPage></DeviceInfo>", Nothing, Nothing, Nothing, Nothing, Nothing)
+                If png.Length = 0 Then Exit Do
+                pages.Add(Image.FromStream(New IO.MemoryStream(png)))
+            Loop
+            Dim printed = 0
+            Using doc As New Printing.PrintDocument With {.PrintController = New Printing.StandardPrintController()}
+                AddHandler doc.PrintPage, Sub(s As Object, p As Printing.PrintPageEventArgs)
+                                              p.Graphics.DrawImage(pages(printed), p.PageBounds)
+                                              printed += 1
+                                              p.HasMorePages = printed < pages.Count
+                                          End Sub
+                doc.Print()
+            End Using
         End Sub
 
         ''' <summary>Shows the report as its parameters and data sources now stand.</summary>
