@@ -1,0 +1,165 @@
+Imports System.Reflection
+
+''' <summary>
+''' Mends of issue 14, each driven through the program's own controls after a log-in: serial
+''' numbers typed for a bill line in edit, FrmPOS's match list, FrmProd's invoice number, the
+''' report viewer's Print button and frmcontrol's settings for a user without a settings row.
+''' </summary>
+Public Class Mends2Tests
+    Implements IDisposable
+
+    ''' <summary>Logs in and opens a new FrmPOS on an empty bill, with the product 9601 Mends Phone
+    ''' (cost 60, retail 100), 10 in stock.</summary>
+    Private Shared Sub OpenPOS(Optional user As String = AdminUser, Optional password As String = AdminPassword)
+        Sql("Delete from [Temp_Bill]")
+        Sql("Delete from [Product] where BCode='9601'")
+        Sql("Insert into [Product]([BCode],[Product],[Description],[Category],[S_Price],[R_Price],[w_Price],[Qty],[Qty1],[Sale_GST],[Discount],[Q_W],[Schem]) Values('9601','Mends Phone','','PT',60,100,90,10,10,0,0,'Nos',0)")
+        LogIn(user, password)
+        Ui(Sub()
+               F.Frmmain.Hide()
+               F.FrmPOS.Close()
+               F.FrmPOS.Show()
+           End Sub)
+    End Sub
+    ''' <summary>Each test leaves the sale screen closed.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub() F.FrmPOS.Close())
+        Sql("Delete from [Temp_Bill]")
+        Sql("Delete from [Product] where BCode='9601'")
+    End Sub
+    ''' <summary>Types text into the bill grid's blank line and leaves the cell.</summary>
+    Private Shared Sub Type(text As String)
+        Ui(Sub()
+               Dim g = F.FrmPOS.DataGridView1
+               g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(0)
+               g.BeginEdit(True)
+               g.EditingControl.Text = text
+               g.EndEdit()
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SerialsTypedForALineInEditStayOnIt()
+        Sql("Update [POS_Setting] Set Serial_No=1 where user_name=@u", "@u", AdminUser)
+        Try
+            OpenPOS()
+            Type("9601")
+            Ui(Sub()
+                   ' The double-click on the line's Description cell leaves that cell in edit.
+                   Dim g = F.FrmPOS.DataGridView1
+                   g.CurrentCell = g.Rows(0).Cells(3)
+                   g.BeginEdit(True)
+                   GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(3, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                   Dim serials = F.frm_Sr_MNo
+                   Assert.True(serials.Visible)
+                   GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(serials.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+                   serials.DataGridView1.Rows(serials.DataGridView1.Rows.Count - 1).Cells(0).Value = "IMEI-M2-77"
+                   serials.Button1.PerformClick()
+                   Assert.Contains("IMEI-M2-77", CStr(F.FrmPOS.DataGridView1.Rows(0).Cells(3).Value))
+               End Sub)
+            Assert.Contains("IMEI-M2-77", CStr(Sql("Select Description from [Temp_Bill] where Code='9601'")))
+            Assert.Equal(1.0, CDbl(Sql("Select Qty from [Temp_Bill] where Code='9601'")))
+        Finally
+            Sql("Update [POS_Setting] Set Serial_No=0 where user_name=@u", "@u", AdminUser)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MatchListShowsAboveTheBillGrid()
+        OpenPOS()
+        Type("Mends Ph")
+        Ui(Sub()
+               Dim pos = F.FrmPOS
+               Dim list = pos.DataGridView2
+               Assert.True(list.Visible)
+               Assert.Equal("9601", list.Rows(0).Cells(0).Value.ToString)
+               Assert.Same(list, pos.GetChildAtPoint(New Point(list.Left + list.Width \ 2, list.Top + list.Height \ 2)))
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceNumberTypedAfterTheLinesIsSaved()
+        LogIn()
+        Sql("Delete from [Temp_Stock] where User_name=@u", "@u", AdminUser)
+        Sql("Delete from [Product] where BCode='M2P1'")
+        Sql("Delete from [Product_rec] where BCode='M2P1'")
+        Try
+            Ui(Sub()
+                   F.Frmmain.Hide()
+                   Dim prod = F.FrmProd
+                   prod.Show()
+                   prod.TextBox1.Text = "M2P1"
+                   prod.TextBox2.Text = "Mends Ink"
+                   prod.TextBox8.Text = "3"
+                   prod.TextBox10.Text = "50"
+                   prod.TextBox13.Text = "70"
+                   prod.Button1.PerformClick()
+                   prod.TextBox16.Text = "INV-M2-5"
+                   prod.Button2.PerformClick()
+                   prod.Close()
+               End Sub)
+            Assert.Equal("INV-M2-5", Sql("Select Invoice from [Product_rec] where BCode='M2P1'"))
+            Assert.Equal("INV-M2-5", Sql("Select Invoice from [Product] where BCode='M2P1'"))
+        Finally
+            Sql("Delete from [Product] where BCode='M2P1'")
+            Sql("Delete from [Product_rec] where BCode='M2P1'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillPreviewPrintsFromItsToolbar()
+        ' The default printer here is CUPS-PDF, which writes each job into ~/PDF.
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+        LogIn()
+        Sql("Delete from [Temp_Stock] where User_name=@u", "@u", AdminUser)
+        Ui(Sub()
+               F.Frmmain.Hide()
+               Dim prod = F.FrmProd
+               prod.Show()
+               prod.TextBox1.Text = "M2P2"
+               prod.TextBox2.Text = "Mends Pad"
+               prod.TextBox8.Text = "2"
+               prod.Button1.PerformClick()
+               prod.Button3.PerformClick()
+               Dim toolbar = CType(F.frmPOSReceipt.Controls.Find("Toolbar", True)(0), ToolStrip)
+               toolbar.Items("Print").PerformClick()
+               F.frmPOSReceipt.Close()
+               prod.Close()
+           End Sub)
+        Sql("Delete from [Temp_Stock] where User_name=@u", "@u", AdminUser)
+        For i = 1 To 60
+            If IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder).Length > before Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Equal(before + 1, IO.Directory.GetFiles(folder).Length)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsOfAUserWithoutARowAreSaved()
+        Ui(Sub() F.Frmmain = Nothing)
+        Sql("Delete from [User] where User_Name='m2boss'")
+        Sql("Delete from [POS_Setting] where user_name='m2boss'")
+        Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch],[POS],[Control],[Set_Rate],[Bill_Edit],[Refund],[Discount],[Add_Pro],[Del_Pro],[Edit_Pro],[List_View],[Client],[Supplier],[Account],[User_Settings],[Barcode],[Stock],[Options],[Reports]) Values('m2boss','m2boss','m2','Administrator','None','Mends Boss','Main',1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1)")
+        Try
+            OpenPOS("m2boss", "m2")
+            Messages.Clear()
+            OnDialog = Sub(control)
+                           Dim settings = CType(control, frmcontrol)
+                           settings.TextBox1.Text = "21"
+                           settings.BeginInvoke(New MethodInvoker(Sub()
+                                                                      settings.Button1.PerformClick()
+                                                                      settings.Close()
+                                                                  End Sub))
+                       End Sub
+            Ui(Sub() F.FrmPOS.Button3.PerformClick())
+            OnDialog = Nothing
+            Assert.Contains("User Settings update successfully", Messages)
+            Assert.Equal(21, CInt(Sql("Select Scale_Code from [POS_Setting] where user_name='m2boss'")))
+        Finally
+            Sql("Delete from [User] where User_Name='m2boss'")
+            Sql("Delete from [POS_Setting] where user_name='m2boss'")
+            Ui(Sub() F.Frmmain = Nothing)
+        End Try
+    End Sub
+End Class
