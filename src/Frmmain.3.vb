@@ -417,6 +417,9 @@ Partial Public Class Frmmain
     ''' Application.Exit closes every other open form, so closing this window ends the program.
     ''' </summary>
     Private Sub Frmmain_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Static closing As Boolean
+        If closing Then Return
+        closing = True
         cn.Close()
         Application.Exit()
     End Sub
