@@ -38,6 +38,7 @@ Partial Public Class FrmReports
             ' Column 4 is Qty, and its header comes from qformat.
             DataGridView1.Columns(4).HeaderText = qformat
             DataGridView1.DefaultCellStyle.Format = numformat
+            DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
             If DataGridView1.Rows.Count > 0 Then
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.NavajoWhite
                 DataGridView1.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
@@ -140,6 +141,7 @@ Partial Public Class FrmReports
                         DataGridView1.DataSource = ssdt.DefaultView
                         If DataGridView1.Rows.Count > 0 Then
                             DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.NavajoWhite
+                            DataGridView1.Columns("Bill_Date").DefaultCellStyle.Format = "dd MMM yyyy"
                         End If
                         adp.Dispose()
                     End If
@@ -192,6 +194,7 @@ Partial Public Class FrmReports
                         DataGridView1.DataSource = ssdt.DefaultView
                         If DataGridView1.Rows.Count > 0 Then
                             DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.NavajoWhite
+                            DataGridView1.Columns("Bill_Date").DefaultCellStyle.Format = "dd MMM yyyy"
                         End If
                     End If
                     adp.Dispose()

@@ -43,6 +43,7 @@ Partial Public Class FrmReports
             DataGridView1.Columns(5).HeaderText = qformat
 
             DataGridView1.DefaultCellStyle.Format = numformat
+            DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
             If DataGridView1.Rows.Count > 0 Then
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.PaleVioletRed
                 DataGridView1.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter

@@ -83,6 +83,7 @@ Partial Public Class FrmReports
             DataGridView1.Columns(9).HeaderText = "Save"
             DataGridView1.Columns(4).HeaderText = qformat
             DataGridView1.DefaultCellStyle.Format = numformat
+            DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
             ' Colours the first column only when the query returned rows.
             If DataGridView1.Rows.Count > 0 Then
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.Orange

@@ -110,6 +110,7 @@ Partial Public Class FrmReports
 
             DataGridView1.Columns(4).HeaderText = qformat
             DataGridView1.DefaultCellStyle.Format = numformat
+            DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
 
             ' Column 9 is sTotal for admin but the computed column for everyone else, so this
             ' header covers different data depending on the user.
