@@ -59,8 +59,7 @@ Partial Public Class FrmReports
         Dim sumpTotal As Double = 0.0
         Dim sumCredit As Double = 0.0
         Try
-            ' Each call adds two more unbound columns, so the grid must be cleared before calling,
-            ' or the columns pile up.
+            DataGridView1.Columns.Clear()
             DataGridView1.Columns.Add(120, "Description")
             DataGridView1.Columns.Add(100, "Amount")
             'sales amount
