@@ -52,6 +52,9 @@ Partial Public Class FrmReports
             ' message.
             MsgBox("The remote server returned an error", MsgBoxStyle.Critical)
             Cursor = Cursors.Default
+        Finally
+            dr.Close()
+            cn.Close()
         End Try
     End Sub
 
