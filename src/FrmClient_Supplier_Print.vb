@@ -590,7 +590,7 @@ Public Class FrmClient_Supplier_Print
     ''' Load picks one report by flags in this order: css, summary, then the client path when
     ''' frmClient_Legder.Client_prt is set, then the supplier path when
     ''' FrmSupplier_legder.supplier_prt is set. The flags must be set before the form is first
-    ''' shown; with none set, no data is loaded.
+    ''' shown; with none set, no data is loaded. Load then clears Client_prt and supplier_prt.
     ''' </summary>
     Private Sub FrmClient_Supplier_Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ReportViewer1.RefreshReport()
@@ -621,7 +621,8 @@ Public Class FrmClient_Supplier_Print
                 End If
             End If
         End If
-
+        frmClient_Legder.Client_prt = False
+        FrmSupplier_legder.supplier_prt = False
     End Sub
 
 End Class

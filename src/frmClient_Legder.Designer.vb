@@ -106,6 +106,7 @@ Partial Class frmClient_Legder
         '
         'RadioButton1
         '
+        Me.RadioButton1.Checked = True
         Me.RadioButton1.Location = New System.Drawing.Point(12, 40)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(120, 20)
