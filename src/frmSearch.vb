@@ -231,9 +231,9 @@ Public Class frmSearch
                 Dim link As New DataGridViewLinkColumn
                 link.HeaderText = "Add Pic"
                 link.Name = "Open"
-                link.Text = "Open"
                 link.UseColumnTextForLinkValue = True
                 DataGridView1.Columns.Add(link)
+                link.Text = "Open"
                 link.Width = 40
                 link.DefaultCellStyle.BackColor = Color.Orange
             End If
@@ -748,7 +748,7 @@ Public Class frmSearch
         Try
             Dim dis As Double = 0
 
-            If (dis = InputBox("Do you want to set discount level in Percentage(%) on Category Wise", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Confirm Apply Discount?")) = MsgBoxResult.Yes Then
+            If Double.TryParse(InputBox("Enter the discount level in Percentage(%)", "Set Disc%"), dis) Then
                 sqlstr = "Update [Product] set [Discount]=@disc where SN =@sn"
                 cmd = New SqlClient.SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@disc", dis)
