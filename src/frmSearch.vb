@@ -231,9 +231,9 @@ Public Class frmSearch
                 Dim link As New DataGridViewLinkColumn
                 link.HeaderText = "Add Pic"
                 link.Name = "Open"
-                link.UseColumnTextForLinkValue = True
                 DataGridView1.Columns.Add(link)
                 link.Text = "Open"
+                link.UseColumnTextForLinkValue = True
                 link.Width = 40
                 link.DefaultCellStyle.BackColor = Color.Orange
             End If
