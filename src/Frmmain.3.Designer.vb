@@ -46,6 +46,7 @@ Partial Class Frmmain
         Me.RecipeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ManufacturingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StockIssueToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Report = New System.Windows.Forms.ToolStripDropDownButton()
         Me.DailySalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SalesReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -242,7 +243,7 @@ Partial Class Frmmain
         '
         'Stock
         '
-        Me.Stock.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReorderToolStripMenuItem, Me.CreateOrderToolStripMenuItem, Me.StockTakingToolStripMenuItem, Me.RecipeToolStripMenuItem, Me.ManufacturingToolStripMenuItem, Me.StockIssueToolStripMenuItem})
+        Me.Stock.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReorderToolStripMenuItem, Me.CreateOrderToolStripMenuItem, Me.StockTakingToolStripMenuItem, Me.RecipeToolStripMenuItem, Me.ManufacturingToolStripMenuItem, Me.StockIssueToolStripMenuItem, Me.ToolStripMenuItem2})
         Me.Stock.Name = "Stock"
         Me.Stock.Text = "Stock"
         '
@@ -281,6 +282,12 @@ Partial Class Frmmain
         Me.StockIssueToolStripMenuItem.Name = "StockIssueToolStripMenuItem"
         Me.StockIssueToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.StockIssueToolStripMenuItem.Text = "Stock Issue"
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(220, 22)
+        Me.ToolStripMenuItem2.Text = "Search Serial No"
         '
         'Report
         '

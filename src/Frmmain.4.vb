@@ -136,6 +136,10 @@ Partial Public Class Frmmain
 
     End Sub
 
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+        frmSrNo.Show()
+    End Sub
+
     Private Sub Frmmain_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
         Me.Close()
     End Sub
