@@ -288,7 +288,7 @@ Partial Public Class FrmPOS
 
         If e.KeyCode = Keys.Insert Then
             If ToolStripcounter.Text = "None" Then
-                frm_edit.TextBox1.Text = DataGridView1.CurrentRow.Cells(0).Value
+                frm_edit.TextBox1.Text = DataGridView2.CurrentRow.Cells(0).Value
                 frm_edit.Show()
 
             End If
