@@ -38,6 +38,7 @@ Public Class FrmStock_Taking
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
             cn.Close()
         End Try
         Load_stock()

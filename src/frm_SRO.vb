@@ -32,6 +32,7 @@ Public Class frm_SRO
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
             cn.Close()
         End Try
         Load_sro()

@@ -110,6 +110,7 @@ Public Class StockFormsTests
         Finally
             Ui(Sub() F.FrmPOS.Close())
             Sql("Delete from [Product] where BCode='SRX1'")
+            Sql("Delete from [Temp_Bill] where Code='SRX1'")
         End Try
     End Sub
 
@@ -166,6 +167,7 @@ Public Class StockFormsTests
             Ui(Sub() F.FrmPOS.Close())
             Sql("Delete from [Product] where BCode like 'RCX%'")
             Sql("Delete from [Recipe] where Recipe_Name='Rcx Cake'")
+            Sql("Delete from [Temp_Bill] where Code='RCX2'")
         End Try
     End Sub
 
