@@ -2,7 +2,8 @@ Imports System.Data.SqlClient
 ''' <summary>
 ''' The mobile bookers' orders of the day picked in DateTimePicker1 that are not billed yet ([Online_Booking] through
 ''' scn, or cn on a Cloud installation, as Frmmain.Load_online_booking reads them). Select puts the chosen bookings in
-''' condb.gplist, which FrmPOS.Update_booking marks 'Invoice' once the bill is paid, and their client in FrmPOS.TextBox5.
+''' condb.gplist, which FrmPOS.Update_booking marks 'Invoice' once the bill is paid, and picks their client for the bill
+''' as frmcust_search.Pick_client does.
 ''' </summary>
 Public Class frm_online_booking
     Dim sqlstr As String
@@ -39,7 +40,9 @@ Public Class frm_online_booking
             gp.gatepass_item = row.Cells("Booker").Value.ToString
             gplist.Add(gp)
         Next
-        FrmPOS.TextBox5.Text = DataGridView1.CurrentRow.Cells("client").Value.ToString
+        clt_name = DataGridView1.CurrentRow.Cells("client").Value.ToString
+        FrmPOS.TextBox5.Text = clt_name
+        FrmPOS.Load_client_info()
         Me.Close()
     End Sub
 End Class

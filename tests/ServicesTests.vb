@@ -217,7 +217,7 @@ Public Class ServicesTests
     ''' The online booking database entered in SMS > Cloud Settings (Serverid.txt) is reached from the next
     ''' log-in on, through the second connection at w1.sqlhost.example, once the program sees it is online
     ''' (www.google.com answers): a booking of today shows in the bookers' chart and in the sale screen's
-    ''' Online Booking window, whose Select hands it to the bill.
+    ''' Online Booking window, whose Select hands it to the bill: its client's balance then takes the credit bill.
     ''' </summary>
     <Fact>
     Public Sub CloudSettingsBringTheOnlineBookingsFromTheLogIn()
@@ -226,6 +226,9 @@ Public Class ServicesTests
         Sql("Delete from [Online_Booking] where Booker='svbooker'")
         Sql("Insert into [User]([User_Name],[Name],[Counter],[Level]) Values('svbooker','SV Booker','Mobile','User')")
         Sql("Insert into [Online_Booking]([client],[Booker],[Status],[Book_Date],[total]) Values('SV Client','svbooker','Booked',@d,700)", "@d", Today)
+        Sql("Delete from [Customer_Data] where Business='SV Client'")
+        Sql("Delete from [Customer_acc] where Business='SV Client'")
+        Sql("Insert into [Customer_Data]([ID],[Business],[Client],[Area],[Current_Bal]) Values('SV9','SV Client','SV Ali','North',100)")
         Try
             LogIn()
             Ui(Sub()
@@ -237,6 +240,7 @@ Public Class ServicesTests
                    F.frm_online.Button1.PerformClick()
                End Sub)
             LogIn()
+            PendingLine("SV Soap", 700)
             Ui(Sub()
                    Assert.StartsWith("Server=w1.sqlhost.example;Initial Catalog=posdbase;", scn.ConnectionString)
                    Assert.Equal(700.0, F.Frmmain.Chart3.Series(0).Points.Single(Function(p) p.AxisLabel = "SV Booker").YValues(0))
@@ -248,7 +252,14 @@ Public Class ServicesTests
                    F.frm_online_booking.Button1.PerformClick()
                    Assert.Equal("SV Client", F.FrmPOS.TextBox5.Text)
                    Assert.Equal("svbooker", gplist.Single().gatepass_item)
+                   Assert.Equal("SV9", F.FrmPOS.lblid.Text)
+                   Assert.Equal(100.0, Val(F.FrmPOS.lblcbal.Text))
+                   ' 200 paid of 700: a credit bill, saved by Print_bill as Paid does on a registered machine.
+                   F.FrmPOS.TextBox2.Text = "200"
+                   F.FrmPOS.Print_bill()
                End Sub)
+            Assert.Equal(500.0, CDbl(Sql("Select Credit from [Customer_acc] where ID='SV9' and Business='SV Client'")))
+            Assert.Equal(600.0, CDbl(Sql("Select Current_Bal from [Customer_Data] where Business='SV Client'")))
         Finally
             Ui(Sub() F.FrmPOS.Close())
             File.Delete(D & "Serverid.txt")
@@ -257,6 +268,9 @@ Public Class ServicesTests
             gplist.Clear()
             Sql("Delete from [User] where User_Name='svbooker'")
             Sql("Delete from [Online_Booking] where Booker='svbooker'")
+            Sql("Delete from [Customer_Data] where Business='SV Client'")
+            Sql("Delete from [Customer_acc] where Business='SV Client'")
+            Sql("Delete from [Temp_Bill] where User_Name=@u", "@u", AdminUser)
         End Try
     End Sub
 End Class
