@@ -410,9 +410,10 @@ Partial Public Class FrmPOS
     End Sub
     ''' <summary>
     ''' In VB an empty string compares equal to Nothing, so the empty stext left by a grid mouse
-    ''' click also enters this branch.
+    ''' click also enters this branch. A key that went into a cell's edit is left to the cell.
     ''' </summary>
     Private Sub DataGridView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
+        If DataGridView1.IsCurrentCellInEditMode Then Exit Sub
         If stext = Nothing Then
             If (carrage = True) Or (rd_charges = True) Then
                 lblcarige.Text = InputBox("Enter Carriage / Rider Charges", "pellaBex.Net", "0")

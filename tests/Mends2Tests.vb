@@ -65,6 +65,24 @@ Public Class Mends2Tests
     End Sub
 
     <Fact>
+    Public Sub CodeTypedAfterOneClickOnTheGridIsAdded()
+        OpenPOS()
+        Ui(Sub()
+               ' A click leaves the blank line's Code cell current, not in edit: the first key begins the edit.
+               Dim g = F.FrmPOS.DataGridView1
+               g.Select()
+               g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(0)
+               Dim wndProc = GetType(DataGridView).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+               wndProc.Invoke(g, {Message.Create(g.Handle, &H100, New IntPtr(Keys.D9), IntPtr.Zero)})
+               wndProc.Invoke(g, {Message.Create(g.Handle, &H102, New IntPtr(AscW("9"c)), IntPtr.Zero)})
+               Assert.Equal("9", g.EditingControl.Text)
+               g.EditingControl.Text = "9601"
+               g.EndEdit()
+           End Sub)
+        Assert.Equal(1.0, CDbl(Sql("Select Qty from [Temp_Bill] where Code='9601'")))
+    End Sub
+
+    <Fact>
     Public Sub MatchListShowsAboveTheBillGrid()
         OpenPOS()
         Type("Mends Ph")
