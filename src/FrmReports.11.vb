@@ -303,7 +303,7 @@ Partial Public Class FrmReports
             Connection()
             adp.Fill(dt).ToString()
             DataGridView1.DataSource = dt.DefaultView
-            DataGridView1.Columns(4).DefaultCellStyle.Format = "dd MMM yyyy"
+            DataGridView1.Columns("Date").DefaultCellStyle.Format = "dd MMM yyyy"
             adp.Dispose()
             cn.Close()
 

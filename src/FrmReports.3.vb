@@ -85,8 +85,8 @@ Partial Public Class FrmReports
                 ' A format set on a column overrides this grid-wide default, so pTotal keeps its
                 ' "0.0" format.
                 DataGridView1.DefaultCellStyle.Format = numformat
-                DataGridView1.Columns(10).DefaultCellStyle.Format = "dd MMM yyyy"
-                DataGridView1.Columns(11).DefaultCellStyle.Format = "dd MMM yyyy"
+                DataGridView1.Columns("Exp_Date").DefaultCellStyle.Format = "dd MMM yyyy"
+                DataGridView1.Columns("Date").DefaultCellStyle.Format = "dd MMM yyyy"
                 DataGridView1.Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             End If
             adp.Dispose()

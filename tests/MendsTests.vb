@@ -69,6 +69,19 @@ Public Class MendsTests
         Sql("Delete from [Product_Cate] where Category='MdCat'")
     End Sub
 
+    <Fact>
+    Public Sub LogBookShowsItsDatesAfterAnEmptyClientSchemeReport()
+        LogIn()
+        Sql("Delete from [Cash_trans] where Description='Md log'")
+        Sql("Insert into [Cash_trans]([Category],[Description],[Credit],[Date],[Counter]) Values('Food Expense','Md log',50,@d,'C1')", "@d", Day)
+        Ui(Sub() F.Frmmain.SalesReportToolStripMenuItem.PerformClick())
+        ' The scheme report finds no sales and leaves its own columns in the grid.
+        Shown(Nothing, "Client Scheme Report", Nothing)
+        Assert.Equal(Format(Day, "dd MMM yyyy"), Shown("Md log", "Log Book Report", Nothing, "Date"))
+        Ui(Sub() F.FrmReports.Close())
+        Sql("Delete from [Cash_trans] where Description='Md log'")
+    End Sub
+
     ''' <summary>The report FrmClient_Supplier_Print shows: its file name and column col of its DataSet1.</summary>
     Private Shared Function Printed(col As String) As String
         Dim report = CType(F.FrmClient_Supplier_Print.Controls.Find("ReportViewer1", True)(0), ReportViewer).LocalReport
