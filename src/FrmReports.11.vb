@@ -286,8 +286,7 @@ Partial Public Class FrmReports
             ElseIf ComboBox2.SelectedIndex > 0 And ComboBox3.SelectedIndex = 0 Then
                 sqlstr = "Select [Category],[Description],[Credit],[Remarks],[Date],[Counter],[Name] from [Cash_Trans] where Date Between @FromDate and @ToDate and Category =@Category Order by Counter"
             ElseIf ComboBox3.SelectedIndex > 0 And ComboBox2.SelectedIndex = 0 Then
-                ' Counter is dropped from the columns when it is the filter. Credit stays third in
-                ' every variant, so the total below can always read Cells(2).
+                ' Counter is dropped from the columns when it is the filter.
                 sqlstr = "Select [Category],[Description],[Credit],[Remarks],[Date],[Name] from [Cash_Trans] where Date Between @FromDate and @ToDate and Counter =@Counter Order by Date"
             Else
                 sqlstr = "Select [Category],[Description],[Credit],[Remarks],[Date],[Name] from [Cash_Trans] where Date Between @FromDate and @ToDate and Category =@Category and Counter =@Counter"
@@ -310,8 +309,8 @@ Partial Public Class FrmReports
             txtamount.Text = DataGridView1.Rows _
                 .Cast(Of Object) _
                 .[Select](Function(row) DirectCast(row, DataGridViewRow)) _
-            .Where(Function(row) row.Cells(2).FormattedValue.ToString() <> String.Empty) _
-            .Select(Function(row) Convert.ToDouble(row.Cells(2).FormattedValue)).Sum().ToString()
+            .Where(Function(row) row.Cells("Credit").FormattedValue.ToString() <> String.Empty) _
+            .Select(Function(row) Convert.ToDouble(row.Cells("Credit").FormattedValue)).Sum().ToString()
 
             txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Expenses"

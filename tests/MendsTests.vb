@@ -78,6 +78,8 @@ Public Class MendsTests
         ' The scheme report finds no sales and leaves its own columns in the grid.
         Shown(Nothing, "Client Scheme Report", Nothing)
         Assert.Equal(Format(Day, "dd MMM yyyy"), Shown("Md log", "Log Book Report", Nothing, "Date"))
+        ' The total adds the Credit column, not the scheme report's third column.
+        Ui(Sub() Assert.NotEqual("0", F.FrmReports.txtamount.Text))
         Ui(Sub() F.FrmReports.Close())
         Sql("Delete from [Cash_trans] where Description='Md log'")
     End Sub
