@@ -33,6 +33,7 @@ Public Class frmSearch
         Dim itm As Object
         itm = New Object
         Try
+            DataGridView1.CancelEdit()
             DataGridView1.Columns.Clear()
             sqlstr = "Select [Category] from [Cust_Cate] where Salesman =@user"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
@@ -1018,12 +1019,12 @@ Public Class frmSearch
                     ' statement ran without an exception.
                     sqlstr = "Delete from [Product] where SN =@sn"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@sn", If(DataGridView1.CurrentRow.Cells(18).Value, DBNull.Value))
+                    cmd.Parameters.AddWithValue("@sn", If(DataGridView1.SelectedRows(0).Cells(18).Value, DBNull.Value))
                     Call Connection()
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cn.Close()
-                    DataGridView1.Rows.RemoveAt(DataGridView1.CurrentRow.Index)
+                    DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
                 End If
 
             End If
@@ -1041,7 +1042,7 @@ Public Class frmSearch
         ' The branch form opens only when the status label reads "None". Load also hides this
         ' button for any other counter.
         If Frmmain.ToolStripStatusLabel2.Text = "None" Then
-            frm_Branch.Show()
+            frm_Branch.ShowDialog()
         End If
     End Sub
 
