@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class frm_Branch
     Private Sub frm_Branch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If frmSearch.DataGridView1.CurrentRow IsNot Nothing Then TextBox1.Text = frmSearch.DataGridView1.CurrentRow.Cells(0).Value.ToString
+        If frmSearch.DataGridView1.SelectedRows.Count > 0 Then TextBox1.Text = frmSearch.DataGridView1.SelectedRows(0).Cells(0).Value.ToString
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -119,21 +119,28 @@ Public Class StockFormsTests
         Sql("Delete from [Product] where BCode='BRX1'")
         Sql("Insert into [Product]([BCode],[Product],[Category],[Qty],[Qty2]) Values('BRX1','Brx Soap','BrxCat',10,1)")
         LogIn()
+        Dim code = ""
         OnDialog = Sub(box)
                        Dim grid = F.frmSearch.DataGridView1
                        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "BRX1").Cells(1)
-                       F.frmSearch.ToolStripButton9.PerformClick()
-                       box.Close()
+                       ' The branch window opens modal over the list; the transfer is made in it.
+                       box.BeginInvoke(Sub()
+                                           OnDialog = Sub(list)
+                                                          Dim branch = F.frm_Branch
+                                                          code = branch.TextBox1.Text
+                                                          branch.ComboBox1.SelectedItem = "Branch2"
+                                                          branch.TextBox2.Text = "4"
+                                                          branch.BeginInvoke(Sub()
+                                                                                 branch.Button1.PerformClick()
+                                                                                 branch.Close()
+                                                                             End Sub)
+                                                      End Sub
+                                           F.frmSearch.ToolStripButton9.PerformClick()
+                                           box.Close()
+                                       End Sub)
                    End Sub
         Ui(Sub() F.Frmmain.PreviewToolStripMenuItem.PerformClick())
-        Ui(Sub()
-               Dim branch = F.frm_Branch
-               Assert.Equal("BRX1", branch.TextBox1.Text)
-               branch.ComboBox1.SelectedItem = "Branch2"
-               branch.TextBox2.Text = "4"
-               branch.Button1.PerformClick()
-               branch.Close()
-           End Sub)
+        Assert.Equal("BRX1", code)
         Assert.Equal(6.0, Stock("BRX1"))
         Assert.Equal(5.0, Stock("BRX1", "Qty2"))
         Sql("Delete from [Product] where BCode='BRX1'")
