@@ -422,6 +422,8 @@ Partial Public Class FrmPOS
                 ' The bill is reloaded from its source after each add, rather than appended to the
                 ' grid in place.
                 If update_bill = True Then Load_invoice() Else Load_bill()
+                ' An empty bill leaves no current cell, which Mono's EndEdit still reads after this handler.
+                If DataGridView1.CurrentCell Is Nothing Then DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
                 DataGridView1.Select()
             End If
             stext = ""

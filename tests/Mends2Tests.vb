@@ -76,9 +76,11 @@ Public Class Mends2Tests
                wndProc.Invoke(g, {Message.Create(g.Handle, &H100, New IntPtr(Keys.D9), IntPtr.Zero)})
                wndProc.Invoke(g, {Message.Create(g.Handle, &H102, New IntPtr(AscW("9"c)), IntPtr.Zero)})
                Assert.Equal("9", g.EditingControl.Text)
-               g.EditingControl.Text = "9601"
+               ' An unknown code on the empty bill adds nothing; the grid then takes the next code.
+               g.EditingControl.Text = "9609"
                g.EndEdit()
            End Sub)
+        Type("9601")
         Assert.Equal(1.0, CDbl(Sql("Select Qty from [Temp_Bill] where Code='9601'")))
     End Sub
 
