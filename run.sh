@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program, lays out its working folder run/ (the files it reads by Windows path are
-# literal file names there, see README), starts the stand-ins in stubs/ on this machine, then
+# literal file names there, see README; the tests get a folder of their own, run-tests/, with their own
+# database), starts the stand-ins in stubs/ on this machine, then
 #   bash run.sh        starts the program (under the current display, or Xvfb where there is none)
 #   bash run.sh test   builds and runs all tests
 set -e
@@ -18,8 +19,9 @@ dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q -clp:ErrorsOnly
 
 # The working folder: D:\pellaBex.Software\... and net48\... are the names the program opens.
 d='D:\pellaBex.Software'
-mkdir -p run "src/bin/Debug"
-cd run
+work=run; [ "$1" = test ] && work=run-tests
+mkdir -p $work "src/bin/Debug"
+cd $work
 for f in clogo.png Chartbg.jpg Chartlevel.jpg qrc.png 'logo\logoA4.jpg' 'logo\logo.jpg' 'logo\Note.jpg' 'logo\tNote.jpg' wa_qr.jpg; do
   [ -f "$d\\$f" ] || convert -size 64x64 xc:white "png:$d\\$f"
 done
@@ -81,12 +83,12 @@ exe="$root/src/bin/Debug/net48/pellaBexNet.exe"
 if [ "$1" = test ]; then
   runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
   set +e
-  rm -f "$root/run/results.xml"
+  rm -f "$root/$work/results.xml"
   # Mono's file dialogs open in the folder remembered from an earlier run, which may be gone: start clean.
   rm -f ~/.mono/mwf_config
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/run/results.xml" "${@:2}"
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/$work/results.xml" "${@:2}"
   # Judged by the results, not by mono's exit code: Mono may crash while it tears windows down at exit.
-  python3 - "$root/run/results.xml" <<'PY'
+  python3 - "$root/$work/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 a = ET.parse(sys.argv[1]).getroot().find('assembly')
 failed = int(a.get('failed')) + int(a.get('errors', 0))

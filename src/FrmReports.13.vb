@@ -64,6 +64,7 @@ Partial Public Class FrmReports
             ' row's cells.
             Dim client_code As String = DataGridView1.CurrentRow.Cells(0).Value
             Dim client_name As String = DataGridView1.CurrentRow.Cells(1).Value
+            DataGridView1.CancelEdit()
             DataGridView1.Columns.Clear()
             If ComboBox2.Text = "Salesman Wise Client Report" Then
                 Dim ds As New DataTable

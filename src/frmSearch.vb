@@ -1015,8 +1015,8 @@ Public Class frmSearch
                 End If
                 Dim result = MsgBox("Do you want to delete selected item", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Confirm Delete?")
                 If result = MsgBoxResult.Yes Then
-                    ' Rows are deleted by SN. The grid row is removed only after the delete
-                    ' statement ran without an exception.
+                    ' Rows are deleted by SN. The row is taken out of the bound view only after the
+                    ' delete statement ran without an exception.
                     sqlstr = "Delete from [Product] where SN =@sn"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
                     cmd.Parameters.AddWithValue("@sn", If(DataGridView1.SelectedRows(0).Cells(18).Value, DBNull.Value))
@@ -1024,7 +1024,7 @@ Public Class frmSearch
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cn.Close()
-                    DataGridView1.Rows.RemoveAt(DataGridView1.SelectedRows(0).Index)
+                    CType(DataGridView1.SelectedRows(0).DataBoundItem, DataRowView).Delete()
                 End If
 
             End If

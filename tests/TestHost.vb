@@ -19,7 +19,7 @@ Public Module TestHost
     Public Const AdminUser As String = "admin"
     Public Const AdminPassword As String = "admin123"
 
-    ''' <summary>The program's working folder, run/, made the current folder of the tests.</summary>
+    ''' <summary>The tests' working folder, run-tests/ (laid out as the program's run/, with a database of its own), made the current folder of the tests.</summary>
     Public ReadOnly RunFolder As String = EnterRunFolder()
 
     Private uiControl As Control
@@ -55,7 +55,7 @@ Public Module TestHost
     End Sub
 
     Private Function EnterRunFolder() As String
-        Dim folder = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TestHost).Assembly.Location), "../../../../run"))
+        Dim folder = IO.Path.GetFullPath(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TestHost).Assembly.Location), "../../../../run-tests"))
         Environment.CurrentDirectory = folder
         Return folder
     End Function
