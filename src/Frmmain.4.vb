@@ -75,7 +75,10 @@ Partial Public Class Frmmain
     End Sub
 
     Private Sub RawMaterialReportToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RawMaterialReportToolStripMenuItem.Click
-
+        FrmReports.Show()
+        FrmReports.ComboBox1.Text = "Sales Report"
+        FrmReports.ComboBox2.Text = "Raw-Material"
+        FrmReports.Button1.PerformClick()
 
     End Sub
 

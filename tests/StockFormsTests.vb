@@ -150,7 +150,8 @@ Public Class StockFormsTests
     Public Sub RecipeRowsAreWhatPosRecipeModeAdds()
         Sql("Delete from [Product] where BCode like 'RCX%'")
         Sql("Delete from [Recipe] where Recipe_Name='Rcx Cake'")
-        Sql("Insert into [Product]([BCode],[Product],[Category],[S_Price],[R_Price],[w_Price],[Qty],[Sale_GST],[Discount],[Q_W],[Schem]) Values('RCX1','Rcx Cake','PT',200,300,300,5,0,0,'Nos',0),('RCX2','Rcx Flour','PT',20,30,30,100,0,0,'Nos',0)")
+        Sql("Delete from [Sales_Detail] where Code like 'RCX%'")
+        Sql("Insert into [Product]([BCode],[Product],[Category],[S_Price],[R_Price],[w_Price],[Qty],[Sale_GST],[Discount],[Q_W],[Schem]) Values('RCX1','Rcx Cake','PT',200,300,300,5,0,0,'Nos',0),('RCX2','Rcx Flour','Raw-Product',20,30,30,100,0,0,'Nos',0)")
         LogIn()
         Ui(Sub()
                F.Frmmain.RecipeToolStripMenuItem.PerformClick()
@@ -170,6 +171,16 @@ Public Class StockFormsTests
             Replies.Enqueue("3")
             Ui(Sub() Press(F.FrmPOS.DataGridView2, Keys.Enter))
             Assert.Equal(6.0, CDbl(Sql("Select [Qty] from [Temp_Bill] where Code='RCX2'")))
+            ' The bill saved as Paid saves it (the machine is unregistered), then Report > Raw Material Report.
+            Ui(Sub()
+                   F.FrmPOS.TextBox2.Text = "1000"
+                   refund = False
+                   F.FrmPOS.Print_bill()
+                   F.Frmmain.RawMaterialReportToolStripMenuItem.PerformClick()
+                   Dim row = F.FrmReports.DataGridView1.Rows.Cast(Of DataGridViewRow).Last(Function(r) CStr(r.Cells(1).Value) = "Rcx Flour")
+                   Assert.Equal("Rcx Cake|6", row.Cells(0).Value & "|" & CDbl(row.Cells(3).Value))
+                   F.FrmReports.Close()
+               End Sub)
         Finally
             Ui(Sub() F.FrmPOS.Close())
             Sql("Delete from [Product] where BCode like 'RCX%'")
