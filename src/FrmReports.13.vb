@@ -78,6 +78,8 @@ Partial Public Class FrmReports
                 cmd.Parameters.AddWithValue("@Business", If(client_name, String.Empty))
                 Connection()
                 ds.Load(cmd.ExecuteReader)
+                ' No new row here either, as in the salesman's list (Salesman_client_rpt).
+                ds.DefaultView.AllowNew = False
                 DataGridView1.DataSource = ds.DefaultView
                 cmd.Dispose()
                 cn.Close()
