@@ -171,7 +171,7 @@ Public Class StockFormsTests
             Replies.Enqueue("3")
             Ui(Sub() Press(F.FrmPOS.DataGridView2, Keys.Enter))
             Assert.Equal(6.0, CDbl(Sql("Select [Qty] from [Temp_Bill] where Code='RCX2'")))
-            ' The bill saved as Paid saves it (the machine is unregistered), then Report > Raw Material Report.
+            ' Print_bill saves the bill as Paid does on a registered machine; then Report > Raw Material Report.
             Ui(Sub()
                    F.FrmPOS.TextBox2.Text = "1000"
                    refund = False
