@@ -78,8 +78,6 @@ Partial Public Class FrmReports
                 cmd.Parameters.AddWithValue("@Business", If(client_name, String.Empty))
                 Connection()
                 ds.Load(cmd.ExecuteReader)
-                ' No new row here either, as in the salesman's list (Salesman_client_rpt).
-                ds.DefaultView.AllowNew = False
                 DataGridView1.DataSource = ds.DefaultView
                 cmd.Dispose()
                 cn.Close()
@@ -103,6 +101,14 @@ Partial Public Class FrmReports
             FrmReport_Preview.Show()
             FrmReport_Preview.save_rpt = False
         End If
+    End Sub
+
+    ''' <summary>
+    ''' A report bound as a view takes no new row: a click there makes Mono's grid add a row to the
+    ''' view that it never drops, and every later report in the window then lost its last row.
+    ''' </summary>
+    Private Sub DataGridView1_DataSourceChanged(sender As Object, e As EventArgs) Handles DataGridView1.DataSourceChanged
+        If TypeOf DataGridView1.DataSource Is DataView Then CType(DataGridView1.DataSource, DataView).AllowNew = False
     End Sub
 
     ''' <summary>

@@ -126,9 +126,6 @@ Partial Public Class FrmReports
             cmd.Parameters.AddWithValue("@salesman", ComboBox3.Text)
             Connection()
             dtrw.Load(cmd.ExecuteReader)
-            ' The list takes no new row: a click there makes Mono's grid add a row to the view that it
-            ' never drops, and every later report in the window then lost its last row.
-            dtrw.DefaultView.AllowNew = False
             DataGridView1.DataSource = dtrw.DefaultView
             cmd.Dispose()
             cn.Close()
