@@ -86,7 +86,12 @@ if [ "$1" = test ]; then
   rm -f "$root/$work/results.xml"
   # Mono's file dialogs open in the folder remembered from an earlier run, which may be gone: start clean.
   rm -f ~/.mono/mwf_config
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/$work/results.xml" "${@:2}"
+  # A display of the tests' own: Xvfb takes the first number whose lock file and sockets are all free
+  # (-displayfd) and, with no cookie file, lets this machine's programs in.
+  Xvfb -displayfd 7 -screen 0 1280x1024x24 7>display 2>xvfb.log &
+  pids+=($!)
+  until [ -s display ]; do kill -0 $! || { cat xvfb.log; exit 1; }; sleep 0.2; done
+  DISPLAY=:$(cat display) mono "$runner" "$root/tests/bin/Debug/net48/pellaBexNet.Tests.dll" -parallel none -noappdomain -xml "$root/$work/results.xml" "${@:2}"
   # Judged by the results, not by mono's exit code: Mono may crash while it tears windows down at exit.
   python3 - "$root/$work/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
