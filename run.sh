@@ -88,6 +88,8 @@ if [ "$1" = test ]; then
   rm -f ~/.mono/mwf_config
   # A display of the tests' own: Xvfb takes the first number whose lock file and sockets are all free
   # (-displayfd) and, with no cookie file, lets this machine's programs in.
+  # The last run's number goes first: the shell in the background may empty the file only after the loop looks.
+  rm -f display
   Xvfb -displayfd 7 -screen 0 1280x1024x24 7>display 2>xvfb.log &
   pids+=($!)
   until [ -s display ]; do kill -0 $! || { cat xvfb.log; exit 1; }; sleep 0.2; done
