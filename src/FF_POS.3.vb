@@ -83,7 +83,9 @@ Partial Public Class FF_POS
         Dim row_max As Integer = DataGridView3.Rows.Count
         For Each row As DataGridViewRow In DataGridView3.Rows
             On Error Resume Next
-            If row.Cells(1).Value.ToString = DataGridView2.CurrentRow.Cells(1).Value And row.Cells(0).Value > 1 Then
+            Dim isDup As Boolean = False
+            isDup = row.Cells(1).Value.ToString = DataGridView2.CurrentRow.Cells(1).Value And row.Cells(0).Value > 1
+            If isDup Then
                 row.DefaultCellStyle.BackColor = Color.Crimson
                 row.DefaultCellStyle.ForeColor = Color.Yellow
                 Exit For
@@ -158,7 +160,7 @@ Partial Public Class FF_POS
         Bill_No()
 
         Load_bill()
-        POS_Settings("Select * from [POS_Setting] where User_name ='" & uuser & "'")
+        POS_Settings("Select * from [POS_Setting] where User_name ='" & uuser.Replace("'", "''") & "'")
         If gst = True Then
             ' Only the last line of the file is kept as the advance-tax percent.
             For Each line As String In System.IO.File.ReadLines("D:\pellaBex.Software\AdvTax.txt")
@@ -178,8 +180,7 @@ Partial Public Class FF_POS
     ''' <summary>
     ''' Builds the bill number from a counter prefix, the yyMMdd day stamp in bno and today's count
     ''' of posted bills plus one. "None" gives the prefix "N". Any other counter takes its first
-    ''' three characters, so a counter name shorter than three characters throws and only shows a
-    ''' message box.
+    ''' three characters; a counter name shorter than three characters gives the whole name.
     ''' </summary>
     Sub Bill_No()
         Dim DT As New DataTable
@@ -188,7 +189,7 @@ Partial Public Class FF_POS
             If ToolStripcounter.Text = "None" Then
                 cat1 = ToolStripcounter.Text.Substring(0, 1)
             Else
-                cat1 = ToolStripcounter.Text.Substring(0, 3)
+                cat1 = ToolStripcounter.Text.Substring(0, Math.Min(3, ToolStripcounter.Text.Length))
             End If
 
             If gst = True Then
