@@ -86,7 +86,8 @@ Public Class FrmClient_Supplier_Print
             ReportViewer1.ZoomMode = ZoomMode.PageWidth
             cn.Close()
         Catch ex As Exception
-            ' No message is shown here; the Catch only closes cn.
+            ' The Catch shows the error and closes cn.
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -127,6 +128,7 @@ Public Class FrmClient_Supplier_Print
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -147,7 +149,7 @@ Public Class FrmClient_Supplier_Print
 
             ' Cells(1) is the customer name that is also sent as @client below; Cells(2) is shown
             ' in parentheses. With no current row CurrentRow is Nothing, the call throws, and the
-            ' Catch only closes cn.
+            ' Catch shows the error and closes cn.
             Dim rparameter_ba As ReportParameter = New ReportParameter("subj", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString & "(" & frmClient_Legder.DataGridView1.CurrentRow.Cells(2).Value.ToString & ")")
             Me.ReportViewer1.LocalReport.SetParameters(rparameter_ba)
 
@@ -218,6 +220,7 @@ Public Class FrmClient_Supplier_Print
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -256,6 +259,7 @@ Public Class FrmClient_Supplier_Print
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -397,6 +401,7 @@ Public Class FrmClient_Supplier_Print
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -433,6 +438,7 @@ Public Class FrmClient_Supplier_Print
             ReportViewer1.ZoomMode = ZoomMode.PageWidth
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -460,6 +466,7 @@ Public Class FrmClient_Supplier_Print
             ReportViewer1.ZoomMode = ZoomMode.PageWidth
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -483,6 +490,7 @@ Public Class FrmClient_Supplier_Print
             ReportViewer1.ZoomMode = ZoomMode.PageWidth
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
