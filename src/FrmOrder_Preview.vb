@@ -32,6 +32,7 @@ Public Class FrmOrder_Preview
             Net.condb.cn.Close()
         Catch ex As Exception
             Net.condb.cn.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -81,6 +82,7 @@ Public Class FrmOrder_Preview
             Net.condb.cn.Close()
         Catch ex As Exception
             Net.condb.cn.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
