@@ -14,7 +14,7 @@ Partial Public Class FrmPOS
         ' boxes untouched. The numeric keypad plus and minus (107 and 109) and the function keys
         ' (112 and up) pass through.
         If e.KeyCode < 107 And e.KeyCode <> Keys.ControlKey And e.KeyCode <> Keys.Back And e.KeyCode <> Keys.Escape _
-            And e.KeyCode <> Keys.Left And e.KeyCode <> Keys.Right And e.KeyCode <> Keys.Pause Then
+            And e.KeyCode <> Keys.Left And e.KeyCode <> Keys.Right And e.KeyCode <> Keys.Pause And e.KeyCode <> Keys.Delete Then
             Exit Sub
         End If
 
@@ -137,8 +137,8 @@ Partial Public Class FrmPOS
             e.SuppressKeyPress = False
             Exit Sub
         End If
-        ' Asks for a quantity for each grid row in turn. An empty answer skips that row, and a
-        ' non-numeric answer throws in CDec. The loop stops before the last row, so the final row
+        ' Asks for a quantity for each grid row in turn. An empty or non-numeric answer skips
+        ' that row. The loop stops before the last row, so the final row
         ' is never prompted.
         If e.KeyCode = Keys.F11 Then
             If s1 = True Then
@@ -146,7 +146,7 @@ Partial Public Class FrmPOS
                 DataGridView1.Rows(0).Selected = True
                 For Each rw As DataGridViewRow In DataGridView1.Rows
                     Dim qtyText As String = InputBox("Enter Qty", "pellaBex.Net", 1)
-                    If qtyText = "" Then
+                    If qtyText = "" Or Not IsNumeric(qtyText) Then
                     Else
                         plqty = CDec(qtyText)
                         stext = DataGridView1.Rows(ira).Cells(0).Value
@@ -158,8 +158,8 @@ Partial Public Class FrmPOS
                         End If
                     End If
                     ira = ira + 1
-                    DataGridView1.Rows(ira).Selected = True
-                    If DataGridView1.Rows.Count - 1 = ira Then
+                    If ira < DataGridView1.Rows.Count Then DataGridView1.Rows(ira).Selected = True
+                    If DataGridView1.Rows.Count - 1 <= ira Then
                         Exit For
                     Else
                         Continue For
@@ -241,10 +241,11 @@ Partial Public Class FrmPOS
     End Sub
     Sub Tempbill_del()
         Try
-            ' There is no user filter here, so every Temp_Bill row is removed and the grid is then
-            ' reloaded. Errors are swallowed after the connection is closed.
-            sqlstr = "Delete from [Temp_Bill]"
+            ' Only this user's Temp_Bill rows are removed and the grid is then
+            ' reloaded. Errors are shown after the connection is closed.
+            sqlstr = "Delete from [Temp_Bill] where User_Name = @uname"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
+            cmd.Parameters.AddWithValue("@uname", uname)
             Connection()
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -252,6 +253,7 @@ Partial Public Class FrmPOS
             Load_bill()
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -327,7 +329,7 @@ Partial Public Class FrmPOS
                 If pro_sno = True And ufbr = False And ph_bill = False And carrage = False Then
                     s_no = InputBox("Enter Serial No", "Serial of (Bill/Item or any other purpose", "")
                 ElseIf pro_sno = True And carrage = True Then
-                    s_no = s_no + vbCrLf & " Billty/Serial No:" & InputBox("Enter Billty/Serial No", "pellaBex", "")
+                    s_no = Split(s_no, vbCrLf & " Billty/Serial No:")(0) + vbCrLf & " Billty/Serial No:" & InputBox("Enter Billty/Serial No", "pellaBex", "")
                 ElseIf pro_sno = True And ufbr = True And ph_bill = False And carrage = False Then
                     ship = InputBox("Ship To ", "Branch name", "")
                     s_no = "R.V No." & InputBox("Enter R.V No", "pellaBex.Net", "")
@@ -352,28 +354,6 @@ Partial Public Class FrmPOS
                     Exit Sub
                 End If
 
-                'when Bank deposite
-
-                If cmbpaymode.Text = "Bank Transfer" Or cmbpaymode.Text = "Easypaisa" Then
-                    Dim dep As Double = txtonline.Text
-                    sqlstr = "Update [Bank_Deposit] Set[Balance] =[Balance] + @dep where Account_No = @account"
-                    cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@dep", dep)
-                    cmd.Parameters.AddWithValue("@account", cmbrefund.Text)
-                    Connection()
-                    cmd.ExecuteNonQuery()
-                    cmd.Dispose()
-                    sqlstr = "Insert into [Bank_Detail] ([Account_No],[Deposite],[Balance],[Date],[Cash_Status],[Remarks])Values(@account,@dep,@dep,@date,'Bill',@remarks)"
-                    cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@account", cmbrefund.Text)
-                    cmd.Parameters.AddWithValue("@dep", dep)
-                    ' The date is stored as a short date string in the current culture's format.
-                    cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString)
-                    cmd.Parameters.AddWithValue("@remarks", ToolStripcounter.Text)
-                    cmd.ExecuteNonQuery()
-                    cmd.Dispose()
-                    cn.Close()
-                End If
                 ' A credit bill needs a client. Without one, this form is disabled and the search
                 ' opens; nothing in this method enables the form again.
                 If cmbpaymode.Text = "Credit" Then
@@ -396,12 +376,14 @@ Partial Public Class FrmPOS
                             Me.Enabled = False
                             frmcust_search.Show()
                         Else
+                            If Not Post_online_payment() Then Exit Sub
                             refund = False
                             Print_bill()
                             Me.Show()
                             DataGridView1.Select()
                         End If
                     Else
+                        If Not Post_online_payment() Then Exit Sub
                         refund = False
                         Print_bill()
                         Me.Show()
@@ -461,7 +443,7 @@ Partial Public Class FrmPOS
 
             ' HasRows reflects the whole query, and only the first settings row is used. The file
             ' is read fully into memory and sent under a fixed remote name. All errors are
-            ' swallowed, which also skips the cursor reset and closing.
+            ' swallowed, which also skips the cursor reset; the reader and connection are closed.
             If dr.HasRows = True Then
                 Dim ftpServerIP As String = dr.Item("FTP_Server")
                 Dim ftpUserID As String = dr.Item("FTP_User")
@@ -492,6 +474,8 @@ Partial Public Class FrmPOS
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
+            cn.Close()
         End Try
     End Sub
 End Class
