@@ -29,8 +29,8 @@ Partial Public Class FrmPOS
         If pro_sno And Not ufbr And Not ph_bill And Not carrage Then
             s_no = InputBox("Enter Serial No", "Serial of (Bill/Item or any other purpose")
         ElseIf pro_sno And carrage Then
-            ' Appends to whatever s_no already holds instead of replacing it.
-            s_no = s_no & vbNewLine & " Billty/Serial No:" & InputBox("Enter Billty/Serial No", "pellaBex")
+            ' Keeps the charges line from the Control key and replaces a serial from an earlier click.
+            s_no = Split(s_no, vbNewLine & " Billty/Serial No:")(0) & vbNewLine & " Billty/Serial No:" & InputBox("Enter Billty/Serial No", "pellaBex")
         ElseIf pro_sno And ufbr And Not ph_bill And Not carrage Then
             ship = InputBox("Ship To ", "Branch name")
             s_no = "R.V No." & InputBox("Enter R.V No", "pellaBex.Net") 'Request Voucher 
@@ -55,31 +55,6 @@ Partial Public Class FrmPOS
                     Exit Sub
                 End If
             End If
-            ' This runs before the client prompts below, so a click that then exits through a
-            ' prompt has already written the deposit, and the next click writes another.
-            If cmbpaymode.Text = "Bank Transfer" Or cmbpaymode.Text = "Easypaisa" Then
-                ' CDbl throws on empty or non-numeric text, and nothing here catches it.
-                Dim rp As Double = CDbl(txtonline.Text)
-
-                Dim bsql As String = "Update [Bank_Deposit] Set" & _
-                         "[Balance] =[Balance] + " & rp & " where Account_No =@acc"
-                cmd = New SqlCommand(bsql, cn)
-                cmd.Parameters.AddWithValue("@acc", cmbrefund.Text)
-                Connection()
-                cmd.ExecuteNonQuery()
-                cmd.Dispose()
-                ' Deposite and Balance in the detail row both receive the bill amount; Remarks
-                ' holds the counter name.
-                bsql = "Insert into [Bank_Detail] ([Account_No],[Deposite],[Balance],[Date],[Cash_Status],[Remarks])Values(@acc," & rp & "," & rp & ",@date,'Bill',@remarks)"
-                cmd = New SqlCommand(bsql, cn)
-                cmd.Parameters.AddWithValue("@acc", cmbrefund.Text)
-                ' Stored as a short-date string in the current culture's format.
-                cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString)
-                cmd.Parameters.AddWithValue("@remarks", ToolStripcounter.Text)
-                cmd.ExecuteNonQuery()
-                cmd.Dispose()
-                cn.Close()
-            End If
             If cmbpaymode.Text = "Credit" Then
 
                 ' A credit bill needs a client; without one this form is disabled while the
@@ -102,11 +77,13 @@ Partial Public Class FrmPOS
                     frmcust_search.Show()
                     Exit Sub
                 End If
+                If Not Post_online_payment() Then Exit Sub
                 refund = False
                 Print_bill()
                 Me.Show()
                 DataGridView1.Select()
             Else
+                If Not Post_online_payment() Then Exit Sub
                 refund = False
                 Print_bill()
                 Me.Show()
@@ -114,6 +91,41 @@ Partial Public Class FrmPOS
             End If
         End If
     End Sub
+    ''' <summary>
+    ''' Records a bank or wallet payment just before printing; returns False when the online
+    ''' amount is not a number.
+    ''' </summary>
+    Private Function Post_online_payment() As Boolean
+        If cmbpaymode.Text = "Bank Transfer" Or cmbpaymode.Text = "Easypaisa" Then
+            Dim rp As Double
+            If Not Double.TryParse(txtonline.Text, rp) Then
+                MsgBox("Please Enter Value", MsgBoxStyle.Information)
+                Return False
+            End If
+
+            Dim bsql As String = "Update [Bank_Deposit] Set" & _
+                     "[Balance] =[Balance] + @dep where Account_No =@acc"
+            cmd = New SqlCommand(bsql, cn)
+            cmd.Parameters.AddWithValue("@dep", rp)
+            cmd.Parameters.AddWithValue("@acc", cmbrefund.Text)
+            Connection()
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
+            ' Deposite and Balance in the detail row both receive the bill amount; Remarks
+            ' holds the counter name.
+            bsql = "Insert into [Bank_Detail] ([Account_No],[Deposite],[Balance],[Date],[Cash_Status],[Remarks])Values(@acc,@dep,@dep,@date,'Bill',@remarks)"
+            cmd = New SqlCommand(bsql, cn)
+            cmd.Parameters.AddWithValue("@dep", rp)
+            cmd.Parameters.AddWithValue("@acc", cmbrefund.Text)
+            ' Stored as a short-date string in the current culture's format.
+            cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString)
+            cmd.Parameters.AddWithValue("@remarks", ToolStripcounter.Text)
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
+            cn.Close()
+        End If
+        Return True
+    End Function
     Private Sub chkprint_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkprint.CheckedChanged
         chkview.CheckState = CheckState.Unchecked
         bview = False
@@ -327,11 +339,15 @@ Partial Public Class FrmPOS
     ''' </summary>
     Sub Search_image()
         Try
+            Dim oldImg As Image = pb1.Image
             If System.IO.File.Exists("D:\pellaBex.Software\img\" & DataGridView2.CurrentRow.Cells(0).Value & ".png") Then
-                pb1.Image = Image.FromFile("D:\pellaBex.Software\img\" & DataGridView2.CurrentRow.Cells(0).Value & ".png")
+                Using img As Image = Image.FromFile("D:\pellaBex.Software\img\" & DataGridView2.CurrentRow.Cells(0).Value & ".png")
+                    pb1.Image = New Bitmap(img)
+                End Using
             Else
                 pb1.Image = Nothing
             End If
+            If oldImg IsNot Nothing Then oldImg.Dispose()
         Catch ex As Exception
         End Try
 
@@ -477,9 +493,8 @@ Partial Public Class FrmPOS
             If TextBox3.Text > 0 Then rb = -(TextBox3.Text > 0)
             Dim th As String = txtsearch.Text
             Connection()
-            ' And binds tighter than Or: this runs when the client name is non-empty, or when it
-            ' is not "-" and ufbr is off.
-            If Me.TextBox5.Text <> String.Empty Or Me.TextBox5.Text <> "-" And Not ufbr Then
+            ' This runs only when the client name is neither empty nor "-".
+            If Me.TextBox5.Text <> String.Empty AndAlso Me.TextBox5.Text <> "-" Then
                 Dim rn As String = cmbpaymode.Text
                 ' Refund takes the new credit off the previous balance; every other mode adds it.
                 ' With 500 and 200 that gives 300 for Refund and 700 otherwise.
