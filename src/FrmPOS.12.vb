@@ -78,6 +78,8 @@ Partial Public Class FrmPOS
             cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)
             cmd.Parameters.AddWithValue("@holduser", ComboBox2.Text)
             Connection()
+            Dim tr As SqlTransaction = cn.BeginTransaction()
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             ' The hold name is also looked up as a customer Business. If no customer matches, the
@@ -85,6 +87,7 @@ Partial Public Class FrmPOS
             sqlstr = "Select * from [Customer_Data] where Business =@business"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@business", ComboBox2.Text)
+            cmd.Transaction = tr
             dr = cmd.ExecuteReader
             dr.Read()
             If dr.HasRows Then
@@ -96,15 +99,17 @@ Partial Public Class FrmPOS
                 lblarea.Text = dr("Area").ToString
                 lblcadd.Text = dr("Address").ToString
                 lblcntn.Text = dr("NTN").ToString
-                lblcbal.Text = dr("Current_Bal")
+                lblcbal.Text = dr("Current_Bal").ToString
             End If
             cmd.Dispose()
             dr.Close()
             sqlstr = "Delete  from [Bill_Hold] where User_name =@holduser"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@holduser", ComboBox2.Text)
+            cmd.Transaction = tr
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            tr.Commit()
             cn.Close()
             ' This removes the entry by text, so it relies on Load_hold having added each name
             ' only once.
@@ -534,7 +539,7 @@ Partial Public Class FrmPOS
         End If
     End Sub
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
-        If chktrd.Checked = True Then
+        If chktrd.Checked = False Then
             MsgBox("Please checked Trade Button", vbExclamation)
         Else
             FrmReport_Preview.dispatch = True
