@@ -26,7 +26,7 @@ Partial Public Class FrmPOS
         "?username=" & Uri.EscapeDataString(sms_user) & _
     "&password=" & Uri.EscapeDataString(sms_pwd) & _
     "&phone=" & Uri.EscapeDataString(lblcmob.Text) & _
-    " &message=" & Uri.EscapeDataString(msg) & ""
+    "&message=" & Uri.EscapeDataString(msg) & ""
         Dim req = CreateObject("WinHttp.WinHttpRequest.5.1")
         req.Open("POST", requestUrl, False)
         req.Send()
@@ -99,7 +99,7 @@ err1:
         End Try
     End Sub
     Public Sub POS_Control()
-        Call POS_Settings("Select * from [POS_Setting] where User_name ='" & uuser & "'")
+        Call POS_Settings("Select * from [POS_Setting] where User_name ='" & uuser.Replace("'", "''") & "'")
         If gst = True Then
             chkgst.CheckState = CheckState.Checked
         Else
