@@ -269,11 +269,6 @@ Partial Public Class FrmPOS
                         dr.Read()
                         If dr.HasRows() = False Then
                             containsData = True
-                            DataGridView1.Focus()
-                            DataGridView1.CurrentRow.Cells(0).Value = String.Empty
-                            DataGridView2.Visible = False
-                            DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
-                            DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
                         End If
                         cmd.Dispose()
                         dr.Close()
@@ -302,6 +297,13 @@ Partial Public Class FrmPOS
                     ' stop the next one from being loaded.
                     containsData = False
                 Next
+                If dtbl.Rows.Count = 0 Then
+                    DataGridView1.Focus()
+                    DataGridView1.CurrentRow.Cells(0).Value = String.Empty
+                    DataGridView2.Visible = False
+                    DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
+                    DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
+                End If
 
             End If
             cn.Close()
@@ -325,7 +327,7 @@ Partial Public Class FrmPOS
             ' Rows whose cells hold Nothing, such as the new-row line, are skipped rather than
             ' raising an error.
             On Error Resume Next
-            If row.Cells(0).Value.ToString = stext And Val(row.Cells(1).Value.ToString()) > 1 Then
+            If Convert.ToString(row.Cells(0).Value) = stext AndAlso Val(Convert.ToString(row.Cells(1).Value)) > 1 Then
                 row.DefaultCellStyle.BackColor = Color.PaleTurquoise
                 Exit For
             End If
@@ -465,7 +467,7 @@ Partial Public Class FrmPOS
             httpClientHandler.UseProxy = False
             httpClientHandler.AutomaticDecompression = System.Net.DecompressionMethods.GZip Or System.Net.DecompressionMethods.Deflate
 
-            Dim dg_Inv As New HttpClient(httpClientHandler)
+            Using dg_Inv As New HttpClient(httpClientHandler)
             dg_Inv.DefaultRequestHeaders.Clear()
             dg_Inv.DefaultRequestHeaders.Add("User-Agent", "PostmanRuntime/7.28.4")
             dg_Inv.DefaultRequestHeaders.Add("Accept", "application/json")
@@ -495,12 +497,13 @@ Partial Public Class FrmPOS
             Else
                 MsgBox("FBR Invoice Err" & response, MsgBoxStyle.Exclamation)
             End If
+            End Using
 
             cn.Close()
 
         Catch ex As Exception
             ' The response is empty when the failure happens before the post returns.
-            MsgBox(response, MsgBoxStyle.Critical)
+            MsgBox(If(response = String.Empty, ex.Message, response), MsgBoxStyle.Critical)
         End Try
 
 
