@@ -106,13 +106,13 @@ Partial Public Class FrmPOS
             dr.Close()
             cn.Close()
             objInvoice.Items = InvItems()
-            Dim client As New HttpClient()
+            Using client As New HttpClient()
             Dim json = JsonConvert.SerializeObject(objInvoice)
 
             Dim content = New StringContent(json, Encoding.UTF8, "application/json")
             ' .Result blocks the form until the service answers. A non-success status leaves fbrsc
             ' and ToolStripfbr as they were, and Print_bill checks fbrsc.
-            Dim response = client.PostAsync("http://localhost:8524/api/IMSFiscal/GetInvoiceNumberByModel", content).Result
+            Using response = client.PostAsync("http://localhost:8524/api/IMSFiscal/GetInvoiceNumberByModel", content).Result
             If response.IsSuccessStatusCode Then
                 fbrsc = True
                 ToolStripfbr.Text = GetNumeric(response.Content.ReadAsStringAsync().Result)
@@ -123,8 +123,12 @@ Partial Public Class FrmPOS
 
 
             End If
+            End Using
+            End Using
 
         Catch ex As Exception
+            If dr IsNot Nothing Then dr.Close()
+            cn.Close()
             MsgBox("Product data may uncomplete or system is not integrated with FBR", MsgBoxStyle.Exclamation)
 
         End Try
@@ -151,7 +155,7 @@ Partial Public Class FrmPOS
                 Dim cnt As Boolean
                 sqlstr = "Select * from [Salesman_Detail] where Client_Name =@cname and Sales_man =@salesman"
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@cname", lblCName.Text)
+                cmd.Parameters.AddWithValue("@cname", TextBox5.Text)
                 cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                 Call Connection()
                 dr = cmd.ExecuteReader
@@ -171,7 +175,7 @@ Partial Public Class FrmPOS
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@amount", TextBox3.Text)
                 cmd.Parameters.AddWithValue("@bill", lbltotal.Text)
-                cmd.Parameters.AddWithValue("@cname", lblCName.Text)
+                cmd.Parameters.AddWithValue("@cname", TextBox5.Text)
                 cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                 cmd.Parameters.AddWithValue("@sid", lblarea.Text)
                 cmd.Parameters.AddWithValue("@cid", lblid.Text)
@@ -214,7 +218,9 @@ Partial Public Class FrmPOS
                 End If
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
+            If scn IsNot Nothing Then scn.Close()
         End Try
     End Sub
     Private Sub SendWhatsAppMessage()
@@ -243,7 +249,7 @@ Partial Public Class FrmPOS
 
             Try
                 ' Open WhatsApp using the WebBrowser control
-                Dim browser As New WebBrowser()
+                Using browser As New WebBrowser()
                 browser.Navigate("whatsapp://send?phone=" & phoneNumber & "&text=" & encodedMessage.Replace(" ", "+") & "")
 
                 ' Allow some time for WhatsApp to load
@@ -260,6 +266,7 @@ Partial Public Class FrmPOS
                     ShowWindow(windowHandle, 6) ' Minimize the window (6 = SW_MINIMIZE)
 
                 End If
+                End Using
 
             Catch ex As Exception
                 MessageBox.Show("Could not open WhatsApp: " & ex.Message)
@@ -336,7 +343,7 @@ Partial Public Class FrmPOS
             Quotation()
             Exit Sub
         End If
-        If TextBox5.Text <> String.Empty Or TextBox5.Text <> "-" Then
+        If TextBox5.Text <> String.Empty And TextBox5.Text <> "-" Then
             Call Client_Bill()
         End If
         'call upload bill
