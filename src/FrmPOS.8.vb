@@ -149,12 +149,14 @@ Partial Public Class FrmPOS
 
 
         Catch ex As Exception
-            ' The blank entry row is added here too, so the grid keeps an input line even when the
-            ' totals step fails.
-            Dim drv As DataRowView = DataGridView1.DataSource.AddNew()
-            DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
-            ' row index to be displayed first when we begin 
-            DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
+            ' The blank entry row is added here too when the grid is bound, so the grid keeps an
+            ' input line even when the totals step fails.
+            If DataGridView1.DataSource IsNot Nothing Then
+                Dim drv As DataRowView = DataGridView1.DataSource.AddNew()
+                DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
+                ' row index to be displayed first when we begin 
+                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
+            End If
             cn.Close()
         End Try
     End Sub
@@ -164,12 +166,11 @@ Partial Public Class FrmPOS
         Try
             Dim fcounter As String
             ' "None" gives the prefix "N". Any other counter contributes its first three
-            ' characters. A name shorter than three characters throws, and the bill number label
-            ' keeps its previous text.
+            ' characters. A name shorter than three characters contributes the whole name.
             If ToolStripcounter.Text = "None" Then
                 fcounter = ToolStripcounter.Text.Substring(0, 1)
             Else
-                fcounter = ToolStripcounter.Text.Substring(0, 3)
+                fcounter = ToolStripcounter.Text.Substring(0, Math.Min(3, ToolStripcounter.Text.Length))
             End If
             If gst = True Then
                 ' GST and non-GST bills are counted separately, per counter and per day. Each
