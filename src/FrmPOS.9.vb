@@ -3,7 +3,7 @@ Partial Public Class FrmPOS
 
     Private Sub FrmPOS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Any exception, such as a column index past the grid's last column, skips every later
-        ' step silently. That includes the heading setup and Qrcode.
+        ' step and shows its message. That includes the heading setup and Qrcode.
         Try
             frmlogin.Hide()
             cmbstatus.SelectedIndex = 0
@@ -240,7 +240,7 @@ Partial Public Class FrmPOS
                     DataGridView1.Columns(10).FillWeight = 60
                     DataGridView1.Columns(10).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                 End If
-            ElseIf LR Then
+            ElseIf LR And Autos = False Then
                 DataGridView1.Columns(3).HeaderText = "Rate"
                 DataGridView1.Columns(4).HeaderText = "Disc"
                 DataGridView1.Columns(5).HeaderText = "Disc%"
@@ -342,7 +342,7 @@ Partial Public Class FrmPOS
 
             Qrcode()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub Read_advtax()
