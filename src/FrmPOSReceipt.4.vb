@@ -111,7 +111,7 @@ Partial Public Class frmPOSReceipt
             Dim param33 As New ReportParameter("advtax", FrmPOS.lbladvtax.Text)
             CType(ReportViewer1.LocalReport, Report).SetParameters(param33)
 
-            Dim param2201 As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            Dim param2201 As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
             Dim Serial As New ReportParameter("Serial", "Sr#:" & s_no)
             CType(ReportViewer1.LocalReport, Report).SetParameters(Serial)
 
@@ -284,7 +284,7 @@ Partial Public Class frmPOSReceipt
             Dim param22 As New ReportParameter("param22", Val(FrmPOS.lblcbal.Text))
             CType(ReportViewer1.LocalReport, Report).SetParameters(param22)
 
-            Dim param2201 As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            Dim param2201 As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
             Dim Serial As New ReportParameter("Serial", "Sr#:" & s_no)
             CType(ReportViewer1.LocalReport, Report).SetParameters(Serial)
 
