@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Globalization
 
 Partial Public Class FrmReports
     Inherits Form
@@ -10,12 +11,12 @@ Partial Public Class FrmReports
     ''' table the same way: a header, one row per bill, then a total row.
     ''' </summary>
     Public Sub Load_daily_Sales()
-        Dim srow As Integer
+        Dim srow, prow As Integer
         Dim TotN As Double
         Dim dst As New DataGridViewCellStyle()
-        ' TotN, TotCr, TotNK, TotNR and TotRC feed the grand totals. TotR, TotK, TotA and TotC
+        ' TotN, TotCr, TotNK, TotNR and TotRCash feed the grand totals. TotR, TotK, TotA and TotC
         ' hold only the current section's print totals.
-        Dim TotCr, TotNR, TotRC, GtotN, GtotK, TotNK, TotR, TotK, TotC, TotA As Double
+        Dim TotCr, TotNR, TotRC, GtotN, GtotK, TotNK, TotR, TotK, TotC, TotA, TotRCash As Double
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The Print table is emptied first so it holds only this run's rows. The printed
@@ -40,11 +41,10 @@ Partial Public Class FrmReports
                 sqlstr = "Select  [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Cash' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            ' Dates are sent as text in the current culture's short date format, so the server
-            ' must parse that format. The time of day is dropped. With Between, bills stamped
+            ' Dates are sent as date values. The time of day is dropped. With Between, bills stamped
             ' after midnight on the end date fall outside the range.
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             ' @uname is added even when the query does not use it. Passing "" instead of Nothing
             ' keeps the parameter supplied with a value.
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
@@ -90,11 +90,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -110,8 +112,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Cash' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             ' An aggregate without GROUP BY always returns exactly one row, so Read() is not
@@ -153,8 +155,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Credit' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Credit Bills")
@@ -185,11 +187,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -201,8 +205,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Credit' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -233,8 +237,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Bank Transfer' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Bank Payment")
@@ -267,11 +271,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -283,8 +289,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Bank Transfer' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -318,8 +324,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Easypaisa' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Easypaisa")
@@ -351,11 +357,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -367,8 +375,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Easypaisa' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -403,8 +411,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='CRefund' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Client Refund")
@@ -434,11 +442,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -450,8 +460,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='CRefund' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -473,7 +483,7 @@ Partial Public Class FrmReports
             dr.Close()
             ' In this section and the next, the totals are inserted as unquoted numbers rather
             ' than quoted text.
-            sqlstr = "Insert Into[Print] ([B_No],[Discount],[R_Price],[S_Price],[Total])Values('Total Client Refund'," & TotR & "," & TotK & "," & TotA & "," & TotC & ")"
+            sqlstr = "Insert Into[Print] ([B_No],[Discount],[R_Price],[S_Price],[Total])Values('Total Client Refund'," & TotR.ToString(CultureInfo.InvariantCulture) & "," & TotK.ToString(CultureInfo.InvariantCulture) & "," & TotA.ToString(CultureInfo.InvariantCulture) & "," & TotC.ToString(CultureInfo.InvariantCulture) & ")"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -487,8 +497,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select [B_No],[Discount],[sGST],[pTotal],[sTotal],[Sale_Date],[Client_Name],[Commission],[Salesman],[User_Name] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Refund' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             Call Connection()
             dr = cmd.ExecuteReader
@@ -519,11 +529,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & srow & "',@billno," & rec.discount & "," & rec.gst & "," & rec.ctotal & "," & rec.stotal & ",@sdate,@client," & rec.scom & ",@user)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[S_Price],[Total],[Sale_Date],[Client_Name],[C_bal],[User])Values('" & prow & "',@billno," & rec.discount.ToString(CultureInfo.InvariantCulture) & "," & rec.gst.ToString(CultureInfo.InvariantCulture) & "," & rec.ctotal.ToString(CultureInfo.InvariantCulture) & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & rec.scom.ToString(CultureInfo.InvariantCulture) & ",@user)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@user", rec.username)
                 cmd.ExecuteNonQuery()
@@ -535,8 +547,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select  IIf(Sum([Discount]) IS Null,0,Sum([Discount])) As SumDiscount,IIF(Sum([sGST]) IS Null,0,Sum([sGST])) AS SumsGST,IIF(Sum([pTotal]) IS Null,0,Sum([pTotal])) As SumpTotal,IIF(Sum([sTotal]) IS Null,0,Sum([sTotal])) As SumsTotal from [Sales_rec] where Sale_Date Between @d1 and @d2 and Payment_Mode ='Refund' and User_name =@uname"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@uname", If(uname, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -556,7 +568,7 @@ Partial Public Class FrmReports
             DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.ForeColor = Color.Navy
             DataGridView1.DefaultCellStyle.Format = numformat
             DataGridView1.Columns(6).DefaultCellStyle.Format = "dd MMM yyyy"
-            sqlstr = "Insert Into[Print] ([B_No],[Discount],[R_Price],[S_Price],[Total])Values('Total Refund'," & TotR & "," & TotK & "," & TotA & "," & TotC & ")"
+            sqlstr = "Insert Into[Print] ([B_No],[Discount],[R_Price],[S_Price],[Total])Values('Total Refund'," & TotR.ToString(CultureInfo.InvariantCulture) & "," & TotK.ToString(CultureInfo.InvariantCulture) & "," & TotA.ToString(CultureInfo.InvariantCulture) & "," & TotC.ToString(CultureInfo.InvariantCulture) & ")"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -572,8 +584,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select * from [Customer_acc] where Date Between @d1 and @d2 and Counter =@counter and Debit >0"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@counter", If(counter, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Cash Recovery")
@@ -605,13 +617,15 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
+                prow = prow + 1
                 ' Recovery print rows keep Discount, R_Price and C_Bal at 0 and store the amount
                 ' in Total. They fill Counter instead of User.
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[Total],[Sale_Date],[Client_Name],[C_Bal],[Counter])Values('" & srow & "',@billno," & 0 & "," & 0 & "," & rec.stotal & ",@sdate,@client," & 0 & ",@counter)"
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[Total],[Sale_Date],[Client_Name],[C_Bal],[Counter])Values('" & prow & "',@billno," & 0 & "," & 0 & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & 0 & ",@counter)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@counter", rec.ucounter)
                 cmd.ExecuteNonQuery()
@@ -627,8 +641,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select IIF(Sum([Debit]) IS Null,0,Sum([Debit])) As SumDebit from [Customer_acc] where Date Between @d1 and @d2 and Cash_Status <> 'Credit' and Counter =@counter"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@counter", If(counter, ""))
             dr = cmd.ExecuteReader
             dr.Read()
@@ -649,6 +663,7 @@ Partial Public Class FrmReports
             cmd.ExecuteNonQuery()
 
             '7=================================Mobile Recovery Cash
+            TotRCash = TotRC
             TotC = 0
             If counter = "None" Then
                 ' Only the unfiltered query requires Debit > 0. With a counter selected, every
@@ -659,8 +674,8 @@ Partial Public Class FrmReports
                 sqlstr = "Select * from [Customer_acc] where Date Between @d1 and @d2 and Counter =@counter and B_No ='Mobile-Collection'"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@counter", If(counter, ""))
             dr = cmd.ExecuteReader
             DataGridView1.Rows.Add("Mobile Recovery")
@@ -688,11 +703,13 @@ Partial Public Class FrmReports
             cmd = New SqlCommand(sqlstr, cn)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
+            prow = srow - srlist.Count
             For Each rec As ssreport In srlist
-                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[Total],[Sale_Date],[Client_Name],[C_Bal],[Counter])Values('" & srow & "',@billno," & 0 & "," & 0 & "," & rec.stotal & ",@sdate,@client," & 0 & ",@counter)"
+                prow = prow + 1
+                sqlstr = "Insert Into[Print] ([Description],[B_No],[Discount],[R_Price],[Total],[Sale_Date],[Client_Name],[C_Bal],[Counter])Values('" & prow & "',@billno," & 0 & "," & 0 & "," & rec.stotal.ToString(CultureInfo.InvariantCulture) & ",@sdate,@client," & 0 & ",@counter)"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@billno", rec.billno)
-                cmd.Parameters.AddWithValue("@sdate", CStr(rec.sdate))
+                cmd.Parameters.AddWithValue("@sdate", rec.sdate)
                 cmd.Parameters.AddWithValue("@client", rec.client)
                 cmd.Parameters.AddWithValue("@counter", rec.ucounter)
                 cmd.ExecuteNonQuery()
@@ -704,13 +721,13 @@ Partial Public Class FrmReports
                 sqlstr = "Select IIF(Sum([Debit]) IS Null,0,Sum([Debit])) As SumDebit from [Customer_acc] where Date Between @d1 and @d2 and B_No ='Mobile-Collection' and Counter =@counter"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@counter", If(counter, ""))
             dr = cmd.ExecuteReader
             dr.Read()
             ' From here TotRC holds the mobile-recovery sum, replacing the section 6 value. Grand
-            ' Total Cash below is built from this value.
+            ' Total Cash below uses the section 6 value kept in TotRCash.
             TotRC = dr(0)
             cmd.Dispose()
             dr.Close()
@@ -732,7 +749,7 @@ Partial Public Class FrmReports
             ' example, cash 1000, credit 400, refunds 50 and recovery 200 give a sale total of
             ' 1450 and a cash total of 1250. Refunds are added as stored, so their sign comes from
             ' the data.
-            GtotK = TotN + TotRC + TotNR
+            GtotK = TotN + TotRCash + TotNR
             ' Grand total rows put the label in column 0 and the amount in column 1.
             DataGridView1.Rows.Add("Grand Total Sale", GtotN)
             DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Style.ForeColor = Color.Navy
@@ -766,6 +783,7 @@ Partial Public Class FrmReports
             ' Any failure stops the report at the current section and shows the message. Rows
             ' already added to the grid and the Print table stay.
             MsgBox(ex.Message)
+            Me.Cursor = Cursors.Default
             cn.Close()
         End Try
     End Sub
