@@ -64,9 +64,9 @@ Partial Public Class FrmReports
             End If
 
             adp = New SqlDataAdapter(sqlstr, cn)
-            ' ToShortDateString drops the time, and BETWEEN includes both end dates.
-            adp.SelectCommand.Parameters.AddWithValue("@date1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@date2", DateTimePicker2.Value.ToShortDateString)
+            ' Value.Date drops the time, and BETWEEN includes both end dates.
+            adp.SelectCommand.Parameters.AddWithValue("@date1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@date2", DateTimePicker2.Value.Date)
             ' Both parameters are always added, but each query text uses only the filters it
             ' applies.
             adp.SelectCommand.Parameters.AddWithValue("@supplier", ComboBox2.Text)
