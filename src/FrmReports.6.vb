@@ -18,18 +18,20 @@ Partial Public Class FrmReports
                 ' When no client is selected, every client row in the range is listed except rows
                 ' whose Client_Name is '-'.
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name <>'-'"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name <>'-'"
                 Else
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name = @client"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
                 End If
             Else
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name <>'-'"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name <>'-'"
                 Else
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name = @client"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
                 End If
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             adp.SelectCommand.Parameters.AddWithValue("@client", ComboBox3.Text)
             Connection()
             dt.Clear()
@@ -112,8 +114,10 @@ Partial Public Class FrmReports
                     tt = False
                     ' lblclient shows the client currently being checked.
                     lblclient.Text = addat.client
-                    sqlstr = "Select Distinct(Client_Name) from [Sales_rec] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name = @client"
+                    sqlstr = "Select Distinct(Client_Name) from [Sales_rec] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                    cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+                    cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
                     cmd.Parameters.AddWithValue("@client", addat.client)
                     dr = cmd.ExecuteReader
                     dr.Read()
@@ -166,8 +170,10 @@ Partial Public Class FrmReports
                 For Each addat As ssreport In srlist
                     tt = False
                     lblclient.Text = addat.client
-                    sqlstr = "Select Distinct(Client_Name),[Sale_Date] from [Sales_rec] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Client_Name = @client"
+                    sqlstr = "Select Distinct(Client_Name),[Sale_Date] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Client_Name = @client Order by Sale_Date DESC"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
+                    cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+                    cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
                     cmd.Parameters.AddWithValue("@client", addat.client)
                     dr = cmd.ExecuteReader
                     dr.Read()
@@ -188,7 +194,7 @@ Partial Public Class FrmReports
                         End If
                         adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
                         adp.SelectCommand.Parameters.AddWithValue("@client", addat.client)
-                        adp.SelectCommand.Parameters.AddWithValue("@bdate", CStr(slastdat))
+                        adp.SelectCommand.Parameters.AddWithValue("@bdate", slastdat)
                         adp.SelectCommand.Parameters.AddWithValue("@area", ComboBox3.Text)
                         adp.Fill(ssdt).ToString()
                         DataGridView1.DataSource = ssdt.DefaultView
@@ -205,6 +211,7 @@ Partial Public Class FrmReports
             cmd.Dispose()
             cn.Close()
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(ex.Message)
             cn.Close()
         End Try
