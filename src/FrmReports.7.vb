@@ -14,21 +14,23 @@ Partial Public Class FrmReports
             ' possible.
             If uuser = "admin" Then
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "'"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
 
                 Else
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Salesman = @salesman"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman = @salesman"
 
                 End If
             Else
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "'"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
 
                 Else
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between '" & DateTimePicker1.Value.ToShortDateString & "' and '" & DateTimePicker2.Value.ToShortDateString & "' and Salesman = @salesman"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman = @salesman"
                 End If
             End If
             adp = New SqlDataAdapter(sqlstr, cn)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             ' The parameter is added in every case, so the same adapter setup serves the queries
             ' with and without a salesman filter.
             adp.SelectCommand.Parameters.AddWithValue("@salesman", ComboBox3.Text)
@@ -39,7 +41,7 @@ Partial Public Class FrmReports
             DataGridView1.DataSource = dtrw.DefaultView
             ' Column 10 is sTotal for admin but the sTotal-pTotal difference otherwise, because
             ' the non-admin query leaves out pTotal and every later column shifts left by one.
-            DataGridView1.Columns(10).HeaderText = "Save"
+            DataGridView1.Columns(If(uuser = "admin", 11, 10)).HeaderText = "Save"
             DataGridView1.Columns(5).HeaderText = qformat
 
             DataGridView1.DefaultCellStyle.Format = numformat
@@ -137,8 +139,8 @@ Partial Public Class FrmReports
             txtamount.Text = Format(Val(txtamount.Text), ",##0")
             lblamount.Text = "Total Amount of Credit"
         Catch ex As Exception
-            ' Unlike Salesman_report, errors here close the connection without showing any
-            ' message.
+            ' As in Salesman_report, errors here show their message and close the connection.
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
