@@ -69,18 +69,18 @@ Partial Public Class FrmReports
 
             ' The column indices used below depend on the column order in these SELECT lists.
             adp = New SqlDataAdapter(sqlstr, cn)
-            ' Both dates are sent as short date text in the machine's culture. Between includes
+            ' Both dates are sent as date values without the time part. Between includes
             ' both ends.
-            adp.SelectCommand.Parameters.AddWithValue("@fromdate", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@todate", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@fromdate", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", DateTimePicker2.Value.Date)
             ' This is added in every branch. Queries without the product filter just don't use it.
             adp.SelectCommand.Parameters.AddWithValue("@product", ComboBox3.Text)
             Connection()
             dt.Clear()
             adp.Fill(dt).ToString()
             Me.DataGridView1.DataSource = dt.DefaultView
-            ' Index 9 holds sTotal for admin and the margin expression for everyone else.
-            DataGridView1.Columns(9).HeaderText = "Save"
+            ' The margin expression is at index 10 for admin and index 9 for everyone else.
+            DataGridView1.Columns(If(uuser = "admin", 10, 9)).HeaderText = "Save"
             DataGridView1.Columns(4).HeaderText = qformat
             DataGridView1.DefaultCellStyle.Format = numformat
             DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
@@ -120,10 +120,10 @@ Partial Public Class FrmReports
         Dim totalrow As Integer = DataGridView1.Rows.Count
         Dim highlight As Long
         For Each row As DataGridViewRow In DataGridView1.Rows
-            ' A cell whose Value is Nothing makes ToString throw. Execution then goes on to the
-            ' next statement instead of leaving the loop.
+            ' A cell whose Value is Nothing reads as empty text. On any other error execution
+            ' goes on to the next statement instead of leaving the loop.
             On Error Resume Next
-            If row.Cells(11).Value.ToString() = "Refund" Then
+            If Convert.ToString(row.Cells(11).Value) = "Refund" Then
                 row.DefaultCellStyle.BackColor = Color.OrangeRed
                 highlight += 1
             End If
