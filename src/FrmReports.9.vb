@@ -96,8 +96,8 @@ Partial Public Class FrmReports
                 End If
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.Add("@d1", System.Data.SqlDbType.DateTime2).Value = DateTimePicker1.Value.Date
+            adp.SelectCommand.Parameters.Add("@d2", System.Data.SqlDbType.DateTime2).Value = DateTimePicker2.Value.Date.AddDays(1).AddTicks(-1)
             ' @cat is added on every path, so the queries without a category filter simply leave
             ' it unreferenced.
             adp.SelectCommand.Parameters.AddWithValue("@cat", ComboBox3.Text)
@@ -112,9 +112,8 @@ Partial Public Class FrmReports
             DataGridView1.DefaultCellStyle.Format = numformat
             DataGridView1.Columns("Sale_Date").DefaultCellStyle.Format = "dd MMM yyyy"
 
-            ' Column 9 is sTotal for admin but the computed column for everyone else, so this
-            ' header covers different data depending on the user.
-            DataGridView1.Columns(9).HeaderText = "Save"
+            ' The computed column is column 10 for admin and column 9 for everyone else.
+            DataGridView1.Columns(If(uuser = "admin", 10, 9)).HeaderText = "Save"
 
             HighlightDup_Cate()
             DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.PaleTurquoise
@@ -139,7 +138,12 @@ Partial Public Class FrmReports
             txtcost.Text = Format(Val(txtcost.Text), "#,0")
             txtamount.Text = Format(Val(txtamount.Text), "#,0")
         Catch ex As Exception
-            dr.Close()
+            Me.Cursor = Cursors.Default
+            txtqty.Clear()
+            txtnopro.Clear()
+            txtcost.Clear()
+            txtamount.Clear()
+            MessageBox.Show(ex.Message)
             cn.Close()
         End Try
 
