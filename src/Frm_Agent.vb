@@ -90,7 +90,7 @@ Public Class Frm_Agent
         If bktime1 < ctime Then
             If Not Directory.Exists(bkpath & db_name) Then
                 Backup_db()
-                ShowTaskbarNotification()
+                If Directory.Exists(bkpath & db_name) Then ShowTaskbarNotification()
             End If
         End If
 
@@ -99,7 +99,7 @@ Public Class Frm_Agent
             ' check stops a second backup.
             If Not Directory.Exists(bkpath & db_name) Then
                 Backup_db()
-                ShowTaskbarNotification()
+                If Directory.Exists(bkpath & db_name) Then ShowTaskbarNotification()
             End If
         End If
     End Sub
@@ -116,8 +116,8 @@ Public Class Frm_Agent
             If "POS-SERVER" = sysname Or "VPN-SERVER" = sysname Then
                 If Not Directory.Exists(bkpath & db_name) Then
                     cn.Close()
-                    ' The folder stays even if the backup then fails, so no retry happens until
-                    ' the next hour.
+                    ' The folder is removed again if the backup then fails, so a later tick
+                    ' retries.
                     Directory.CreateDirectory(bkpath & db_name)
 
                     Dim dbname As String = "posdbase"
@@ -139,6 +139,7 @@ Public Class Frm_Agent
         Catch ex As Exception
             cn.Close()
             MsgBox(ex.Message, vbExclamation)
+            If Directory.Exists(bkpath & db_name) Then Directory.Delete(bkpath & db_name, True)
             Exit Sub
         End Try
 
