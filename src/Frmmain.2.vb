@@ -35,7 +35,8 @@ Partial Public Class Frmmain
         End If
 
         If condb.add_pro = False Then
-            ProductToolStripMenuItem.Enabled = False And Button3.Enabled = False
+            ProductToolStripMenuItem.Enabled = False
+            Button3.Enabled = False
         End If
         If condb.add_client = False Then
             ClientToolStripMenuItem.Enabled = False
@@ -160,9 +161,11 @@ Partial Public Class Frmmain
         Try
 
             'Remarks
-            For Each line As String In File.ReadLines("D:\pellaBex.Software\Remarks.txt")
-                comments = (comments) & line & vbNewLine
-            Next
+            If System.IO.File.Exists("D:\pellaBex.Software\Remarks.txt") = True Then
+                For Each line As String In File.ReadLines("D:\pellaBex.Software\Remarks.txt")
+                    comments = (comments) & line & vbNewLine
+                Next
+            End If
             'company name
             If System.IO.File.Exists("D:\pellaBex.Software\cname.txt") = True Then
                 For Each line As String In File.ReadLines("D:\pellaBex.Software\cname.txt")
@@ -294,6 +297,8 @@ Partial Public Class Frmmain
             cn.Close()
             scn.Close()
         Catch ex As Exception
+            If sdr IsNot Nothing Then sdr.Close()
+            scn.Close()
             cn.Close()
         End Try
     End Sub
