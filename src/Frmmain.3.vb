@@ -141,7 +141,7 @@ Partial Public Class Frmmain
 
         End If
         Load_info()
-        Call POS_Settings("Select * from [POS_Setting] where user_Name ='" & condb.uuser & "'")
+        Call POS_Settings("Select * from [POS_Setting] where user_Name ='" & Replace(condb.uuser, "'", "''") & "'")
         If level = "Administrator" Then
             ' Online bookings load only for Administrator, and only when onlinedb is not empty.
             If Not onlinedb = String.Empty Then Load_online_booking()
@@ -456,7 +456,7 @@ Partial Public Class Frmmain
                 Connection()
                 dr = cmd.ExecuteReader
                 ' Only the first Stock_Amount row is read. With no rows, dr("Sales_Amount")
-                ' throws, and the catch closes the connection without showing a message.
+                ' throws, and the catch shows the error message and closes the connection.
                 dr.Read()
                 MsgBox("Total Cash in Hand @ " & dr("Sales_Amount"))
                 dr.Close()
@@ -464,6 +464,7 @@ Partial Public Class Frmmain
                 cn.Close()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             cn.Close()
         End Try
     End Sub
