@@ -394,7 +394,7 @@ Module condb
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
-
+            cn.Close()
         End Try
 
     End Sub
