@@ -26,11 +26,11 @@ Partial Public Class frmPOSReceipt
 
         Dim rptParaQr(), rpara2() As ReportParameter
         ReDim rptParaQr(0)
-        ReDim rpara2(1)
+        ReDim rpara2(0)
         ' The "File:" paths only render because EnableExternalImages is switched on before the
         ' report is refreshed or printed.
         rptParaQr(0) = New ReportParameter("imgqr", "File:\" + "D:\pellaBex.Software" + "\" + "qrc.png", True)
-        rpara2(1) = New ReportParameter("imglogo", "File:\" + "D:\pellaBex.Software" + "\logo\" + "logo.jpg", True)
+        rpara2(0) = New ReportParameter("imglogo", "File:\" + "D:\pellaBex.Software" + "\logo\" + "logo.jpg", True)
 
         ReportViewer1.LocalReport.EnableExternalImages = True
         ReportViewer1.LocalReport.SetParameters(rptParaQr)
@@ -43,8 +43,8 @@ Partial Public Class frmPOSReceipt
 
                 'salesInvoice
                 Dim rpara3() As ReportParameter
-                ReDim rpara3(2)
-                rpara3(2) = New ReportParameter("imgcomment", "File:\" + "D:\pellaBex.Software\logo" + "\tNote.jpg", True)
+                ReDim rpara3(0)
+                rpara3(0) = New ReportParameter("imgcomment", "File:\" + "D:\pellaBex.Software\logo" + "\tNote.jpg", True)
                 ReportViewer1.LocalReport.EnableExternalImages = True
                 ReportViewer1.LocalReport.SetParameters(rpara3)
             End If
@@ -119,10 +119,9 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.SetParameters(rptpara12)
             ReportViewer1.LocalReport.SetParameters(words)
             If gst = False Then
-                ' Blank or non-numeric text in TextBox3 throws here. The Catch then shows the
-                ' message and nothing is printed. Convert.ToInt64 rounds half to even, so 0.5
-                ' becomes 0 and counts as nothing received.
-                Dim rc = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+                ' Val reads blank or non-numeric text in TextBox3 as 0. Convert.ToInt64 rounds
+                ' half to even, so 0.5 becomes 0 and counts as nothing received.
+                Dim rc = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
                 If thrml_rcp Then
 
                     ' Example: a balance of 500 with 200 in TextBox3 gives 700 on a sale and 300
@@ -229,9 +228,9 @@ Partial Public Class frmPOSReceipt
 
         Dim rptParaQr(), rpara2() As ReportParameter
         ReDim rptParaQr(0)
-        ReDim rpara2(1)
+        ReDim rpara2(0)
         rptParaQr(0) = New ReportParameter("imgqr", "File:\" + "D:\pellaBex.Software" + "\" + "qrc.png", True)
-        rpara2(1) = New ReportParameter("imglogo", "File:\" + "D:\pellaBex.Software" + "\logo\" + "logo.jpg", True)
+        rpara2(0) = New ReportParameter("imglogo", "File:\" + "D:\pellaBex.Software" + "\logo\" + "logo.jpg", True)
 
         ReportViewer1.LocalReport.EnableExternalImages = True
         ReportViewer1.LocalReport.SetParameters(rptParaQr)
