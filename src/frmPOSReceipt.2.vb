@@ -6,8 +6,8 @@ Partial Public Class frmPOSReceipt
 
     ''' <summary>
     ''' Builds the quotation from the current user's cart in Temp_Bill, with shop details from
-    ''' Frmmain and customer and date from FrmPOS. Any failure is caught silently: no message is
-    ''' shown and only the connection is closed.
+    ''' Frmmain and customer and date from FrmPOS. Any failure closes the connection and is
+    ''' shown in a message box.
     ''' </summary>
     Public Sub Quotation()
 
@@ -60,6 +60,7 @@ Partial Public Class frmPOSReceipt
 
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
 
     End Sub
@@ -137,7 +138,7 @@ Partial Public Class frmPOSReceipt
                 ReportViewer1.LocalReport.SetParameters(com1)
             End If
 
-            Dim pp = New ReportParameter("Serial", "Sr#:" & s_no)
+            Dim pp = New ReportParameter("Serial", "Sr#:" & sno)
             ReportViewer1.LocalReport.SetParameters(pp)
 
             Dim param1 As New ReportParameter("param1", dr("B_No").ToString)
@@ -204,17 +205,18 @@ Partial Public Class frmPOSReceipt
 
 
     ''' <summary>
-    ''' Reprints sale dpbno on the A4 layout. Sales_rec is looked up by bill number only, while the
-    ''' detail lines are also filtered by counter unless the user is admin.
+    ''' Reprints sale dpbno on the A4 layout. Sales_rec is looked up by bill number and counter,
+    ''' while the detail lines are filtered by counter unless the user is admin.
     ''' </summary>
     Sub Dup_phbill(ByVal dpbno As String, ByVal dpcounter As String)
 
         Try
             ReportViewer1.LocalReport.ReportPath = Application.StartupPath & "\Report\A4_Ph.rdlc"
 
-            sqlstr = "Select * from [Sales_rec] where B_No = @bno"
+            sqlstr = "Select * from [Sales_rec] where B_No = @bno and counter = @counter"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
+            cmd.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
             Call Connection()
             dr = cmd.ExecuteReader
             dr.Read()
@@ -349,6 +351,7 @@ Partial Public Class frmPOSReceipt
 
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
 
     End Sub
