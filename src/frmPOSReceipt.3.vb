@@ -27,11 +27,12 @@ Partial Public Class frmPOSReceipt
                     ReportViewer1.LocalReport.ReportPath = System.Windows.Forms.Application.StartupPath & "\Report\A4.rdlc"
                 End If
             End If
-            sqlstr = "Select * from [Sales_rec] where B_No =@bno"
+            sqlstr = "Select * from [Sales_rec] where B_No =@bno and Counter =@counter"
             cmd = New SqlCommand(sqlstr, cn)
             ' A Nothing bill number is sent as an empty string. If no row matches, dr.Read returns
             ' False, the first dr.Item throws, and the catch shows the message.
             cmd.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
+            cmd.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
             Connection()
             dr = cmd.ExecuteReader
             dr.Read()
@@ -116,7 +117,7 @@ Partial Public Class frmPOSReceipt
             Dim balfc As Double = dr.Item("Pre_Bal").ToString()
             Dim fcbal As Double = dr.Item("C_Bal").ToString()
             If gst = False Then
-                Dim serial As ReportParameter = New ReportParameter("Serial", "Sr#:" & s_no)
+                Dim serial As ReportParameter = New ReportParameter("Serial", "Sr#:" & serialno)
                 Me.ReportViewer1.LocalReport.SetParameters(serial)
                 Dim bnum As ReportParameter = New ReportParameter("param1", dr.Item("B_No").ToString())
                 Me.ReportViewer1.LocalReport.SetParameters(bnum)
@@ -132,7 +133,7 @@ Partial Public Class frmPOSReceipt
                 Dim advt As ReportParameter = New ReportParameter("advrate", "W.H.T (236 H) " & FrmPOS.txtadvtax.Text & "%:")
                 Me.ReportViewer1.LocalReport.SetParameters(advt)
                 If pro_sno = True Then
-                    Dim rvsno As ReportParameter = New ReportParameter("rvpo", s_no)
+                    Dim rvsno As ReportParameter = New ReportParameter("rvpo", serialno)
                     Me.ReportViewer1.LocalReport.SetParameters(rvsno)
                 End If
                 Dim bn2 As ReportParameter = New ReportParameter("param1", dr.Item("B_No").ToString())
@@ -209,9 +210,10 @@ Partial Public Class frmPOSReceipt
             ' report path is assigned.
             ReportViewer1.LocalReport.Dispose()
             ReportViewer1.LocalReport.ReleaseSandboxAppDomain()
-            sqlstr = "Select * from [Sales_rec] where B_No =@bno"
+            sqlstr = "Select * from [Sales_rec] where B_No =@bno and Counter =@counter"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
+            cmd.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
             Connection()
             dr = cmd.ExecuteReader
             dr.Read()
@@ -292,7 +294,7 @@ Partial Public Class frmPOSReceipt
             Dim dis As ReportParameter = New ReportParameter("param9", dr.Item("Discount").ToString)
             Me.ReportViewer1.LocalReport.SetParameters(dis)
             If gst = False Then
-                Dim serial As ReportParameter = New ReportParameter("Serial", "Sr#:" & s_no)
+                Dim serial As ReportParameter = New ReportParameter("Serial", "Sr#:" & dr.Item("Serial_No").ToString())
                 Me.ReportViewer1.LocalReport.SetParameters(serial)
                 If comments = String.Empty Then
                     Dim comgrs As ReportParameter = New ReportParameter("Comment", "-")
@@ -312,16 +314,17 @@ Partial Public Class frmPOSReceipt
             cmd.Dispose()
             dr.Close()
             Dim ds As DataSet = New DataSet
-            ' Unlike the A4 query, there is no sale-date filter, so every row with this bill
-            ' number (and counter, for non-admin users) is listed.
+            ' As in the A4 query, rows must match this bill number, the date picked in
+            ' Frm_dupbill, and the counter for non-admin users.
             If uuser = "admin" Then
-                sqlstr = "Select * from [Sales_Detail] where B_No =@bno"
+                sqlstr = "Select * from [Sales_Detail] where B_No =@bno and Sale_Date =@sdate"
             Else
-                sqlstr = "Select * from [Sales_Detail] where B_No =@bno and Counter =@counter"
+                sqlstr = "Select * from [Sales_Detail] where B_No =@bno and Counter =@counter and Sale_Date =@sdate"
             End If
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
             adp.SelectCommand.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.ToShortDateString)
             adp.Fill(ds)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
