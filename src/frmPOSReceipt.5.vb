@@ -9,7 +9,7 @@ Partial Public Class frmPOSReceipt
 #Region "COMMON"
     ''' <summary>
     ''' Reprints a saved quotation. The client name comes from Sales_rec and the item lines from
-    ''' Sales_Detail, both matched on bill number and counter. Any error only closes cn.
+    ''' Sales_Detail, both matched on bill number and counter. Any error is shown and closes cn.
     ''' </summary>
     Sub Quotation_Autos_dup(ByVal db_no As String, ByVal duser As String)
         Try
@@ -71,6 +71,7 @@ Partial Public Class frmPOSReceipt
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             cn.Close()
         End Try
     End Sub
@@ -197,6 +198,7 @@ Partial Public Class frmPOSReceipt
                 Me.Close()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             cn.Close()
         End Try
     End Sub
@@ -246,6 +248,7 @@ Partial Public Class frmPOSReceipt
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             cn.Close()
         End Try
     End Sub
@@ -321,9 +324,8 @@ Partial Public Class frmPOSReceipt
 
             Dim param22 As New ReportParameter("param22", Format(Val(FrmPOS.lblcbal.Text), "0"))
             ReportViewer1.LocalReport.SetParameters(param22)
-            ' TextBox3 must hold a number; otherwise Convert.ToDecimal throws and the error is
-            ' shown in a message box before any item lines are bound.
-            Dim Papercash As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            ' Val reads blank or non-numeric TextBox3 as 0, so the item lines are still bound.
+            Dim Papercash As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
 
             If comments = String.Empty Then
                 Dim paramcomm As New ReportParameter("Comment", "-")
@@ -357,7 +359,7 @@ Partial Public Class frmPOSReceipt
                 Me.Close()
             End If
         Catch ex As Exception
-            ' Unlike the other methods here, this one shows the error before closing cn.
+            ' Like the reprint methods, this one shows the error before closing cn.
             MsgBox(ex.Message, MsgBoxStyle.Critical)
             cn.Close()
         End Try
