@@ -121,9 +121,8 @@ Partial Public Class frmPOSReceipt
             End If
 
             Dim amount As Int64
-            ' If TextBox3 is empty or not numeric, Convert.ToDecimal throws. The catch then shows
-            ' the message, and the bill is neither shown nor printed.
-            amount = Convert.ToDecimal(FrmPOS.TextBox3.Text)
+            ' If TextBox3 is empty or not numeric, Val gives 0 and the bill goes on.
+            amount = Val(FrmPOS.TextBox3.Text)
 
             ' A comments value of Nothing also equals String.Empty under the VB = operator, so it
             ' prints as "-".
@@ -225,7 +224,7 @@ Partial Public Class frmPOSReceipt
             condb.Connection()
             condb.dr = condb.cmd.ExecuteReader
             ' The result of Read is not checked. With no matching row, the field reads below
-            ' throw, and the catch ends the method without any message.
+            ' throw, and the catch shows the message and ends the method.
             condb.dr.Read()
             Dim rvfbr, rvst, rvpm As String
             rvfbr = condb.dr("FB_No").ToString
@@ -314,8 +313,8 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.SetParameters(reportParam27)
 
             Dim ch As Int64
-            ' A non-numeric change label throws here, and the bill is dropped with no message
-            ' shown.
+            ' A non-numeric change label throws here, and the bill is dropped after the message
+            ' is shown.
             ch = Convert.ToDecimal(Frm_dupbill.lblchange.Text)
 
             If condb.comments = String.Empty Then
@@ -357,6 +356,7 @@ Partial Public Class frmPOSReceipt
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             condb.cn.Close()
 
         End Try
