@@ -135,6 +135,7 @@ Partial Public Class frmPOSReceipt
             End If
         Catch ex As Exception
             cn.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -297,6 +298,7 @@ Partial Public Class frmPOSReceipt
             End If
         Catch ex As Exception
             cn.Close()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
