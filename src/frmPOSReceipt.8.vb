@@ -137,6 +137,7 @@ Partial Public Class frmPOSReceipt
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -253,9 +254,9 @@ Partial Public Class frmPOSReceipt
             Dim printparam22 As New ReportParameter("param22", Val(FrmPOS.lblcbal.Text))
             ReportViewer1.LocalReport.SetParameters(printparam22)
 
-            ' Convert.ToDecimal throws on an empty or non-numeric TextBox3, which sends control to
-            ' the Catch before the bill lines are loaded.
-            Dim nowPh As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            ' Val reads an empty or non-numeric TextBox3 as zero, so the bill lines are still
+            ' loaded.
+            Dim nowPh As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
 
             If comments = String.Empty Then
                 Dim lblcomment As New ReportParameter("Comment", "-")
@@ -309,7 +310,7 @@ Partial Public Class frmPOSReceipt
                 End If
             End If
         Catch ex As Exception
-            ' Unlike the jeweller layout, failures here are shown to the user before the
+            ' As in the jeweller layout, failures here are shown to the user before the
             ' connection is closed.
             MsgBox(ex.Message)
             cn.Close()
