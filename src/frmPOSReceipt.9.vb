@@ -97,9 +97,8 @@ Partial Public Class frmPOSReceipt
             Me.ReportViewer1.LocalReport.SetParameters(param18)
             Dim param19a As New ReportParameter("param22", Format(Val(FrmPOS.lblcbal.Text), "0"))
             Me.ReportViewer1.LocalReport.SetParameters(param19a)
-            ' This conversion throws when TextBox3 is blank or not a number, so such input ends in
-            ' the Catch message and nothing is shown or printed.
-            Dim aB As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            ' This conversion reads TextBox3 with Val, so blank or non-numeric text counts as 0.
+            Dim aB As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
             Dim sn As New ReportParameter("Serial", "Remarks:" & s_no)
             Me.ReportViewer1.LocalReport.SetParameters(sn)
             If comments = String.Empty Then
@@ -162,8 +161,7 @@ Partial Public Class frmPOSReceipt
             End If
 
         Catch ex As Exception
-            ' Any failure, including bad numeric text, shows the message and closes the shared
-            ' connection.
+            ' Any failure shows the message and closes the shared connection.
             MsgBox(ex.Message)
             cn.Close()
         End Try
@@ -279,8 +277,8 @@ Partial Public Class frmPOSReceipt
             Me.ReportViewer1.LocalReport.SetParameters(param18)
             Dim param19a As New ReportParameter("param22", Format(Val(FrmPOS.lblcbal.Text), "0"))
             Me.ReportViewer1.LocalReport.SetParameters(param19a)
-            ' This throws on blank or non-numeric TextBox3, exactly as in Bill_A5.
-            Dim aB As Int64 = Convert.ToInt64(Convert.ToDecimal(FrmPOS.TextBox3.Text))
+            ' Blank or non-numeric TextBox3 counts as 0, exactly as in Bill_A5.
+            Dim aB As Int64 = Convert.ToInt64(Val(FrmPOS.TextBox3.Text))
             Dim sn As New ReportParameter("Serial", "Remarks:" & s_no)
             Me.ReportViewer1.LocalReport.SetParameters(sn)
             If comments = String.Empty Then
