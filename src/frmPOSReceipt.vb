@@ -130,20 +130,21 @@ Partial Public Class frmPOSReceipt
             Dim rp20 As New ReportParameter("depist", FrmClosing.txtdeposit.Text)
             ReportViewer1.LocalReport.SetParameters(rp20)
 
-            ' The header shows the range from DateTimePicker2 to DateTimePicker3, but all four
-            ' queries below filter on the DateTimePicker2 day only.
+            ' The header shows the range from DateTimePicker2 to DateTimePicker3, and all four
+            ' queries below filter on that same range.
             Dim rp6 As New ReportParameter("cdate", "Close Date: " & FrmClosing.DateTimePicker2.Value.ToShortDateString & " - " & FrmClosing.DateTimePicker3.Value.ToShortDateString)
             ReportViewer1.LocalReport.SetParameters(rp6)
 
             ' With As New, each of the four names gets its own DataSet.
             Dim dtr1, dtr2, dtr3, dtr4 As New DataSet
 
-            sqlstr = "Select * from [Sales_rec] where counter =@counter and Sale_Date =@date  Order by B_No, Counter"
+            sqlstr = "Select * from [Sales_rec] where counter =@counter and Sale_Date >=@date and Sale_Date <=@todate  Order by B_No, Counter"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
             ' The date is sent as a string in the current culture's short date format, so matching
             ' rows depends on the server reading that format the same way.
             adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
             Connection()
             adp.Fill(dtr1)
             ' Clear removes the empty DataSet1 source added in the designer. The later sources are
@@ -156,28 +157,31 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.RefreshReport()
             adp.Dispose()
 
-            sqlstr = "Select * from [Cash_trans] where counter =@counter and Date =@date"
+            sqlstr = "Select * from [Cash_trans] where counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
             adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
             adp.Fill(dtr2)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet2", dtr2.Tables(0)))
             ReportViewer1.RefreshReport()
             adp.Dispose()
 
-            sqlstr = "Select * from [Customer_Acc] where Counter =@counter and Date =@date"
+            sqlstr = "Select * from [Customer_Acc] where Counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
             adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
             adp.Fill(dtr3)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet3", dtr3.Tables(0)))
             ReportViewer1.RefreshReport()
             adp.Dispose()
 
-            sqlstr = "Select * from [Supplier_Acc] where Counter =@counter and Date =@date"
+            sqlstr = "Select * from [Supplier_Acc] where Counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
             adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
             adp.Fill(dtr4)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet4", dtr4.Tables(0)))
             ReportViewer1.RefreshReport()
