@@ -46,6 +46,7 @@ Public Class frmReorder_level
             cn.Close()
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub load_cate()
@@ -91,7 +92,7 @@ Public Class frmReorder_level
             Connection()
             dr = cmd.ExecuteReader()
             While dr.Read
-                If Val(dr("Qty")) < dr("Reorder") Then
+                If Val(dr("Qty").ToString) < Val(dr("Reorder")) Then
                     DataGridView1.Rows.Add(dr("Bcode"), dr("Product"), dr("Qty"), dr("S_Price"), dr("R_Price"), dr("Supplier"), dr("Reorder"))
                 End If
             End While
@@ -99,6 +100,7 @@ Public Class frmReorder_level
             cn.Close()
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -126,7 +128,7 @@ Public Class frmReorder_level
             Connection()
             dr = cmd.ExecuteReader()
             While dr.Read
-                If Val(dr("Qty")) < dr("Reorder") Then
+                If Val(dr("Qty").ToString) < Val(dr("Reorder")) Then
                     DataGridView1.Rows.Add(dr("Bcode"), dr("Product"), dr("Qty"), dr("S_Price"), dr("R_Price"), dr("Supplier"), dr("Reorder"))
                 End If
             End While
@@ -134,6 +136,7 @@ Public Class frmReorder_level
             cn.Close()
         Catch ex As Exception
             cn.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
