@@ -27,6 +27,7 @@ Public Class frmSrNo
 
         Catch ex As Exception
             condb.cn.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -36,6 +37,7 @@ Public Class frmSrNo
         Load_bills()
         ' Column 1 is Sale_Date only in the serial layout, which applies at load because CheckBox1
         ' starts unchecked; columns exist only after Load_bills binds.
+        If DataGridView1.Columns.Count < 3 Then Return
         DataGridView1.Columns(1).DefaultCellStyle.Format = "dd/MM/yyyy"
         DataGridView1.Columns(0).FillWeight = 150
         DataGridView1.Columns(1).FillWeight = 150
@@ -72,7 +74,17 @@ Public Class frmSrNo
     Private Sub DataGridView1_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseDoubleClick
         Try
             ' Cell 0 is B_No in both layouts.
-            Frm_BillView.Bill_preview(CStr(DataGridView1.CurrentRow.Cells(0).Value), CStr(DataGridView1.CurrentRow.Cells(3).Value))
+            Dim clientName As Object = DataGridView1.CurrentRow.Cells(3).Value
+            If CheckBox1.CheckState = CheckState.Checked Then
+                ' The product-wise layout has no client name; it is read from the bill record.
+                Dim ct As New DataTable
+                Using cadp As New SqlDataAdapter("Select [Client_Name] from [Sales_rec] where [B_No] = @bno", condb.cn)
+                    cadp.SelectCommand.Parameters.AddWithValue("@bno", DataGridView1.CurrentRow.Cells(0).Value)
+                    cadp.Fill(ct)
+                End Using
+                clientName = If(ct.Rows.Count > 0, ct.Rows(0)(0), Nothing)
+            End If
+            Frm_BillView.Bill_preview(CStr(DataGridView1.CurrentRow.Cells(0).Value), CStr(clientName))
             ' The preview must also be TopMost, or it would open behind this form.
             Frm_BillView.TopMost = True
             Frm_BillView.Show()
