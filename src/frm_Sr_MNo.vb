@@ -15,7 +15,8 @@ Public Class frm_Sr_MNo
             cn.Close()
 
         Catch ex As Exception
-            ' Load errors are swallowed, leaving the grid empty.
+            ' Load errors are reported to the user.
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -26,15 +27,20 @@ Public Class frm_Sr_MNo
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             Connection()
+            ' The grid already holds the stored text, so it is rebuilt from the grid rows.
+            cmd = New SqlCommand("Update [Temp_Bill] Set [Description]='' where Code = @code", cn)
+            cmd.Parameters.AddWithValue("@code", lblcode.Text)
+            cmd.ExecuteNonQuery()
+            cmd.Dispose()
             For Each rows As DataGridViewRow In DataGridView1.Rows
                 ' Skips blank rows that Enter added but nobody filled in.
-                If rows.Cells(0).Value <> "" Then
+                If Not IsDBNull(rows.Cells(0).Value) AndAlso rows.Cells(0).Value <> "" Then
                     ' Every non-empty grid row, including numbers loaded from Temp_Bill, is
-                    ' appended with "-" and a line break to the Description of every Temp_Bill row
-                    ' sharing this Code.
+                    ' appended to the Description of every Temp_Bill row sharing this Code, with
+                    ' "-" and a line break unless it already ends so.
                     sqlstr = "Update [Temp_Bill] Set [Description]=[Description] + @desc where Code = @code"
                     cmd = New SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@desc", rows.Cells(0).Value & "-" & vbNewLine)
+                    cmd.Parameters.AddWithValue("@desc", rows.Cells(0).Value & If(CStr(rows.Cells(0).Value).EndsWith("-" & vbNewLine), "", "-" & vbNewLine))
                     cmd.Parameters.AddWithValue("@code", lblcode.Text)
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
