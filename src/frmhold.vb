@@ -18,6 +18,7 @@ Public Class frmhold
         Catch ex As Exception
             ' On any failure the connection is closed and the grid stays unbound.
             Net.condb.cn.Close()
+            MessageBox.Show(ex.Message, "Hold", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 End Class
