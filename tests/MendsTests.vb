@@ -138,6 +138,10 @@ Public Class MendsTests
                ' The "Add Pic" link column opens the picture dialog.
                grid.CurrentCell = row().Cells(1)
                Assert.Equal("Open", row().Cells("Open").FormattedValue)
+               ' The dialog opens on an empty folder: Mono's file view makes thumbnails of the pictures
+               ' in its folder on a thread that can deadlock with a dialog closed meanwhile.
+               Dim emptyFolder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pellabex-nopictures")).FullName
+               CType(GetType(frmSearch).GetField("dlg", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F.frmSearch), OpenFileDialog).InitialDirectory = emptyFolder
                OnDialog = Sub(box)
                               Dim owner = box.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
                               Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
