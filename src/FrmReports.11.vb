@@ -3,10 +3,9 @@ Partial Public Class FrmReports
     Inherits System.Windows.Forms.Form
 
     Private Sub Add_date_params(command As SqlCommand)
-        ' Only the date part is sent, as a short-date string in the current culture, and SQL
-        ' Server converts it when it compares.
-        command.Parameters.AddWithValue("@FromDate", DateTimePicker1.Value.ToShortDateString)
-        command.Parameters.AddWithValue("@ToDate", DateTimePicker2.Value.ToShortDateString)
+        ' Only the date part is sent, as a date value.
+        command.Parameters.AddWithValue("@FromDate", DateTimePicker1.Value.Date)
+        command.Parameters.AddWithValue("@ToDate", DateTimePicker2.Value.Date)
     End Sub
 
     Sub load_css_rpt()
