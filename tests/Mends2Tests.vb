@@ -65,6 +65,32 @@ Public Class Mends2Tests
     End Sub
 
     <Fact>
+    Public Sub SerialsSavedAgainAreStoredOnce()
+        Sql("Update [POS_Setting] Set Serial_No=1 where user_name=@u", "@u", AdminUser)
+        Try
+            OpenPOS()
+            Type("9601")
+            For Each serial In {"IMEI-M2-88", ""}
+                Ui(Sub()
+                       Dim g = F.FrmPOS.DataGridView1
+                       g.CurrentCell = g.Rows(0).Cells(3)
+                       g.BeginEdit(True)
+                       GetType(DataGridView).GetMethod("OnCellMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellMouseEventArgs(3, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+                       Dim serials = F.frm_Sr_MNo
+                       If serial <> "" Then
+                           GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(serials.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+                           serials.DataGridView1.Rows(serials.DataGridView1.Rows.Count - 1).Cells(0).Value = serial
+                       End If
+                       serials.Button1.PerformClick()
+                   End Sub)
+            Next
+            Assert.Equal("IMEI-M2-88-" & vbNewLine, CStr(Sql("Select Description from [Temp_Bill] where Code='9601'")))
+        Finally
+            Sql("Update [POS_Setting] Set Serial_No=0 where user_name=@u", "@u", AdminUser)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CodeTypedAfterOneClickOnTheGridIsAdded()
         OpenPOS()
         Ui(Sub()
