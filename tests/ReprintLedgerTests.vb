@@ -53,6 +53,25 @@ Public Class ReprintLedgerTests
     End Sub
 
     <Fact>
+    Public Sub ReprintTakesTheSaleOfThePickedCounter()
+        LogIn()
+        Sql("Delete from [Sales_rec] where B_No='R902'")
+        For Each c In {"RC1", "RC2"}
+            Sql("Insert into [Sales_rec]([B_No],[Sale_Date],[Time],[Client_Name],[sTotal],[Paid],[Change],[C_Bal],[Pre_Bal],[Discount],[Adv_Tax],[Payment_Mode],[Counter],[User_name],[Q_W]) Values('R902',@d,'10:00',@c,500,500,0,0,0,0,0,'Cash',@c,'admin','1')", "@d", Day, "@c", c)
+        Next
+        Ui(Sub()
+               POS_Settings("Select * from [POS_Setting] where user_Name ='admin'")
+               F.Frm_dupbill.Show()
+               F.Frm_dupbill.DateTimePicker1.Value = Today
+               Pick(F.Frm_dupbill.DataGridView1, 6, "RC2")
+               F.Frm_dupbill.Button1.PerformClick()
+               Assert.Equal("RC2", Param(F.frmPOSReceipt, "param4"))
+               F.frmPOSReceipt.Hide()
+               F.Frm_dupbill.Close()
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintsAClientLedgerAndASupplierLedgerWithItsPurchase()
         LogIn()
         Sql("Delete from [Customer_acc] where Business='Ledger Client'")
