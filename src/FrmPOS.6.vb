@@ -300,8 +300,7 @@ Partial Public Class FrmPOS
                 sqlstr = "Select TOP 1 * From [Sales_Detail] where Client_Name=@cname and Code =@code Order by Sale_Date DESC"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            ' Filters on the selected customer label, while the guard checks the typed name.
-            cmd.Parameters.AddWithValue("@cname", lblCName.Text)
+            cmd.Parameters.AddWithValue("@cname", TextBox5.Text)
             cmd.Parameters.AddWithValue("@code", CStr(DataGridView1.CurrentRow.Cells(0).Value))
             Connection()
             dr = cmd.ExecuteReader
