@@ -147,6 +147,41 @@ Public Module Engine
     End Function
 #End Region
 
+#Region "Transactions"
+    ' A transaction is one SQLite transaction on the shared connection Db, owned by the session that
+    ' began it; the other sessions' requests wait (on Gate) until it is committed or rolled back.
+    Private TxOwner As Session
+
+    ''' <summary>With Gate held: waits while another session has a transaction open.</summary>
+    Public Sub AwaitTurn(session As Session)
+        While TxOwner IsNot Nothing AndAlso TxOwner IsNot session
+            Threading.Monitor.Wait(Gate)
+        End While
+    End Sub
+
+    Public Sub BeginTran(session As Session)
+        SyncLock Gate
+            AwaitTurn(session)
+            If TxOwner Is Nothing Then Exec("BEGIN", New Dictionary(Of String, Object), New StmtResult)
+            TxOwner = session
+        End SyncLock
+    End Sub
+
+    ''' <summary>Commits or rolls back the session's transaction; False when it has none open.</summary>
+    Public Function EndTran(session As Session, commit As Boolean) As Boolean
+        SyncLock Gate
+            If TxOwner IsNot session Then Return False
+            Try
+                Exec(If(commit, "COMMIT", "ROLLBACK"), New Dictionary(Of String, Object), New StmtResult)
+            Finally
+                TxOwner = Nothing
+                Threading.Monitor.PulseAll(Gate)
+            End Try
+        End SyncLock
+        Return True
+    End Function
+#End Region
+
 #Region "Dates and conversions"
     Private ReadOnly DateFormats As String() = {
         "yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm", "yyyy-MM-dd", "yyyyMMdd",

@@ -1,5 +1,6 @@
 ' Stands in for Microsoft SQL Server's network side: one client connection speaking TDS 7.4
-' (PRELOGIN without encryption, LOGIN7, SQL batches, RPC sp_executesql, result sets, DONE, ERROR),
+' (PRELOGIN without encryption, LOGIN7, SQL batches, RPC sp_executesql, result sets, DONE, ERROR,
+' transaction manager requests to begin, commit and roll back a local transaction),
 ' as far as System.Data.SqlClient uses it. The statements themselves run in Engine.
 Imports System.IO
 Imports System.Net.Sockets
@@ -15,6 +16,9 @@ Public Class Session
     Private packetSize As Integer = 4096
     Private buf As MemoryStream
     Private W As BinaryWriter
+    Private Shared lastTx As Long
+    ''' <summary>The descriptor of the transaction this session has open, sent in ENVCHANGE.</summary>
+    Private txId As Long
 
     Public Sub New(c As TcpClient)
         client = c
@@ -27,7 +31,10 @@ Public Class Session
                 Dim type, status As Integer
                 Dim msg = ReadMessage(type, status)
                 If msg Is Nothing Then Exit Do
-                If (status And 8) <> 0 Then Database = loginDb
+                If (status And 8) <> 0 Then
+                    Database = loginDb
+                    Abandon()
+                End If
                 buf = New MemoryStream()
                 W = New BinaryWriter(buf)
                 Dim keep = True
@@ -37,6 +44,7 @@ Public Class Session
                     Case &H1 : Batch(msg)
                     Case &H3 : Rpc(msg)
                     Case &H6 : Done(&HFD, &H20, 0, 0)
+                    Case &HE : TransMgr(msg)
                     Case Else
                         ErrorToken(4002, 1, 16, "The incoming tabular data stream (TDS) protocol stream is incorrect.")
                         Done(&HFD, 2, 0, 0)
@@ -47,6 +55,7 @@ Public Class Session
         Catch ex As IOException
         Catch ex As SocketException
         Finally
+            Abandon()
             client.Close()
         End Try
     End Sub
@@ -135,6 +144,21 @@ Public Class Session
 
     Public Sub Info(number As Integer, message As String)
         ErrorToken(number, 1, 0, message, &HAB)
+    End Sub
+
+    ''' <summary>ENVCHANGE 8 (begin), 9 (commit) or 10 (rollback): transaction descriptors, 0 for none.</summary>
+    Private Sub TxEnvChange(kind As Byte, newId As Long, oldId As Long)
+        Dim b As New MemoryStream, w As New BinaryWriter(b)
+        w.Write(kind)
+        For Each id In {newId, oldId}
+            If id = 0 Then
+                w.Write(CByte(0))
+            Else
+                w.Write(CByte(8))
+                w.Write(id)
+            End If
+        Next
+        Token(&HE3, b)
     End Sub
 
     Private Sub Done(kind As Byte, status As Integer, curCmd As Integer, count As Long)
@@ -248,10 +272,51 @@ Public Class Session
         Execute(CStr(values(0).Value), ps, True)
     End Sub
 
+    ''' <summary>Transaction manager request (TM_BEGIN_XACT 5, TM_COMMIT_XACT 7, TM_ROLLBACK_XACT 8).</summary>
+    Private Sub TransMgr(m As Byte())
+        Dim request = BitConverter.ToUInt16(m, BitConverter.ToInt32(m, 0))
+        Try
+            Select Case request
+                Case 5
+                    Engine.BeginTran(Me)
+                    txId = Threading.Interlocked.Increment(lastTx)
+                    TxEnvChange(8, txId, 0)
+                Case 7, 8
+                    Dim commit = request = 7
+                    If Not Engine.EndTran(Me, commit) Then
+                        Dim verb = If(commit, "COMMIT", "ROLLBACK")
+                        Throw New TSqlException(If(commit, 3902, 3903), "The " & verb & " TRANSACTION request has no corresponding BEGIN TRANSACTION.")
+                    End If
+                    TxEnvChange(If(commit, 9, 10), 0, txId)
+                    txId = 0
+                Case Else
+                    ErrorToken(4002, 1, 16, "The incoming tabular data stream (TDS) protocol stream is incorrect.")
+                    Done(&HFD, 2, 0, 0)
+                    Return
+            End Select
+            Done(&HFD, 0, 0, 0)
+        Catch ex As TSqlException
+            For Each e In ex.Errors
+                ErrorToken(e.Number, e.State, e.Class, e.Message)
+            Next
+            Done(&HFD, 2, 0, 0)
+        End Try
+    End Sub
+
+    ''' <summary>Rolls back what the session left open when its client resets the connection or goes.</summary>
+    Private Sub Abandon()
+        Try
+            Engine.EndTran(Me, False)
+        Catch ex As TSqlException
+        End Try
+        txId = 0
+    End Sub
+
     Private Sub Execute(sql As String, ps As Dictionary(Of String, Object), rpc As Boolean)
         Dim doneKind As Byte = If(rpc, &HFF, &HFD)
         Dim failed = False
         SyncLock Engine.Gate
+            Engine.AwaitTurn(Me)
             Dim stmts = Engine.Split(sql)
             For i = 0 To stmts.Count - 1
                 Dim res As StmtResult
