@@ -1,11 +1,11 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Mends of issue 14, each driven through the program's own controls after a log-in: serial
+''' Bill entry and settings, each driven through the program's own controls after a log-in: serial
 ''' numbers typed for a bill line in edit, FrmPOS's match list, FrmProd's invoice number, the
 ''' report viewer's Print button and frmcontrol's settings for a user without a settings row.
 ''' </summary>
-Public Class Mends2Tests
+Public Class BillEntryAndSettingsTests
     Implements IDisposable
 
     ''' <summary>Logs in and opens a new FrmPOS on an empty bill, with the product 9601 Mends Phone

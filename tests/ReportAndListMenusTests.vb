@@ -2,10 +2,10 @@ Imports System.Reflection
 Imports Microsoft.Reporting.WinForms
 
 ''' <summary>
-''' Issue 14's mends in FrmReports, the client/supplier print windows and the product list, each run from the
-''' main window's menus as a user does.
+''' FrmReports, the client/supplier print windows and the product list, each run from the main window's
+''' menus as a user does.
 ''' </summary>
-Public Class MendsTests
+Public Class ReportAndListMenusTests
     Private Shared ReadOnly Day As Date = CDate("2020-07-15")
 
     ''' <summary>
