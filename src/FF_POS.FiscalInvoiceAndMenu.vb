@@ -45,13 +45,13 @@ Partial Public Class FF_POS
     Friend Function InvItems() As List(Of InvoiceItems)
         Dim sqlstr As String
 
-        Dim ief As Integer = 1
+        Dim v_IT_CODE As Integer = 1
 
         ' Card and any other mode keep invoice type 1.
         If cmbpaymode.Text = "Cash" Then
-            ief = 1
+            v_IT_CODE = 1
         ElseIf cmbpaymode.Text = "Refund" Then
-            ief = 3
+            v_IT_CODE = 3
         End If
         sqlstr = "Select * from [Temp_Bill] where [User] =@user"
         cmd = New SqlClient.SqlCommand(sqlstr, cn)
@@ -71,7 +71,7 @@ Partial Public Class FF_POS
             objItem.TaxCharged = Convert.ToDouble(dr.Item("GST"))
             objItem.TotalAmount = Convert.ToDouble(dr.Item("sTotal"))
             objItem.TaxRate = dr.Item("GSTP")
-            objItem.InvoiceType = ief
+            objItem.InvoiceType = v_IT_CODE
             objItem.RefUSIN = ToolStripStatusLabel8.Text
             objItem.Discount = dr.Item("Discount")
             ist.Add(objItem)
@@ -109,34 +109,34 @@ Partial Public Class FF_POS
             ' InvItems appends to ist, so clearing it here keeps lines from an earlier bill out of
             ' this invoice.
             ist.Clear()
-            Dim ioo As New Invoice
-            ioo.InvoiceNumber = String.Empty
-            ioo.POSID = POS_ID
-            ioo.InvoiceType = ty
-            ioo.USIN = ToolStripStatusLabel8.Text
-            ioo.DateTime = DateTime.Now
-            ioo.BuyerNTN = ""
-            ioo.BuyerName = txtcustomer.Text
-            ioo.BuyerPhoneNumber = ""
-            ioo.SaleType = "T1000018"
-            ioo.TotalQuantity = dr.Item(0)
-            ioo.TotalsaleValue = dr.Item(1)
-            ioo.TotalTaxCharged = dr.Item(2)
+            Dim objInvoice As New Invoice
+            objInvoice.InvoiceNumber = String.Empty
+            objInvoice.POSID = POS_ID
+            objInvoice.InvoiceType = ty
+            objInvoice.USIN = ToolStripStatusLabel8.Text
+            objInvoice.DateTime = DateTime.Now
+            objInvoice.BuyerNTN = ""
+            objInvoice.BuyerName = txtcustomer.Text
+            objInvoice.BuyerPhoneNumber = ""
+            objInvoice.SaleType = "T1000018"
+            objInvoice.TotalQuantity = dr.Item(0)
+            objInvoice.TotalsaleValue = dr.Item(1)
+            objInvoice.TotalTaxCharged = dr.Item(2)
             ' The bill total comes from the text box, not from the query. Val reads only the
             ' leading number and gives 0 for text without one.
-            ioo.TotalBillAmount = Val(txttotal.Text)
-            ioo.FurtherTax = 0.0
-            ioo.Discount = dr.Item(3)
-            ioo.PaymentMode = p
-            ioo.RefUSIN = ToolStripStatusLabel8.Text
+            objInvoice.TotalBillAmount = Val(txttotal.Text)
+            objInvoice.FurtherTax = 0.0
+            objInvoice.Discount = dr.Item(3)
+            objInvoice.PaymentMode = p
+            objInvoice.RefUSIN = ToolStripStatusLabel8.Text
             ' The shared cmd, cn and dr must be released here, before InvItems reuses the same
             ' fields for its own query.
             cmd.Dispose()
             cn.Close()
-            ioo.Items = InvItems()
+            objInvoice.Items = InvItems()
 
             Dim client = New System.Net.Http.HttpClient()
-            Dim content = New System.Net.Http.StringContent(JsonConvert.SerializeObject(ioo), Encoding.UTF8, "application/json")
+            Dim content = New System.Net.Http.StringContent(JsonConvert.SerializeObject(objInvoice), Encoding.UTF8, "application/json")
             ' The call blocks on .Result, so the form waits for the local fiscal service to
             ' answer. A non-success status leaves ToolStripfbr unchanged and shows no message.
             Dim response = client.PostAsync("http://localhost:8524/api/IMSFiscal/GetInvoiceNumberByModel", content).Result

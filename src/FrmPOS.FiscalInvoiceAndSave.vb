@@ -51,17 +51,17 @@ Partial Public Class FrmPOS
 
         Dim v_IT_CODE As Integer
 
-        Dim v_Qty As Integer = 1
+        Dim v_PayMode As Integer = 1
         ' Cash and Credit send payment mode 1. Refund keeps the initial 1 and sends invoice type
         ' 3. Any other mode sends invoice type 1 with payment mode 2.
         If cmbpaymode.Text = "Cash" Or cmbpaymode.Text = "Credit" Then
             v_IT_CODE = 1
-            v_Qty = 1
+            v_PayMode = 1
         ElseIf cmbpaymode.Text = "Refund" Then
             v_IT_CODE = 3
         Else
             v_IT_CODE = 1
-            v_Qty = 2
+            v_PayMode = 2
         End If
         Try
             Dim qstr As String
@@ -97,7 +97,7 @@ Partial Public Class FrmPOS
             objInvoice.TotalBillAmount = Val(lbltotal.Text)
             objInvoice.FurtherTax = 0.0
             objInvoice.Discount = CType(dr(3), Double)
-            objInvoice.PaymentMode = v_Qty
+            objInvoice.PaymentMode = v_PayMode
             objInvoice.RefUSIN = ToolStripStatusLabel8.Text
 
             ' The reader and connection must be closed before InvItems runs, because InvItems

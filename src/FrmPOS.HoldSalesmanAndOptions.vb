@@ -356,7 +356,7 @@ Partial Public Class FrmPOS
         Update_control()
     End Sub
 
-    Private Sub chkself_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles chkPrate.MouseUp
+    Private Sub chkPrate_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles chkPrate.MouseUp
         Update_control()
     End Sub
 
@@ -379,7 +379,7 @@ Partial Public Class FrmPOS
     ''' </summary>
     Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
         If DataGridView1.Rows.Count = 0 Then
-            Dim FOO As DataRowView = DataGridView1.DataSource.AddNew
+            Dim drv As DataRowView = DataGridView1.DataSource.AddNew
         End If
     End Sub
 

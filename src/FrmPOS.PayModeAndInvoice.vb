@@ -240,12 +240,12 @@ Partial Public Class FrmPOS
             ' AddNew appends an empty row at the end of the grid, so Rows.Count - 1 points at it
             ' and the cashier can type the next item there. The catch repeats this so the grid
             ' still ends on an entry row after a failure.
-            Dim certycompanyDataview As DataRowView = DataGridView1.DataSource.AddNew
+            Dim drv As DataRowView = DataGridView1.DataSource.AddNew
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
             DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
 
         Catch ex As Exception
-            Dim certycompanyDataview As DataRowView = DataGridView1.DataSource.AddNew
+            Dim drv As DataRowView = DataGridView1.DataSource.AddNew
             DataGridView1.FirstDisplayedScrollingRowIndex = DataGridView1.Rows.Count - 1
             DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(0).Selected = True
             cn.Close()

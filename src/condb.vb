@@ -852,7 +852,7 @@ Module condb
     ''' warnings.
     ''' </summary>
     Public Sub SavePDF(ByVal viewer As ReportViewer, ByVal savePath As String)
-        Dim ooo As LocalReport = viewer.LocalReport
+        Dim report As LocalReport = viewer.LocalReport
         Dim reportType As String = "PDF"
         Dim deviceInfo As String = ""
         Dim ret As Byte()
@@ -861,7 +861,7 @@ Module condb
         Dim fileNameExtension As String = Nothing
         Dim streams As String() = Nothing
         Dim warnings As Warning() = Nothing
-        ret = ooo.Render(reportType, deviceInfo, mimeType, encodingName, fileNameExtension, streams, warnings)
+        ret = report.Render(reportType, deviceInfo, mimeType, encodingName, fileNameExtension, streams, warnings)
         ' FileMode.Create overwrites an existing file at savePath.
         Using fs As New FileStream(savePath, FileMode.Create)
             fs.Write(ret, 0, ret.Length)

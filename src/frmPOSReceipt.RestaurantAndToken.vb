@@ -210,7 +210,7 @@ Partial Public Class frmPOSReceipt
         End Try
     End Sub
 
-    Private Sub FrmfbrReceipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPOSReceipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' TopMost keeps the receipt above the POS screen that opened it.
         Me.TopMost = True
         If b_summary Then Bill_summary()

@@ -355,7 +355,7 @@ Public Class frmcontrol
         End If
     End Sub
 
-    Private Sub chkitem_CheckedChanged(sender As Object, e As EventArgs) Handles chkA5.CheckedChanged
+    Private Sub chkA5_CheckedChanged(sender As Object, e As EventArgs) Handles chkA5.CheckedChanged
         If chkA5.Checked = True Then
             chkA5.BackColor = Drawing.Color.Aquamarine
         Else
@@ -459,7 +459,7 @@ Public Class frmcontrol
         End If
     End Sub
 
-    Private Sub chkffbill_CheckedChanged(sender As Object, e As EventArgs) Handles chkphbill.CheckedChanged
+    Private Sub chkphbill_CheckedChanged(sender As Object, e As EventArgs) Handles chkphbill.CheckedChanged
         If chkphbill.Checked = True Then
             chkphbill.BackColor = Drawing.Color.Aquamarine
         Else
