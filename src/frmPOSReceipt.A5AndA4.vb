@@ -146,7 +146,6 @@ Partial Public Class frmPOSReceipt
             ' and closes the form. With neither flag set, nothing is shown or printed.
             If bview = True Then
                 Me.ReportViewer1.RefreshReport()
-                Dim w As String = ReportViewer1.DocumentMapWidth.ToString
                 Me.Show()
                 adp.Dispose()
                 cn.Close()
@@ -317,7 +316,6 @@ Partial Public Class frmPOSReceipt
             Me.ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             If bview = True Then
                 Me.ReportViewer1.RefreshReport()
-                Dim w As String = ReportViewer1.DocumentMapWidth.ToString
                 Me.Show()
                 adp.Dispose()
                 cn.Close()

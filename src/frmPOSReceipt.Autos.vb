@@ -67,7 +67,6 @@ Partial Public Class frmPOSReceipt
             ' to the report.
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
-            ReportViewer1.DocumentMapWidth.ToString()
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
@@ -186,7 +185,6 @@ Partial Public Class frmPOSReceipt
             ' and then closes the form.
             If bview Then
                 ReportViewer1.RefreshReport()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()
@@ -244,7 +242,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
-            ReportViewer1.DocumentMapWidth.ToString()
             adp.Dispose()
             cn.Close()
         Catch ex As Exception
@@ -347,7 +344,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             If bview Then
                 ReportViewer1.RefreshReport()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()

@@ -122,7 +122,6 @@ Partial Public Class frmPOSReceipt
             ' shown nor printed.
             If condb.bview = True Then
                 Me.ReportViewer1.RefreshReport()
-                Me.ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 adp.Dispose()
                 cn.Close()
@@ -285,7 +284,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
             If condb.bview = True Then
                 Me.ReportViewer1.RefreshReport()
-                Me.ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 adp.Dispose()
                 cn.Close()

@@ -191,7 +191,6 @@ Partial Public Class frmPOSReceipt
             ' "DataSet1" must match the dataset name defined in the rdlc.
             Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
             Me.ReportViewer1.RefreshReport()
-            Dim verticalText As String = ReportViewer1.DocumentMapWidth.ToString()
             cmd.Dispose()
             adp.Dispose()
             cn.Close()

@@ -178,7 +178,6 @@ Partial Public Class frmPOSReceipt
             If condb.bview Then
                 ReportViewer1.RefreshReport()
 
-                ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 condb.adp.Dispose()
                 condb.cn.Close()
@@ -343,7 +342,6 @@ Partial Public Class frmPOSReceipt
 
             If condb.bview Then
                 ReportViewer1.RefreshReport()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 condb.adp.Dispose()
                 condb.cn.Close()

@@ -123,7 +123,6 @@ Partial Public Class frmPOSReceipt
             ' set, nothing is shown or printed.
             If bview = True Then
                 ReportViewer1.RefreshReport()
-                Dim strwid As String = ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()
@@ -296,7 +295,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds2.Tables(0)))
             If bview = True Then
                 ReportViewer1.RefreshReport()
-                Dim strwid As String = ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()

@@ -163,13 +163,11 @@ Partial Public Class frmPOSReceipt
             ' If neither is set, the report is loaded but neither shown nor printed.
             If bview Then
                 ReportViewer1.RefreshReport()
-                Dim xy = ReportViewer1.LocalReport.GetDefaultPageSettings.IsLandscape.ToString
                 ' 1100 pixels wide leaves room for a landscape A4 page in the viewer. The form is
                 ' then centred on that width.
                 Me.Width = 1100
                 ReportViewer1.Width = 1100
                 Me.CenterToScreen()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 ' The adapter and connection are released only after the preview has been
                 ' refreshed from the filled DataSet.
@@ -177,7 +175,6 @@ Partial Public Class frmPOSReceipt
                 cn.Close()
             ElseIf bprint Then
                 ReportViewer1.LocalReport.Print()
-                Dim xy = ReportViewer1.LocalReport.GetDefaultPageSettings.IsLandscape.ToString
                 Me.Width = 1100
                 ReportViewer1.Width = 1100
                 Me.CenterToScreen()
@@ -327,17 +324,14 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dts2.Tables(0)))
             If bview Then
                 ReportViewer1.RefreshReport()
-                Dim xy = ReportViewer1.LocalReport.GetDefaultPageSettings.IsLandscape.ToString
                 Me.Width = 1100
                 ReportViewer1.Width = 1100
                 Me.CenterToScreen()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Me.Show()
                 adp.Dispose()
                 cn.Close()
             ElseIf bprint Then
                 ReportViewer1.LocalReport.Print()
-                Dim xy = ReportViewer1.LocalReport.GetDefaultPageSettings.IsLandscape.ToString
                 Me.Width = 1100
                 ReportViewer1.Width = 1100
                 Me.CenterToScreen()

@@ -191,7 +191,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds11.Tables(0)))
             ReportViewer1.RefreshReport()
-            Dim mm As String = ReportViewer1.DocumentMapWidth.ToString
 
             cmd.Dispose()
             adp.Dispose()
@@ -343,7 +342,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds11.Tables(0)))
             ReportViewer1.RefreshReport()
-            Dim mm As String = ReportViewer1.DocumentMapWidth.ToString
 
             cmd.Dispose()
             adp.Dispose()

@@ -74,7 +74,6 @@ Partial Public Class frmPOSReceipt
 
             If bview = True Then
                 Me.ReportViewer1.RefreshReport()
-                Dim w As String = ReportViewer1.DocumentMapWidth.ToString()
                 adp.Dispose()
                 cn.Close()
                 Me.Show()
@@ -159,7 +158,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", myds.Tables(0)))
 
             Me.ReportViewer1.RefreshReport()
-            Dim w As String = ReportViewer1.DocumentMapWidth.ToString()
             adp.Dispose()
             cn.Close()
 

@@ -159,7 +159,6 @@ Partial Public Class frmPOSReceipt
             ' not printed.
             If bview Then
                 ReportViewer1.RefreshReport()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()
@@ -286,7 +285,6 @@ Partial Public Class frmPOSReceipt
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
             If bview Then
                 ReportViewer1.RefreshReport()
-                ReportViewer1.DocumentMapWidth.ToString()
                 Show()
                 adp.Dispose()
                 cn.Close()

@@ -38,11 +38,6 @@ Namespace Global.Microsoft.Reporting.WinForms
     Public Class Warning
     End Class
 
-    ''' <summary>The page the report is laid out on: here always A4 portrait (see PageWriter).</summary>
-    Public Class ReportPageSettings
-        Public ReadOnly Property IsLandscape As Boolean = False
-    End Class
-
     ''' <summary>What local and server reports share: their parameters.</summary>
     Public MustInherit Class Report
         ' Parameter values by name, in the order first set; setting a name again replaces its value.
@@ -69,10 +64,6 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public Property ReportEmbeddedResource As String
         Public Property EnableExternalImages As Boolean
         Public ReadOnly Property DataSources As New ReportDataSourceCollection()
-
-        Public Function GetDefaultPageSettings() As ReportPageSettings
-            Return New ReportPageSettings()
-        End Function
 
         ''' <summary>Renders the report: format "PDF" gives a PDF document, "IMAGE" one page as a PNG
         ''' picture (the page is chosen by &lt;StartPage&gt; in deviceInfo; past the last page the result

@@ -15,8 +15,6 @@ Namespace Global.Microsoft.Reporting.WinForms
         Public ReadOnly Property LocalReport As New LocalReport()
         Public ReadOnly Property ServerReport As New ServerReport()
         Public Property ZoomMode As ZoomMode = ZoomMode.FullPage
-        ''' <summary>Width of the document map pane (no document map is shown here).</summary>
-        Public Property DocumentMapWidth As Integer = 25
 
         Private ReadOnly page As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .Name = "Page"}
 
