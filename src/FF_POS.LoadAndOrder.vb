@@ -21,7 +21,7 @@ Partial Public Class FF_POS
             adp = New SqlDataAdapter(str, cn)
             adp.SelectCommand.Parameters.AddWithValue("@User", uuser)
             Call Connection()
-            adp.Fill(dh).ToString()
+            adp.Fill(dh)
             DataGridView3.DataSource = dh.DefaultView
             adp.Dispose()
             Add_btn()
@@ -149,7 +149,7 @@ Partial Public Class FF_POS
         Load_Pro()
 
         Load_waiter()
-        Me.Text = "pellaBex.Net(" & Frmmain.lblbusiness.Text.ToString & ")"
+        Me.Text = "pellaBex.Net(" & Frmmain.lblbusiness.Text & ")"
         POS_Settings("Select * from [POS_Setting] where Counter ='" & counter & "'")
 
         ' bno and counter must be set before Bill_No runs, because it reads both.
@@ -359,7 +359,7 @@ Partial Public Class FF_POS
                 ' example, 1000 at 16% gives 160, then 1% of 1160 gives 11.6.
                 txtgst.Text = (Val(txttotal.Text)) * Val(txtgstp.Text) / 100
                 temp_total = Val(txtgst.Text) + txttotal.Text
-                txtadv.Text = CDbl(Val(temp_total)) * Val(txtadvp.Text) / 100
+                txtadv.Text = Val(temp_total) * Val(txtadvp.Text) / 100
             End If
             ' The same grand-total formula is repeated in the service-charge and discount
             ' handlers, so a change here must be made there too.

@@ -40,7 +40,7 @@ Public Class FrmClient_Supplier_Print
             sqlstr = "Select [Counter],[Total_No],[Cash_Sale],[Credit_Sale],[Net_Cash],[Recovery_Amount],[Bank_Deposit],[Profit],[Expenses],[Paid_To_Supplier] from [Summary]"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ' The name given to ReportDataSource must match the dataset name defined in the .rdlc
             ' file, or rendering fails for a missing data source.
@@ -79,7 +79,7 @@ Public Class FrmClient_Supplier_Print
             ' The date goes to the server as text from CStr.
             adp.SelectCommand.Parameters.AddWithValue("@tdate", CStr(tdate))
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -122,7 +122,7 @@ Public Class FrmClient_Supplier_Print
             Connection()
             ' Sources are cleared before the fill so only this receipt's DataSet1 is bound.
             Me.ReportViewer1.LocalReport.DataSources.Clear()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             Me.ReportViewer1.RefreshReport()
             adp.Dispose()
@@ -192,7 +192,7 @@ Public Class FrmClient_Supplier_Print
                 adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
                 adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
-                adp.Fill(ds).ToString()
+                adp.Fill(ds)
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
                 sqlstr = "Select [Code],[Product],[Qty],[R_Price],[sTotal],[B_No]" & _
                          " from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name =@client Order by SN"
@@ -200,7 +200,7 @@ Public Class FrmClient_Supplier_Print
                 adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
                 adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
-                adp.Fill(ds1).ToString()
+                adp.Fill(ds1)
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet2", ds1.Tables(0)))
             Else
                 sqlstr = "Select [Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance],[Date],[B_No]" & _
@@ -210,7 +210,7 @@ Public Class FrmClient_Supplier_Print
                 adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
                 Connection()
-                adp.Fill(ds).ToString()
+                adp.Fill(ds)
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             End If
             ReportViewer1.RefreshReport()
@@ -251,7 +251,7 @@ Public Class FrmClient_Supplier_Print
             ' @area is added in both cases; the "All" query simply does not reference it.
             adp.SelectCommand.Parameters.AddWithValue("@area", FrmReports.ComboBox3.Text)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -393,7 +393,7 @@ Public Class FrmClient_Supplier_Print
             ' DBNull.
             adp.SelectCommand.Parameters.AddWithValue("@user", If(uuser, ""))
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -431,7 +431,7 @@ Public Class FrmClient_Supplier_Print
             adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
             adp.SelectCommand.Parameters.AddWithValue("@status", frmClient_Legder.ComboBox2.Text)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -459,7 +459,7 @@ Public Class FrmClient_Supplier_Print
             adp.SelectCommand.Parameters.AddWithValue("@d1", FrmSupplier_legder.DateTimePicker1.Value.ToShortDateString)
             adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.ToShortDateString)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -483,7 +483,7 @@ Public Class FrmClient_Supplier_Print
             sqlstr = "Select * from [Supplier] Order by Company"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -514,7 +514,7 @@ Public Class FrmClient_Supplier_Print
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@sman", If(sman_name, ""))
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -550,7 +550,7 @@ Public Class FrmClient_Supplier_Print
             adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.ToShortDateString)
             adp.SelectCommand.Parameters.AddWithValue("@supplier", FrmSupplier_legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -582,7 +582,7 @@ Public Class FrmClient_Supplier_Print
             ' error.
             adp.SelectCommand.Parameters.AddWithValue("@num", FrmSupplier_legder.DataGridView2.CurrentRow.Cells(8).Value.ToString)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
             ReportViewer1.RefreshReport()

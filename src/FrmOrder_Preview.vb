@@ -22,7 +22,7 @@ Public Class FrmOrder_Preview
             sqlstr = "Select * from [Report_Print] Order by Product"
 
             Net.condb.adp = New SqlDataAdapter(sqlstr, condb.cn)
-            Net.condb.adp.Fill(ds).ToString()
+            Net.condb.adp.Fill(ds)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             ' The name DataSet1 must match the dataset name in the report definition; clearing
             ' first leaves only this source.
@@ -74,7 +74,7 @@ Public Class FrmOrder_Preview
             Net.condb.adp = New SqlDataAdapter(sqlstr, condb.cn)
             Net.condb.adp.SelectCommand.Parameters.AddWithValue("@Order_No", FrmCreate_Order.lblorder_num.Text)
             Net.condb.Connection()
-            Net.condb.adp.Fill(ds).ToString()
+            Net.condb.adp.Fill(ds)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
             Me.ReportViewer1.RefreshReport()

@@ -263,7 +263,7 @@ Partial Public Class FrmPOS
                 ' goes out only if WhatsApp has taken focus within the delay.
                 Dim windowHandle As IntPtr = FindWindow(Nothing, "WhatsApp")
                 If windowHandle <> IntPtr.Zero Then
-                    ShowWindow(windowHandle, 6) ' Minimize the window (6 = SW_MINIMIZE)
+                    ShowWindow(windowHandle, SW_MINIMIZE)
 
                 End If
                 End Using

@@ -58,7 +58,7 @@ Partial Public Class FrmPOS
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@user", ToolStripuser.Text)
             Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             adp.Dispose()
             If chkurdu.CheckState = Windows.Forms.CheckState.Checked Then

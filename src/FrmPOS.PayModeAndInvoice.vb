@@ -151,7 +151,7 @@ Partial Public Class FrmPOS
             ' binds it the same way.
             adp.SelectCommand.Parameters.AddWithValue("@B_No", txtsearch.Text)
             Connection()
-            adp.Fill(AdapterTbl).ToString()
+            adp.Fill(AdapterTbl)
             DataGridView1.DataSource = AdapterTbl.DefaultView
             adp.Dispose()
             If chkurdu.CheckState = CheckState.Checked Then

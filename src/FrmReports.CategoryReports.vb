@@ -103,7 +103,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@cat", ComboBox3.Text)
 
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             adp.Dispose()
             DataGridView1.Columns(0).HeaderText = "Category"

@@ -35,7 +35,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@client", ComboBox3.Text)
             Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             ' Column 4 is Qty, and its header comes from qformat.
             DataGridView1.Columns(4).HeaderText = qformat
@@ -141,7 +141,7 @@ Partial Public Class FrmReports
                         ' Every matching client is filled into the same ssdt, so rows build up
                         ' across the loop. The final order follows the client list, and each ORDER
                         ' BY applies only within one client's rows.
-                        adp.Fill(ssdt).ToString()
+                        adp.Fill(ssdt)
                         DataGridView1.DataSource = ssdt.DefaultView
                         If DataGridView1.Rows.Count > 0 Then
                             DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.NavajoWhite
@@ -196,7 +196,7 @@ Partial Public Class FrmReports
                         adp.SelectCommand.Parameters.AddWithValue("@client", addat.client)
                         adp.SelectCommand.Parameters.AddWithValue("@bdate", slastdat)
                         adp.SelectCommand.Parameters.AddWithValue("@area", ComboBox3.Text)
-                        adp.Fill(ssdt).ToString()
+                        adp.Fill(ssdt)
                         DataGridView1.DataSource = ssdt.DefaultView
                         If DataGridView1.Rows.Count > 0 Then
                             DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.NavajoWhite

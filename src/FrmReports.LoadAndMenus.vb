@@ -299,7 +299,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@Category", ComboBox2.Text)
             adp.SelectCommand.Parameters.AddWithValue("@Counter", ComboBox3.Text)
             Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             DataGridView1.Columns("Date").DefaultCellStyle.Format = "dd MMM yyyy"
             adp.Dispose()
@@ -327,7 +327,7 @@ Partial Public Class FrmReports
             adp = New SqlDataAdapter(sqlstr, cn)
             Add_date_params(adp.SelectCommand)
             Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             ' The daily report's unbound columns go first, or Current_Bal is not cell 5.
             DataGridView1.Columns.Clear()
             DataGridView1.DataSource = dt.DefaultView

@@ -77,7 +77,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@product", ComboBox3.Text)
             Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             Me.DataGridView1.DataSource = dt.DefaultView
             ' The margin expression is at index 10 for admin and index 9 for everyone else.
             DataGridView1.Columns(If(uuser = "admin", 10, 9)).HeaderText = "Save"

@@ -72,7 +72,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@supplier", ComboBox2.Text)
             adp.SelectCommand.Parameters.AddWithValue("@product", ComboBox3.Text)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
 
             DataGridView1.DataSource = ds.DefaultView
             ' Indexes follow the SELECT list: 0 Invoice, 1 Supplier, 3 Product, 5 Qty, 9 pTotal.

@@ -282,7 +282,7 @@ Partial Public Class FrmReports
             adp.SelectCommand.Parameters.AddWithValue("@client", ComboBox2.Text)
             Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             DataGridView1.DefaultCellStyle.Format = numformat
             DataGridView1.Columns.Item(1).HeaderText = "NTN'"

@@ -37,7 +37,7 @@ Partial Public Class FrmReports
             Connection()
             dtrw.Clear()
 
-            adp.Fill(dtrw).ToString()
+            adp.Fill(dtrw)
             DataGridView1.DataSource = dtrw.DefaultView
             ' Column 10 is sTotal for admin but the sTotal-pTotal difference otherwise, because
             ' the non-admin query leaves out pTotal and every later column shifts left by one.

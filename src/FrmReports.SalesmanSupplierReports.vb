@@ -74,7 +74,7 @@ Partial Public Class FrmReports
             sqlstr = "Select [Product],[Schem],[Qty],[Discount],[GST],[Total],[Paid],[C_Bal] from [Print]"
             adp = New SqlDataAdapter(sqlstr, cn)
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
 
             DataGridView1.DefaultCellStyle.Format = "0.0"
@@ -131,7 +131,7 @@ Partial Public Class FrmReports
             If ComboBox3.SelectedIndex <> -1 Then adp.SelectCommand.Parameters.AddWithValue("@Supplier", ComboBox3.Text)
             Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             DataGridView1.Columns(4).HeaderText = qformat
             DataGridView1.DefaultCellStyle.Format = numformat

@@ -69,7 +69,7 @@ Partial Public Class FrmReports
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             Call Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             ' Styling is applied only when rows came back. An empty result keeps the default
             ' header names.

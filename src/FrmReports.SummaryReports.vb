@@ -127,7 +127,7 @@ Partial Public Class FrmReports
 
                 ' Columns are indexed from here on as 0 Product, 1 Schem, 2 Qty, 3 Discount, 4
                 ' GST, 5 Total.
-                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
+                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT) : DataGridView1.DataSource = DataT.DefaultView
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.LightYellow
                 DataGridView1.Columns(2).HeaderText = qformat
                 DataGridView1.DefaultCellStyle.Format = numformat
@@ -186,7 +186,7 @@ Partial Public Class FrmReports
                 ' Columns are indexed from here on as 0 BCode, 1 Product, 2 Qty, 3 Total.
                 sqlstr = "Select [BCode],[Product],[Qty],[Total] from [Print]"
 
-                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT).ToString() : DataGridView1.DataSource = DataT.DefaultView
+                adp = New SqlClient.SqlDataAdapter(sqlstr, cn) : DataT.Clear() : adp.Fill(DataT) : DataGridView1.DataSource = DataT.DefaultView
                 DataGridView1.Columns(0).DefaultCellStyle.BackColor = Color.LightYellow
                 DataGridView1.Columns(2).HeaderText = qformat
                 DataGridView1.Columns(3).HeaderText = "Emp/Section"

@@ -198,7 +198,7 @@ Partial Public Class frmPOSReceipt
             ' depends on how that text compares with Sale_Date.
             adp.SelectCommand.Parameters.AddWithValue("@saledate", Today.Date.ToShortDateString)
             Connection()
-            adp.Fill(ds).ToString()
+            adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))
 

@@ -68,7 +68,7 @@ Public Class frmSearch
                     adp.SelectCommand.Parameters.AddWithValue("@cate", skp)
                     ' Fill appends to the same dt. After the loop the grid holds the products of
                     ' every listed category, with each category sorted by name on its own.
-                    adp.Fill(dt).ToString()
+                    adp.Fill(dt)
                     DataGridView1.DataSource = dt.DefaultView
                     Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
                     column2.ImageLayout = DataGridViewImageCellLayout.Zoom
@@ -123,7 +123,7 @@ Public Class frmSearch
                 End If
 
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-                adp.Fill(dt).ToString()
+                adp.Fill(dt)
                 DataGridView1.DataSource = dt.DefaultView
                 Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
                 column2.ImageLayout = DataGridViewImageCellLayout.Zoom
@@ -481,7 +481,7 @@ Public Class frmSearch
             Call Connection()
 
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
             column2.ImageLayout = DataGridViewImageCellLayout.Zoom
@@ -590,7 +590,7 @@ Public Class frmSearch
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
                 adp.SelectCommand.Parameters.AddWithValue("@name", Trim(TextBox2.Text))
                 Call Connection()
-                adp.Fill(dt).ToString()
+                adp.Fill(dt)
                 DataGridView1.DataSource = dt.DefaultView
                 Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
                 column2.ImageLayout = DataGridViewImageCellLayout.Zoom
@@ -644,7 +644,7 @@ Public Class frmSearch
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
                 adp.SelectCommand.Parameters.AddWithValue("@code", TextBox1.Text)
                 Call Connection()
-                adp.Fill(dt).ToString()
+                adp.Fill(dt)
                 DataGridView1.DataSource = dt
 
                 adp.Dispose()
@@ -700,7 +700,7 @@ Public Class frmSearch
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@cate", ComboBox1.Text)
             Call Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt
             adp.Dispose()
             Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
@@ -847,7 +847,7 @@ Public Class frmSearch
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@cate", ComboBox1.Text)
             Call Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
 
             DataGridView1.DataSource = dt
 
@@ -1059,7 +1059,7 @@ Public Class frmSearch
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@batch", ComboBox2.Text)
             Call Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt
             adp.Dispose()
             cn.Close()
@@ -1189,7 +1189,7 @@ Public Class frmSearch
             adp.SelectCommand.Parameters.AddWithValue("@qty", TextBox3.Text)
             Call Connection()
             dt.Clear()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             Dim column2 = CType(DataGridView1.Columns("Pic"), DataGridViewImageColumn)
             column2.ImageLayout = DataGridViewImageCellLayout.Zoom

@@ -15,7 +15,7 @@ Public Class frmSrNo
 
             condb.adp = New SqlDataAdapter(sqlstr, condb.cn)
             Call condb.Connection()
-            condb.adp.Fill(dt).ToString()
+            condb.adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             If CheckBox1.CheckState = CheckState.Checked Then
                 ' Columns are regenerated on every bind, so the header is renamed after setting
@@ -58,7 +58,7 @@ Public Class frmSrNo
             ' not only today's, and % or _ typed by the user act as wildcards.
             condb.adp.SelectCommand.Parameters.AddWithValue("@search", "%" & TextBox1.Text & "%")
             Call condb.Connection()
-            condb.adp.Fill(dt).ToString()
+            condb.adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             If CheckBox1.CheckState = CheckState.Checked Then
                 DataGridView1.Columns(2).HeaderText = "Sr#/IME#"

@@ -8,7 +8,7 @@ Public Class frm_Sr_MNo
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@code", lblcode.Text)
             Call Connection()
-            adp.Fill(dt).ToString()
+            adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
             DataGridView1.Columns(0).HeaderText = "Serial No / IME No"
             adp.Dispose()
