@@ -607,9 +607,9 @@ Partial Public Class FrmReports
                 addata.ucounter = dr("Counter").ToString
                 srlist.Add(addata)
                 ' The recovered amount goes in column 4 (the pTotal position) and B_No in column 6
-                ' (the date column, which is formatted as a date). The date goes in column 8 and
-                ' the counter in column 9.
-                DataGridView1.Rows.Add(srow, addata.billno, 0, 0, addata.stotal, 0, addata.sstatus, addata.client, addata.sdate, addata.ucounter)
+                ' (the date column, which is formatted as a date). The date goes in column 8, as text in
+                ' the date column's format, and the counter in column 9.
+                DataGridView1.Rows.Add(srow, addata.billno, 0, 0, addata.stotal, 0, addata.sstatus, addata.client, Format(addata.sdate, "dd MMM yyyy"), addata.ucounter)
             End While
             cmd.Dispose()
             dr.Close()
@@ -695,7 +695,7 @@ Partial Public Class FrmReports
                 srlist.Add(addata)
                 ' Unlike section 6, the last grid column shows Client_Status (sremarks) here, not
                 ' the counter.
-                DataGridView1.Rows.Add(srow, addata.billno, 0, 0, addata.stotal, 0, addata.sstatus, addata.client, addata.sdate, addata.sremarks)
+                DataGridView1.Rows.Add(srow, addata.billno, 0, 0, addata.stotal, 0, addata.sstatus, addata.client, Format(addata.sdate, "dd MMM yyyy"), addata.sremarks)
             End While
             cmd.Dispose()
             dr.Close()
