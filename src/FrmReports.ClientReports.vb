@@ -18,20 +18,19 @@ Partial Public Class FrmReports
                 ' When no client is selected, every client row in the range is listed except rows
                 ' whose Client_Name is '-'.
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name <>'-'"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Client_Name <>'-'"
                 Else
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Client_Name = @client"
                 End If
             Else
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name <>'-'"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Client_Name <>'-'"
                 Else
-                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
+                    sqlstr = "Select [Client_Name],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Client_Name = @client"
                 End If
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            Add_date_params(adp.SelectCommand)
             adp.SelectCommand.Parameters.AddWithValue("@client", ComboBox3.Text)
             Connection()
             dt.Clear()
@@ -114,10 +113,9 @@ Partial Public Class FrmReports
                     tt = False
                     ' lblclient shows the client currently being checked.
                     lblclient.Text = addat.client
-                    sqlstr = "Select Distinct(Client_Name) from [Sales_rec] where Sale_Date Between @d1 and @d2 and Client_Name = @client"
+                    sqlstr = "Select Distinct(Client_Name) from [Sales_rec] where Sale_Date Between @FromDate and @ToDate and Client_Name = @client"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-                    cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+                    Add_date_params(cmd)
                     cmd.Parameters.AddWithValue("@client", addat.client)
                     dr = cmd.ExecuteReader
                     dr.Read()
@@ -170,10 +168,9 @@ Partial Public Class FrmReports
                 For Each addat As ssreport In srlist
                     tt = False
                     lblclient.Text = addat.client
-                    sqlstr = "Select Distinct(Client_Name),[Sale_Date] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Client_Name = @client Order by Sale_Date DESC"
+                    sqlstr = "Select Distinct(Client_Name),[Sale_Date] from [Sales_rec] where Sale_Date Between @FromDate and @ToDate and Client_Name = @client Order by Sale_Date DESC"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-                    cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+                    Add_date_params(cmd)
                     cmd.Parameters.AddWithValue("@client", addat.client)
                     dr = cmd.ExecuteReader
                     dr.Read()

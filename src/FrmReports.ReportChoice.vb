@@ -270,13 +270,12 @@ Partial Public Class FrmReports
                 ' above zero are included. Value.Date drops the time and Between includes
                 ' both ends, so the range runs from midnight of the first date to midnight of the
                 ' last.
-                sqlstr = "Select [Client_Name],[Status],[B_No],[sTotal]-[sGST],[Adv_Tax],[sGST],[sTotal],[Sale_Date] from [Sales_rec] where Sale_Date Between @d1 and @d2 and sGST >0"
+                sqlstr = "Select [Client_Name],[Status],[B_No],[sTotal]-[sGST],[Adv_Tax],[sGST],[sTotal],[Sale_Date] from [Sales_rec] where Sale_Date Between @FromDate and @ToDate and sGST >0"
             Else
-                sqlstr = "Select [Client_Name],[Status],[B_No],[sTotal]-[sGST],[Adv_Tax],[sGST],[sTotal],[Sale_Date] from [Sales_rec] where Sale_Date Between @d1 and @d2 and Client_Name = @client and sGST >0"
+                sqlstr = "Select [Client_Name],[Status],[B_No],[sTotal]-[sGST],[Adv_Tax],[sGST],[sTotal],[Sale_Date] from [Sales_rec] where Sale_Date Between @FromDate and @ToDate and Client_Name = @client and sGST >0"
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            Add_date_params(adp.SelectCommand)
             ' The parameter is added for both queries, but only the single-client query references
             ' @client.
             adp.SelectCommand.Parameters.AddWithValue("@client", ComboBox2.Text)

@@ -14,23 +14,22 @@ Partial Public Class FrmReports
             ' possible.
             If uuser = "admin" Then
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate"
 
                 Else
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman = @salesman"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman = @salesman"
 
                 End If
             Else
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate"
 
                 Else
-                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman = @salesman"
+                    sqlstr = "Select [Salesman],[Commission],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],([sTotal])-([pTotal]),[Sale_Date],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman = @salesman"
                 End If
             End If
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            Add_date_params(adp.SelectCommand)
             ' The parameter is added in every case, so the same adapter setup serves the queries
             ' with and without a salesman filter.
             adp.SelectCommand.Parameters.AddWithValue("@salesman", ComboBox3.Text)

@@ -25,13 +25,12 @@ Partial Public Class FrmReports
             ' The category only narrows which products are listed. The sums inserted below filter
             ' by date, salesman and product alone.
             If ComboBox3.SelectedIndex = -1 Then
-                sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman =@Salesman"
+                sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman =@Salesman"
             ElseIf ComboBox3.SelectedIndex > -1 Then
-                sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman =@Salesman and Category =@Category"
+                sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman =@Salesman and Category =@Category"
             End If
             cmd = New SqlCommand(sqlstr, cn)
-            cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-            cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            Add_date_params(cmd)
             cmd.Parameters.AddWithValue("@Salesman", ComboBox2.Text)
             If ComboBox3.SelectedIndex > -1 Then cmd.Parameters.AddWithValue("@Category", ComboBox3.Text)
             dr = cmd.ExecuteReader
@@ -53,18 +52,17 @@ Partial Public Class FrmReports
                     ' Sum(pTotal). For example, sTotal 1000 and pTotal 800 give 908.9 - 800 =
                     ' 108.9.
                     sqlstr = "Insert into[Print] ([Product],[Schem],[Qty],[Discount],[GST],[Total],[Paid],[C_Bal],[Counter])" &
-                        "Select @Product,sum([Schem]) As SumSchem,sum([Qty]),sum([Discount]) As SumDiscount,sum([GST]),sum([sTotal]) As SumsTotal,Sum([sTotal])*0.9089-Sum([pTotal]),Sum([Commission]) As SumCommission,@Counter from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman =@Salesman and Product =@Product"
+                        "Select @Product,sum([Schem]) As SumSchem,sum([Qty]),sum([Discount]) As SumDiscount,sum([GST]),sum([sTotal]) As SumsTotal,Sum([sTotal])*0.9089-Sum([pTotal]),Sum([Commission]) As SumCommission,@Counter from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman =@Salesman and Product =@Product"
 
                 Else
                     ' Without tax adjustment, Paid holds the plain margin. For example, 1000 - 800
                     ' = 200.
                     sqlstr = "Insert into[Print] ([Product],[Schem],[Qty],[Discount],[GST],[Total],[Paid],[C_Bal],[Counter])" &
-                       "Select @Product,sum([Schem]) As SumSchem,sum([Qty]),sum([Discount]) As SumDiscount,sum([GST]),sum([sTotal]) As SumsTotal,Sum([sTotal])-Sum([pTotal]),Sum([Commission]) As SumCommission,@Counter from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Salesman =@Salesman and Product =@Product"
+                       "Select @Product,sum([Schem]) As SumSchem,sum([Qty]),sum([Discount]) As SumDiscount,sum([GST]),sum([sTotal]) As SumsTotal,Sum([sTotal])-Sum([pTotal]),Sum([Commission]) As SumCommission,@Counter from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Salesman =@Salesman and Product =@Product"
 
                 End If
                 cmd = New SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-                cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+                Add_date_params(cmd)
                 cmd.Parameters.AddWithValue("@Product", item.proname)
                 cmd.Parameters.AddWithValue("@Counter", ComboBox1.Text)
                 cmd.Parameters.AddWithValue("@Salesman", ComboBox2.Text)
@@ -110,22 +108,21 @@ Partial Public Class FrmReports
             ' so the date is column 10 or 9 and the amount is cell 9 or 8.
             If uuser = "admin" Then
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
+                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate"
                 Else
-                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Supplier =@Supplier"
+                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[pTotal],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Supplier =@Supplier"
                 End If
             Else
                 If ComboBox3.SelectedIndex = -1 Then
-                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2"
+                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate"
                 Else
-                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Supplier =@Supplier"
+                    sqlstr = "Select [Supplier],[B_No],[Product],[Category],[Qty],[Discount],[R_Price],[GST],[sTotal],[Sale_Date],[Counter] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Supplier =@Supplier"
                 End If
             End If
 
 
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            Add_date_params(adp.SelectCommand)
             ' The parameter is added only when a supplier is selected, matching the queries that
             ' use @Supplier.
             If ComboBox3.SelectedIndex <> -1 Then adp.SelectCommand.Parameters.AddWithValue("@Supplier", ComboBox3.Text)

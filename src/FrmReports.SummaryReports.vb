@@ -29,8 +29,8 @@ Partial Public Class FrmReports
         For rows As Integer = 0 To ComboBox2.Items.Count - 1
             sname = ComboBox2.Items(rows).ToString
             ' Between includes both end dates. The dates are sent as date values.
-            sqlstr = "Select Sum([Qty]) as SumQty,Sum([sTotal]) As SumsTotal From [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name =@cname and Category =@cate"
-                cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date) : cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
+            sqlstr = "Select Sum([Qty]) as SumQty,Sum([sTotal]) As SumsTotal From [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Client_Name =@cname and Category =@cate"
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : Add_date_params(cmd)
                 cmd.Parameters.AddWithValue("@cname", sname) : cmd.Parameters.AddWithValue("@cate", ComboBox3.Text)
                 dr = cmd.ExecuteReader
                 While dr.Read
@@ -105,8 +105,8 @@ Partial Public Class FrmReports
             If DataGridView1.Rows.Count > 0 Then DataGridView1.Columns.Clear()
             Me.Cursor = Cursors.WaitCursor
             ' Raw-Product lines are left out when picking products.
-            sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Category <>'Raw-Product'"
-                cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date) : cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date) : dr = cmd.ExecuteReader
+            sqlstr = "Select Distinct [Product] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Category <>'Raw-Product'"
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : Add_date_params(cmd) : dr = cmd.ExecuteReader
                 srlist.Clear()
                 While dr.Read
                     addata = New ssreport
@@ -118,9 +118,9 @@ Partial Public Class FrmReports
                 For Each dr As ssreport In srlist
                     ' INSERT ... SELECT with aggregates adds exactly one row per product. The sums
                     ' match on product name and date only, not category.
-                    sqlstr = "Insert into[Print] ([Product],[Schem],[Qty],[Discount],[GST],[Total])" & "Select @pname,sum([Schem]),sum([Qty]),sum([Discount]),sum([GST]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between @d1 and @d2"
+                    sqlstr = "Insert into[Print] ([Product],[Schem],[Qty],[Discount],[GST],[Total])" & "Select @pname,sum([Schem]),sum([Qty]),sum([Discount]),sum([GST]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between @FromDate and @ToDate"
 
-                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date) : cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
+                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : Add_date_params(cmd) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
                 Next
 
                 sqlstr = "Select [Product],[Schem],[Qty],[Discount],[GST],[Total] from [Print]"
@@ -164,8 +164,8 @@ Partial Public Class FrmReports
             ' Distinct is taken over the pair of product and code. A product sold under two codes
             ' gives two rows, and each row carries that product's full totals, because the insert
             ' below filters by name only.
-            sqlstr = "Select Distinct[Product],[Code] from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Category ='Raw-Product'"
-                cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date) : cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date) : dr = cmd.ExecuteReader
+            sqlstr = "Select Distinct[Product],[Code] from [Sales_Detail] where Sale_Date Between @FromDate and @ToDate and Category ='Raw-Product'"
+                cmd = New SqlClient.SqlCommand(sqlstr, cn) : Add_date_params(cmd) : dr = cmd.ExecuteReader
                 srlist.Clear()
                 While dr.Read
                     addata = New ssreport
@@ -178,9 +178,9 @@ Partial Public Class FrmReports
                 For Each dr As ssreport In srlist
                     ' Only rows whose category is Raw-Product chose the products here. The sums
                     ' match on product name and date only.
-                    sqlstr = "Insert into[Print] ([BCode],[Product],[Qty],[Total])" & "Select @bcode,@pname,sum([Qty]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between @d1 and @d2"
+                    sqlstr = "Insert into[Print] ([BCode],[Product],[Qty],[Total])" & "Select @bcode,@pname,sum([Qty]),sum([sTotal]) from [Sales_Detail] where Product =@pname and Sale_Date Between @FromDate and @ToDate"
 
-                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : cmd.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date) : cmd.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date) : cmd.Parameters.AddWithValue("@bcode", dr.billno) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
+                    cmd = New SqlClient.SqlCommand(sqlstr, cn) : Add_date_params(cmd) : cmd.Parameters.AddWithValue("@bcode", dr.billno) : cmd.Parameters.AddWithValue("@pname", dr.proname) : cmd.ExecuteNonQuery() : cmd.Dispose()
                 Next
 
                 ' Columns are indexed from here on as 0 BCode, 1 Product, 2 Qty, 3 Total.

@@ -70,9 +70,7 @@ Partial Public Class FrmReports
                 Dim ds As New DataTable
                 sqlstr = "Select [ID],[Business],[Credit],[Debit],[Balance],[B_No],[Client_Status],[Date],[Cash_Status] from [Customer_acc] where Date Between @FromDate and @ToDate and ID=@ID and Business =@Business"
                 cmd = New SqlCommand(sqlstr, cn)
-                ' Dates are sent as date values with no time part.
-                cmd.Parameters.AddWithValue("@FromDate", DateTimePicker1.Value.Date)
-                cmd.Parameters.AddWithValue("@ToDate", DateTimePicker2.Value.Date)
+                Add_date_params(cmd)
                 ' A null cell becomes an empty string so the parameter always has a value.
                 cmd.Parameters.AddWithValue("@ID", If(client_code, String.Empty))
                 cmd.Parameters.AddWithValue("@Business", If(client_name, String.Empty))
