@@ -205,11 +205,10 @@ Partial Public Class FrmPOS
                 Me.lblgst.Text = "0"
             End If
             Me.lbldisc.Text = Format(IIf(IsDBNull(dr(2)) = True, 0, dr(2)), "0")
-            ' These values have no DBNull check. For a bill with no rows, Sum(Qty) is null, the
-            ' assignment throws, and the catch still appends the blank entry row.
-            Me.lbltqty.Text = dr(3)
+            ' A bill with no rows gives null sums here too. These are shown as 0.
+            Me.lbltqty.Text = IIf(IsDBNull(dr(3)) = True, 0, dr(3))
             Me.lblnqty.Text = dr(4)
-            ToolStripTCA.Text = dr(5)
+            ToolStripTCA.Text = IIf(IsDBNull(dr(5)) = True, 0, dr(5))
 
             ' The pTotal and CA figures are shown only when the main form's status label reads
             ' "None".
