@@ -252,16 +252,25 @@ Partial Public Class FrmPOS
             cmd.Parameters.AddWithValue("@business", If(clt_name, String.Empty))
             Connection()
             dr = cmd.ExecuteReader
-            ' Only the first matching customer is shown. With no match, reading ID fails and the
-            ' labels keep their earlier values.
-            dr.Read()
-            lblid.Text = dr("ID")
-            lblCName.Text = dr("Client").ToString
-            lblcadd.Text = dr("Address").ToString
-            lblarea.Text = dr("Area").ToString
-            lblcmob.Text = dr("Contact").ToString
-            lblcntn.Text = dr("NTN").ToString
-            lblcbal.Text = dr("Current_Bal").ToString
+            ' Only the first matching customer is shown. With no match the labels are cleared,
+            ' so an earlier customer's ID and balance do not stay on this bill.
+            If dr.Read() Then
+                lblid.Text = dr("ID")
+                lblCName.Text = dr("Client").ToString
+                lblcadd.Text = dr("Address").ToString
+                lblarea.Text = dr("Area").ToString
+                lblcmob.Text = dr("Contact").ToString
+                lblcntn.Text = dr("NTN").ToString
+                lblcbal.Text = dr("Current_Bal").ToString
+            Else
+                lblid.Text = "-"
+                lblCName.Text = "-"
+                lblcadd.Text = "-"
+                lblarea.Text = "-"
+                lblcmob.Text = "-"
+                lblcntn.Text = "-"
+                lblcbal.Text = "0"
+            End If
             dr.Close()
             cmd.Dispose()
             cn.Close()
