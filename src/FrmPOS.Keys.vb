@@ -184,7 +184,7 @@ Partial Public Class FrmPOS
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim gate As gatepass
-        If "d88" <> InputBox("Entter Refund Code", "pellaBex.Net") Then
+        If My.MySettings.Default.RefundCode <> InputBox("Entter Refund Code", "pellaBex.Net") Then
             MsgBox("Enter correct refund code", MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
             Exit Sub
         End If

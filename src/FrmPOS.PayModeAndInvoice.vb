@@ -268,7 +268,7 @@ Partial Public Class FrmPOS
                 ' Edit_bill right.
                 If counter.ToString <> "None" Then
                     str = InputBox("Enter Bill Edit Code", "Edit Bill Security Code")
-                    If str.ToString <> "eb88" Then
+                    If str.ToString <> My.MySettings.Default.EditBillCode Then
                         MsgBox("Incorrect edit bill code", MsgBoxStyle.Critical)
                         Return
                     End If

@@ -26,5 +26,23 @@ Namespace My
                 Return CType(Me("posdbaseConnectionString1"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("d88")>  _
+        Public ReadOnly Property RefundCode() As String
+            Get
+                Return CType(Me("RefundCode"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("eb88")>  _
+        Public ReadOnly Property EditBillCode() As String
+            Get
+                Return CType(Me("EditBillCode"),String)
+            End Get
+        End Property
     End Class
 End Namespace
