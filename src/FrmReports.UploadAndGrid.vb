@@ -64,9 +64,9 @@ Partial Public Class FrmReports
             ' row's cells.
             Dim client_code As String = DataGridView1.CurrentRow.Cells(0).Value
             Dim client_name As String = DataGridView1.CurrentRow.Cells(1).Value
-            DataGridView1.CancelEdit()
-            DataGridView1.Columns.Clear()
             If ComboBox2.Text = "Salesman Wise Client Report" Then
+                DataGridView1.CancelEdit()
+                DataGridView1.Columns.Clear()
                 Dim ds As New DataTable
                 sqlstr = "Select [ID],[Business],[Credit],[Debit],[Balance],[B_No],[Client_Status],[Date],[Cash_Status] from [Customer_acc] where Date Between @FromDate and @ToDate and ID=@ID and Business =@Business"
                 cmd = New SqlCommand(sqlstr, cn)

@@ -80,6 +80,14 @@ Public Class ReportAndListMenusTests
         Assert.Equal(Format(Day, "dd MMM yyyy"), Shown("Md log", "Log Book Report", Nothing, "Date"))
         ' The total adds the Credit column, not the scheme report's third column.
         Ui(Sub() Assert.NotEqual("0", F.FrmReports.txtamount.Text))
+        ' A double-click on a row of a report other than the salesman's client report leaves it shown.
+        Ui(Sub()
+               Dim grid = F.FrmReports.DataGridView1
+               Dim row = Function() grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("Description").Value) = "Md log")
+               grid.CurrentCell = row().Cells(0)
+               GetType(DataGridView).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+               Assert.Equal(Format(Day, "dd MMM yyyy"), row().Cells("Date").FormattedValue)
+           End Sub)
         Ui(Sub() F.FrmReports.Close())
         Sql("Delete from [Cash_trans] where Description='Md log'")
     End Sub
