@@ -192,6 +192,7 @@ Partial Public Class frmPOSReceipt
             adp.SelectCommand.Parameters.AddWithValue("@user", tempuser)
             Connection()
             adp.Fill(myds)
+            ReportViewer1.LocalReport.DataSources.Clear()
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", myds.Tables(0)))
 
             ' The form is shown even after printing, unlike the receipt path, which closes.
