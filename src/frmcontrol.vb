@@ -143,11 +143,11 @@ Public Class frmcontrol
             FrmPOS.ToolStripcounter.Text = lblcounter.Text
             FrmPOS.ToolStripuser.Text = lbluser.Text
             FrmPOS.ToolStriplevel.Text = lbllevel.Text
-            ' The existence check and the default insert both use uuser, the logged-in user. The
-            ' updates below use lbllogin, the user picked in the list.
+            ' The existence check, the default insert and the updates below all use lbllogin, the
+            ' user picked in the list; the new row takes the level and counter shown for him.
             Dim sSql As String = "Select * from [POS_Setting] where User_Name =@user"
             cmd = New SqlCommand(sSql, cn)
-            cmd.Parameters.AddWithValue("@user", If(uuser, ""))
+            cmd.Parameters.AddWithValue("@user", lbllogin.Text)
             Connection()
             dr = cmd.ExecuteReader()
             If dr.Read() = False Then
@@ -169,9 +169,9 @@ Public Class frmcontrol
                     False & "','" & False & "','" & False & "'," & 0 & ",'" & False & "','" & False & "','" & False & "','" &
                     False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "')"
                 cmd = New SqlCommand(sSql, cn)
-                cmd.Parameters.AddWithValue("@user", If(uuser, ""))
-                cmd.Parameters.AddWithValue("@level", If(level, ""))
-                cmd.Parameters.AddWithValue("@counter", If(counter, ""))
+                cmd.Parameters.AddWithValue("@user", lbllogin.Text)
+                cmd.Parameters.AddWithValue("@level", lbllevel.Text)
+                cmd.Parameters.AddWithValue("@counter", lblcounter.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
             End If

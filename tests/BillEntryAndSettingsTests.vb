@@ -184,9 +184,10 @@ Public Class BillEntryAndSettingsTests
     <Fact>
     Public Sub SettingsOfAUserWithoutARowAreSaved()
         Ui(Sub() F.Frmmain = Nothing)
-        Sql("Delete from [User] where User_Name='m2boss'")
-        Sql("Delete from [POS_Setting] where user_name='m2boss'")
+        Sql("Delete from [User] where User_Name in('m2boss','m2clerk')")
+        Sql("Delete from [POS_Setting] where user_name in('m2boss','m2clerk')")
         Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch],[POS],[Control],[Set_Rate],[Bill_Edit],[Refund],[Discount],[Add_Pro],[Del_Pro],[Edit_Pro],[List_View],[Client],[Supplier],[Account],[User_Settings],[Barcode],[Stock],[Options],[Reports]) Values('m2boss','m2boss','m2','Administrator','None','Mends Boss','Main',1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1)")
+        Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch]) Values('m2clerk','m2clerk','m2','Salesman','C2','Mends Clerk','Main')")
         Try
             OpenPOS("m2boss", "m2")
             Messages.Clear()
@@ -202,9 +203,23 @@ Public Class BillEntryAndSettingsTests
             OnDialog = Nothing
             Assert.Contains("User Settings update successfully", Messages)
             Assert.Equal(21, CInt(Sql("Select Scale_Code from [POS_Setting] where user_name='m2boss'")))
+            ' The administrator picks another user without a row in the list and saves his settings.
+            OnDialog = Sub(control)
+                           Dim settings = CType(control, frmcontrol)
+                           settings.ListBox1.SelectedItem = "m2clerk"
+                           GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.ListBox1, {EventArgs.Empty})
+                           settings.TextBox1.Text = "22"
+                           settings.BeginInvoke(New MethodInvoker(Sub()
+                                                                      settings.Button1.PerformClick()
+                                                                      settings.Close()
+                                                                  End Sub))
+                       End Sub
+            Ui(Sub() F.FrmPOS.Button3.PerformClick())
+            OnDialog = Nothing
+            Assert.Equal("22|C2", Sql("Select Scale_Code from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select Counter from [POS_Setting] where user_name='m2clerk'"))
         Finally
-            Sql("Delete from [User] where User_Name='m2boss'")
-            Sql("Delete from [POS_Setting] where user_name='m2boss'")
+            Sql("Delete from [User] where User_Name in('m2boss','m2clerk')")
+            Sql("Delete from [POS_Setting] where user_name in('m2boss','m2clerk')")
             Ui(Sub() F.Frmmain = Nothing)
         End Try
     End Sub
