@@ -978,6 +978,9 @@ Public Class frmSearch
             ' (Product through Qty5) and @p18 takes cell 18, the SN key. Any change to the column
             ' order of the SELECT statements in this form must keep this mapping.
             sqlstr = "Update [Product] Set[Product]=@p1,[Description]=@p2,[Category]=@p3,[Batch_No]=@p4,[QTY]=@p5,[Ol_Wr]=@p6,[Schem]=@p7,[Q_W]=@p8,[Discount]=@p9,[Sale_GST]=@p10,[S_Price]=@p11,[R_Price]=@p12,[w_price]=@p13,[PCTCode]=@p14,[Code]=@p15,[Qty4]=@p16,[Qty5]=@p17 where SN =@p18"
+            ' A grid loaded with [S_Price]*0 (non-administrators, batch search) shows 0 for every
+            ' cost in cell 11, so the stored S_Price is then left as it is.
+            If DataGridView1.Columns(11).DataPropertyName <> "S_Price" Then sqlstr = sqlstr.Replace("[S_Price]=@p11,", "")
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
             ' Cell 0 (Bcode) is never written here. Cell 10 is handled on its own because the grid
             ' holds Sale_GST already divided by 100.

@@ -250,4 +250,27 @@ Public Class StockFormsTests
            End Sub)
         Sql("Delete from [Sales_rec] where B_No='SRN-T1'")
     End Sub
+
+    ''' <summary>Product > Preview, a batch search (its cost column shows [S_Price]*0), then an edit of the sale
+    ''' price cell: the stored cost stays.</summary>
+    <Fact>
+    Public Sub EditAfterABatchSearchKeepsTheCost()
+        Sql("Delete from [Product] where BCode='UPX1'")
+        Sql("Insert into [Product]([BCode],[Product],[Category],[Batch_No],[S_Price],[R_Price],[w_Price],[Qty],[Sale_GST],[Discount],[Q_W],[Schem]) Values('UPX1','Upx Cup','PT','UpxBatch',60,100,90,10,0,0,'Nos',0)")
+        LogIn()
+        OnDialog = Sub(box)
+                       Dim grid = F.frmSearch.DataGridView1
+                       F.frmSearch.ComboBox2.SelectedItem = "UpxBatch"
+                       grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "UPX1").Cells(12)
+                       GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellMouseEventArgs(12, grid.CurrentCell.RowIndex, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))})
+                       grid.BeginEdit(True)
+                       grid.EditingControl.Text = "120"
+                       grid.EndEdit()
+                       box.Close()
+                   End Sub
+        Ui(Sub() F.Frmmain.PreviewToolStripMenuItem.PerformClick())
+        Assert.Equal("60|120", CDbl(Sql("Select [S_Price] from [Product] where BCode='UPX1'")) & "|" & CDbl(Sql("Select [R_Price] from [Product] where BCode='UPX1'")))
+        Sql("Delete from [Product] where BCode='UPX1'")
+    End Sub
+
 End Class
