@@ -372,7 +372,7 @@ Public Class frmSearch
     Public Sub Gencode_cust()
         Try
             ' The InputBox text is converted to Long here. Empty or non-numeric input throws, and
-            ' gen_barcode keeps the value it had before.
+            ' the Catch passes the error on, so the caller does not save a barcode.
             gen_barcode = InputBox("Enter Product code in 4 digits", "Code")
 
             Dim sql As String = "Select [bcode] from  [Product] where bcode =@code"
@@ -390,7 +390,7 @@ Public Class frmSearch
             dr.Close()
             cn.Close()
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Public Sub Gencode()

@@ -273,4 +273,25 @@ Public Class StockFormsTests
         Sql("Delete from [Product] where BCode='UPX1'")
     End Sub
 
+    ''' <summary>Product > Preview, Generate barcode, Yes to a code of one's own, and the code box left empty:
+    ''' the product keeps its barcode.</summary>
+    <Fact>
+    Public Sub CustomBarcodeLeftEmptyKeepsTheCode()
+        Sql("Delete from [Product] where BCode in('GBX1','0')")
+        Sql("Insert into [Product]([BCode],[Product],[Category],[Qty]) Values('GBX1','Gbx Jar','GbxCat',5)")
+        LogIn()
+        OnDialog = Sub(box)
+                       Dim grid = F.frmSearch.DataGridView1
+                       grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "GBX1").Cells(1)
+                       box.BeginInvoke(Sub()
+                                           Replies.Enqueue(DialogResult.Yes)
+                                           Replies.Enqueue("")
+                                           F.frmSearch.ToolStripButton2.PerformClick()
+                                           box.Close()
+                                       End Sub)
+                   End Sub
+        Ui(Sub() F.Frmmain.PreviewToolStripMenuItem.PerformClick())
+        Assert.Equal("Gbx Jar", Sql("Select [Product] from [Product] where BCode='GBX1'"))
+        Sql("Delete from [Product] where BCode in('GBX1','0')")
+    End Sub
 End Class
