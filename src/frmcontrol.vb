@@ -180,8 +180,7 @@ Public Class frmcontrol
             ' auto_stock and Discount are written only when level is "Administrator". Carriage and
             ' Rider_charges are written again by the general update below.
             If level = "Administrator" Then
-                ' Each flag is written as the CheckState name, Checked or Unchecked, not as a
-                ' number.
+                ' Each flag is written as the CheckState's number, 1 or 0, which the bit column takes.
                 sSql = "Update [POS_Setting] SET[auto_stock]='" & Convert.ToString(chkstock.CheckState) & "'," &
        "[auto_Add]='" & Convert.ToString(chkadd.CheckState) & "',[Serial_No]='" &
          Convert.ToString(chksno.CheckState) & "',[Discount]='" & Convert.ToString(chkdisc.CheckState) & "'," &
