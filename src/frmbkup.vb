@@ -67,9 +67,11 @@ Public Class frmbkup
             Dim resvalue As String = ListBox2.Items.Item(ListBox2.SelectedIndex)
             Dim backupPath As String = String.Empty
             Dim DBName As String = "posdbase"
-            ' The pre-restore backup runs only while today's folder does not exist yet; once
-            ' Button1 has created it, no fresh backup is taken before restoring.
+            ' The pre-restore backup runs only while today's folder does not exist yet, and makes
+            ' it first; once Button1 or an earlier restore has created it, no fresh backup is taken
+            ' before restoring.
             If Not Directory.Exists(path & fdname) Then
+                Directory.CreateDirectory(path & fdname)
                 'backup database before restore
                 If System.IO.File.Exists("D:\pellaBex.Software\Data\posdbase.mdf") Then
                     backupPath = path & fdname & "\" & fname
