@@ -124,7 +124,8 @@ Public Class Frm_Import
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' A statement that raises an error is skipped and the next one runs, so one bad row does
-        ' not end the import.
+        ' not end the import. A Read that raises one in a loop's test would go on into the loop's
+        ' body for ever, so each loop over the old database first asks that cnn is open.
         On Error Resume Next
         ' Yes copies products only and keeps customers, suppliers, sales and cash records. No
         ' clears all ten tables first and copies everything.
@@ -231,7 +232,7 @@ Public Class Frm_Import
                 cmdd = New OleDbCommand(sqlstr, cnn)
                 Connection_old()
                 drr = cmdd.ExecuteReader
-                Do While drr.Read = True
+                Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
                     i += 1
                     lbltotal.Text = "Total Record:" & i & "/" & total
                     ' On this path total holds only the product count, so 40 of 200 items shows 40
@@ -292,7 +293,7 @@ Public Class Frm_Import
         cmdd = New OleDbCommand(sqlstr, cnn)
         Connection_old()
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             i += 1
             lbltotal.Text = "Total Record:" & i & "/" & total
             ' The counter i keeps running through the customer loop, and total holds products plus
@@ -323,7 +324,7 @@ Public Class Frm_Import
         cmdd = New OleDbCommand(sqlstr, cnn)
         Connection_old()
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
 
             sqlstr = "Insert into[Product_Cate] ([Code],[Category])Values(@p0,@p1)"
 
@@ -346,7 +347,7 @@ Public Class Frm_Import
         cmdd = New OleDbCommand(sqlstr, cnn)
         Connection_old()
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             i += 1
             lbltotal.Text = "Total Record:" & i & "/" & total
             pro_item = (i / total) * 100
@@ -370,7 +371,7 @@ Public Class Frm_Import
         ' cnn is still open from the customer read, so no reopen is needed. Closing it between the
         ' two readers would make ExecuteReader fail here.
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             sqlstr = "Insert Into[Customer_acc] ([ID],[Business],[Client],[Category],[Pre_Bal],[Credit],[Debit],[Balance],[Description],[Date],[Remarks],[Cash_Status],[B_No],[FBR_No],[Client_Status],[Counter])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15)"
 
             cmd = New SqlCommand(sqlstr, cn)
@@ -391,7 +392,7 @@ Public Class Frm_Import
         cmdd = New OleDbCommand(sqlstr, cnn)
         Connection_old()
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             sqlstr = "Insert Into[Supplier] ([ID],[Company],[Supplier_Name],[Region],[Area],[Address],[Fax_No],[Mob],[Tel_No],[Email],[NTN],[Current_Bal],[Last_Paid],[Date])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)"
             cmd = New SqlCommand(sqlstr, cn)
             AddValues(cmd, drr.Item("ID").ToString, drr.Item("Company").ToString, drr.Item("Supplier_Name").ToString, drr.Item("Region").ToString, Txt(drr.Item("Area")),
@@ -412,7 +413,7 @@ Public Class Frm_Import
         ' cnn is still open from the supplier read, so the ledger is read without reconnecting.
         cmdd = New OleDbCommand(sqlstr, cnn)
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             sqlstr = "Insert Into[Supplier_Acc] ([ID],[Company],[Supplier],[Pre_Bal],[Credit],[Debit],[Balance],[Date],[User_Name],[Invoice],[Cash_Status],[Remarks],[Counter])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)"
             cmd = New SqlCommand(sqlstr, cn)
             ' The old column User fills User_Name.
@@ -442,7 +443,7 @@ Public Class Frm_Import
 
         Dim prebal3, schm As New Double
 
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             ' IIf evaluates both arguments, which does no harm here since both only read the
             ' current row. Null Pre_Bal and Schm_GST become 0, while other null columns pass
             ' through as DBNull.
@@ -472,7 +473,7 @@ Public Class Frm_Import
 
         Dim schm1, refund, onl As Double
         Dim gstp As Integer
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             schm1 = IIf(IsDBNull(drr.Item("Schm_GST")), 0, drr.Item("Schm_GST"))
             refund = IIf(IsDBNull(drr.Item("Re_Amount")), 0, drr.Item("Re_Amount"))
             onl = IIf(IsDBNull(drr.Item("Online")), 0, drr.Item("Online"))
@@ -500,7 +501,7 @@ Public Class Frm_Import
         cmdd = New OleDbCommand(sqlstr, cnn)
         Connection_old()
         drr = cmdd.ExecuteReader
-        Do While drr.Read = True
+        Do While cnn.State = ConnectionState.Open AndAlso drr.Read = True
             sqlstr = "Insert Into[Cash_trans] ([Category],[Name],[Cash],[Description],[Credit],[Debit],[Date],[Cash_Status],[Remarks],[Counter])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9)"
 
             cmd = New SqlCommand(sqlstr, cn)
