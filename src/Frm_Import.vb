@@ -125,7 +125,8 @@ Public Class Frm_Import
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' A statement that raises an error is skipped and the next one runs, so one bad row does
         ' not end the import. A Read that raises one in a loop's test would go on into the loop's
-        ' body for ever, so each loop over the old database first asks that cnn is open.
+        ' body for ever, so each loop over the old database first asks that cnn is open. The full
+        ' import ends with the last such error in place of its success message.
         On Error Resume Next
         ' Yes copies products only and keeps customers, suppliers, sales and cash records. No
         ' clears all ten tables first and copies everything.
@@ -516,7 +517,11 @@ Public Class Frm_Import
         cn.Close()
         cnn.Close()
         Me.Cursor = Cursors.Default
-        MsgBox("Action has been successed", MsgBoxStyle.Information)
+        If Err.Number = 0 Then
+            MsgBox("Action has been successed", MsgBoxStyle.Information)
+        Else
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        End If
     End Sub
     Private Sub Frm_Import_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
