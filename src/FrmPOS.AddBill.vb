@@ -63,7 +63,7 @@ Partial Public Class FrmPOS
 
             sqlstr = "Select * from [Product] where BCode =@bcode"
             condb.cmd = New SqlCommand(sqlstr, condb.cn)
-            condb.cmd.Parameters.AddWithValue("@bcode", If(pbcode, ""))
+            condb.cmd.Parameters.AddWithValue("@bcode", If(stext, ""))
             condb.Connection()
             condb.dr = condb.cmd.ExecuteReader
             condb.dr.Read()

@@ -223,4 +223,20 @@ Public Class BillEntryAndSettingsTests
             Ui(Sub() F.Frmmain = Nothing)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub WeighedItemIsBilledByItsProductCode()
+        Sql("Update [POS_Setting] Set Scale=1, Scale_Code=21 where user_name=@u", "@u", AdminUser)
+        Sql("Delete from [Product] where BCode='2196010'")
+        Sql("Insert into [Product]([BCode],[Product],[Description],[Category],[S_Price],[R_Price],[w_Price],[Qty],[Qty1],[Sale_GST],[Discount],[Q_W],[Schem]) Values('2196010','Mends Rice','','PT',60,100,90,10,10,0,0,'Nos',0)")
+        Try
+            OpenPOS()
+            ' Scale prefix 21, product code 2196010, weight 01250 (1.25), check digit 7.
+            Type("2196010012507")
+            Assert.Equal(1.25, CDbl(Sql("Select Qty from [Temp_Bill] where Code='2196010'")))
+        Finally
+            Sql("Update [POS_Setting] Set Scale=0, Scale_Code=0 where user_name=@u", "@u", AdminUser)
+            Sql("Delete from [Product] where BCode='2196010'")
+        End Try
+    End Sub
 End Class
