@@ -101,7 +101,7 @@ Partial Public Class FrmPOS
                 End If
             Else
                 sname = condb.dr("Product").ToString
-                pgst = IIf(condb.gst, CDbl(condb.dr("Sale_GST")), 0)
+                pgst = IIf(condb.gst And Not IsDBNull(condb.dr("Sale_GST")), condb.dr("Sale_GST"), 0)
                 rprice = condb.dr("S_Price")
                 ' A price of 0 means the rate comes from the product: R_Price when rprice is set,
                 ' otherwise w_Price. org_rate remembers it for the discount cap.
@@ -242,7 +242,7 @@ Partial Public Class FrmPOS
                         ' refreshes the discount.
                         If condb.dr("R_Price") <> price Then
                             If condb.gst = True Then
-                                pgst = IIf(condb.gst, condb.dr("GSTp"), 0)
+                                pgst = IIf(condb.gst And Not IsDBNull(condb.dr("GSTp")), condb.dr("GSTp"), 0)
                                 If pgst < 10 Then
                                     ' Builds the tax multiplier as text: a GSTp of 5 gives "1.05"
                                     ' and 17 gives "1.17". This holds only for a whole-number

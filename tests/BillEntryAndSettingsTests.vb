@@ -239,4 +239,30 @@ Public Class BillEntryAndSettingsTests
             Sql("Delete from [Product] where BCode='2196010'")
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ProductWithoutAGstRateIsBilled()
+        For Each gstOn In {0, 1}
+            Sql("Update [POS_Setting] Set GST=@g where user_name=@u", "@g", gstOn, "@u", AdminUser)
+            Try
+                OpenPOS()
+                Sql("Update [Product] Set Sale_GST=NULL where BCode='9601'")
+                Type("9601")
+                Assert.Equal(1.0, CDbl(Sql("Select Qty from [Temp_Bill] where Code='9601'")))
+                If gstOn = 1 Then
+                    ' A new rate typed on the line.
+                    Ui(Sub()
+                           Dim g = F.FrmPOS.DataGridView1
+                           g.CurrentCell = g.Rows(0).Cells(3)
+                           g.BeginEdit(True)
+                           g.EditingControl.Text = "95"
+                           g.EndEdit()
+                       End Sub)
+                    Assert.Equal(95.0, CDbl(Sql("Select sTotal from [Temp_Bill] where Code='9601'")))
+                End If
+            Finally
+                Sql("Update [POS_Setting] Set GST=0 where user_name=@u", "@u", AdminUser)
+            End Try
+        Next
+    End Sub
 End Class
