@@ -217,7 +217,7 @@ Partial Public Class FrmPOS
                     ' up by one.
                     If IsDBNull(DataGridView1.Rows(DataGridView1.CurrentRow.Index).Cells(1).Value) Then
                         sqty = condb.dr("Qty") + 1
-                        rate_int = IIf(IsDBNull(condb.dr("w_price")), 0, condb.dr("w_Price"))
+                        rate_int = IIf(IsDBNull(condb.dr("Disc_Rate")), 0, condb.dr("Disc_Rate"))
                     Else
                         If condb.scale_code And plcount = condb.s_code Then
                             sqty = condb.scale_qty

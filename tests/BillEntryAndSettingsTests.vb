@@ -265,4 +265,20 @@ Public Class BillEntryAndSettingsTests
             End Try
         Next
     End Sub
+
+    <Fact>
+    Public Sub RepeatScanWithGstTaxesTheNetRateOnce()
+        Sql("Update [POS_Setting] Set GST=1 where user_name=@u", "@u", AdminUser)
+        Try
+            OpenPOS()
+            Sql("Update [Product] Set Sale_GST=10 where BCode='9601'")
+            Type("9601")
+            Type("9601")
+            ' The rate 90 holds 10% GST: 81.82 net and 8.18 tax a unit, for each of the two.
+            Assert.Equal(180.0, CDbl(Sql("Select sTotal from [Temp_Bill] where Code='9601'")), 1)
+            Assert.Equal(16.36, CDbl(Sql("Select GST from [Temp_Bill] where Code='9601'")), 2)
+        Finally
+            Sql("Update [POS_Setting] Set GST=0 where user_name=@u", "@u", AdminUser)
+        End Try
+    End Sub
 End Class
