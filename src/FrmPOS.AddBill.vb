@@ -153,7 +153,8 @@ Partial Public Class FrmPOS
                     rprice = condb.dr("S_Price")
                     pqty = IIf(IsDBNull(condb.dr("Qty")), 0, condb.dr("Qty"))
                     disc_percent = IIf(IsDBNull(condb.dr("DiscP")), 0, condb.dr("DiscP"))
-                    sdiscount = condb.dr("Discount")
+                    ' Per unit, as everywhere below: the stored Discount is the line's total.
+                    sdiscount = price * disc_percent / 100
                     cost_A_P = condb.dr("Description").ToString()
                     If price <> 0 Then
                         rate_int = condb.dr("Disc_Rate")

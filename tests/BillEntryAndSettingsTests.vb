@@ -281,4 +281,21 @@ Public Class BillEntryAndSettingsTests
             Sql("Update [POS_Setting] Set GST=0 where user_name=@u", "@u", AdminUser)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ThirdScanOfADiscountedItemKeepsItsDiscount()
+        Sql("Update [POS_Setting] Set Discount=1 where user_name=@u", "@u", AdminUser)
+        Try
+            OpenPOS()
+            Sql("Update [Product] Set Discount=10 where BCode='9601'")
+            For i = 1 To 3
+                Type("9601")
+            Next
+            ' 10% off 90 is 9 a unit.
+            Assert.Equal(27.0, CDbl(Sql("Select Discount from [Temp_Bill] where Code='9601'")))
+            Assert.Equal(243.0, CDbl(Sql("Select sTotal from [Temp_Bill] where Code='9601'")))
+        Finally
+            Sql("Update [POS_Setting] Set Discount=0 where user_name=@u", "@u", AdminUser)
+        End Try
+    End Sub
 End Class
