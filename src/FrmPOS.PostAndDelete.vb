@@ -201,13 +201,13 @@ Partial Public Class FrmPOS
                 cmd.CommandText = cmd.ExecuteNonQuery()
                 cmd.Dispose()
                 ' Turns a scanned barcode into the product code used for stock. With no product
-                ' row, reading the item throws before any stock change.
+                ' row, the grid code is kept.
                 sqlstr = "Select * from [Product] where Bcode =@code"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@code", qcode)
                 dr = cmd.ExecuteReader
                 dr.Read()
-                If IsDBNull(dr.Item("Code").ToString()) = False Then
+                If dr.HasRows AndAlso IsDBNull(dr.Item("Code").ToString()) = False Then
                     qcode = dr.Item("Code").ToString()
                 End If
                 ' Falls back to the grid code when the product has no code.

@@ -298,4 +298,20 @@ Public Class BillEntryAndSettingsTests
             Sql("Update [POS_Setting] Set Discount=0 where user_name=@u", "@u", AdminUser)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub LineOfAProductNoLongerListedIsDeleted()
+        OpenPOS()
+        Type("9601")
+        ' The product leaves the product list while its line is on the bill.
+        Sql("Delete from [Product] where BCode='9601'")
+        Replies.Enqueue(DialogResult.Yes)
+        Ui(Sub()
+               Dim g = F.FrmPOS.DataGridView1
+               g.CurrentCell = g.Rows(0).Cells(0)
+               F.FrmPOS.ToolStripButton7.PerformClick()
+               Assert.DoesNotContain("9601", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value)))
+           End Sub)
+        Assert.Null(Sql("Select Qty from [Temp_Bill] where Code='9601'"))
+    End Sub
 End Class
