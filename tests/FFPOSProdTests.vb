@@ -78,10 +78,14 @@ Public Class FFPOSProdTests
     <Fact>
     Public Sub KitchenTokenListsTheOrder()
         OpenFF()
-        Order("FFT Burger", "FFT Fries")
+        Order("FFT Burger")
+        Ui(Sub() F.FF_POS.Button2.PerformClick())
+        ' The token window stays open; the order grows and its token is called again.
+        Order("FFT Fries")
         Ui(Sub()
                F.FF_POS.Button2.PerformClick()
                Assert.EndsWith("Food_Token.rdlc", Receipt().ReportPath)
+               Assert.Single(Receipt().DataSources.Where(Function(s) s.Name = "DataSet1"))
                Assert.Equal(2, ReceiptRows())
            End Sub)
     End Sub

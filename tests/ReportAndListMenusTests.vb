@@ -163,31 +163,4 @@ Public Class ReportAndListMenusTests
         Assert.NotEmpty(CType(Sql("Select [Pic] from [Product] where BCode='MDS1'"), Byte()))
         Sql("Delete from [Product] where BCode='MDS1'")
     End Sub
-
-    <Fact>
-    Public Sub ASecondKitchenTokenListsTheOrderOnce()
-        LogIn()
-        Sql("Delete from [Temp_Bill] where [User]=@u or User_Name=@u", "@u", AdminUser)
-        Sql("Delete from [Product] where BCode like 'MKT%'")
-        Sql("Insert into [Product]([BCode],[Product],[Category],[R_Price],[Qty]) Values('MKT1','Mkt Tea','MKT',50,10),('MKT2','Mkt Cake','MKT',80,10)")
-        Ui(Sub()
-               F.Frmmain.Hide()
-               F.FF_POS.Show()
-               Dim order = Sub(name As String)
-                               F.FF_POS.txtsearch.Text = name
-                               GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(F.FF_POS.txtsearch, {New KeyPressEventArgs(Chr(13))})
-                           End Sub
-               order("Mkt Tea")
-               F.FF_POS.Button2.PerformClick()
-               ' The token window stays open; the order grows and its token is called again.
-               order("Mkt Cake")
-               F.FF_POS.Button2.PerformClick()
-               Dim report = CType(F.frmPOSReceipt.Controls.Find("ReportViewer1", True)(0), ReportViewer).LocalReport
-               Assert.Equal({2}, report.DataSources.Where(Function(s) s.Name = "DataSet1").Select(Function(s) If(TryCast(s.Value, DataTable)?.Rows.Count, -1)))
-               F.frmPOSReceipt.Hide()
-               F.FF_POS.Close()
-           End Sub)
-        Sql("Delete from [Temp_Bill] where [User]=@u or User_Name=@u", "@u", AdminUser)
-        Sql("Delete from [Product] where BCode like 'MKT%'")
-    End Sub
 End Class
