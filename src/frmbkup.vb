@@ -41,10 +41,12 @@ Public Class frmbkup
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
                 cn.Close()
+                lblbkpath.Text = backupPath
+                MsgBox("Database Backup has been Created Successfully!")
+                ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".bak")
+            Else
+                MsgBox("No backup was taken: the database file D:\pellaBex.Software\Data\posdbase.mdf is not on this computer.")
             End If
-            lblbkpath.Text = backupPath
-            MsgBox("Database Backup has been Created Successfully!")
-            ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".bak")
         Catch myerror As Exception
             MsgBox(myerror.Message)
         End Try
@@ -81,8 +83,8 @@ Public Class frmbkup
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
                     cn.Close()
+                    ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".Bak")
                 End If
-                ListBox1.Items.Add("\bk" + Format(Date.Now, "yyyy-M-d HH") + ".Bak")
             End If
 
 
