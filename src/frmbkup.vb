@@ -64,8 +64,7 @@ Public Class frmbkup
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'restore Dtabase
         Try
-            ' With nothing selected, SelectedIndex is -1 and this throws; the empty Catch below
-            ' means the click then does nothing.
+            ' With nothing selected, SelectedIndex is -1 and this throws; the Catch below shows it.
             Dim resvalue As String = ListBox2.Items.Item(ListBox2.SelectedIndex)
             Dim backupPath As String = String.Empty
             Dim DBName As String = "posdbase"
@@ -112,6 +111,15 @@ Public Class frmbkup
             cn.Close()
 
         Catch RestoreError As Exception
+            ' A failed restore must not leave the database to one user, nor cn in master.
+            Try
+                cmd = New SqlClient.SqlCommand("ALTER DATABASE [posdbase] SET MULTI_USER", cn)
+                Connection()
+                cmd.ExecuteNonQuery()
+            Catch
+            End Try
+            cn.Close()
+            MsgBox(RestoreError.Message)
         End Try
     End Sub
 
