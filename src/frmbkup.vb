@@ -9,7 +9,8 @@ Public Class frmbkup
     Private sqlstr As String
     ''' <summary>
     ''' Set once when the form is created, so every backup from this window targets the same file
-    ''' name; the hour is two digits, month and day are unpadded.
+    ''' name (Start Backup overwrites it WITH INIT, as RESTORE reads a file's first backup set);
+    ''' the hour is two digits, month and day are unpadded.
     ''' </summary>
     Private fname As String = "posdbase" & "-" & Format(Date.Now, "yyyy-M-d HH.bak")
     Private fdname As String = ("bk") + Format(Date.Now, "yyyy-M-d")
@@ -35,7 +36,7 @@ Public Class frmbkup
 
             If System.IO.File.Exists("D:\pellaBex.Software\Data\posdbase.mdf") Then
                 backupPath = path & fdname & "\" & fname
-                sqlstr = "BACKUP DATABASE [" & DBName & "] TO DISK='" & backupPath & "'"
+                sqlstr = "BACKUP DATABASE [" & DBName & "] TO DISK='" & backupPath & "' WITH INIT"
                 cmd = New SqlClient.SqlCommand(sqlstr, cn)
                 Connection()
                 cmd.ExecuteNonQuery()
