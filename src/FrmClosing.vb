@@ -36,7 +36,7 @@ Public Class FrmClosing
     Function Day_sum(ByVal sql As String) As Double
         cmd = New SqlCommand(sql, cn)
         cmd.Parameters.AddWithValue("@counter", lblcounter.Text)
-        cmd.Parameters.AddWithValue("@date", DateTimePicker2.Value.ToShortDateString)
+        cmd.Parameters.AddWithValue("@date", DateTimePicker2.Value.Date)
         Day_sum = Val(cmd.ExecuteScalar().ToString)
         cmd.Dispose()
     End Function
@@ -81,7 +81,7 @@ Public Class FrmClosing
             cmd.Parameters.AddWithValue("@easypaisa", Val(txteasypaisa.Text))
             cmd.Parameters.AddWithValue("@cash", Val(txthandcash.Text))
             cmd.Parameters.AddWithValue("@time", TimeOfDay.ToShortTimeString)
-            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
             cmd.Parameters.AddWithValue("@user", FrmPOS.ToolStripuser.Text)
             cmd.Parameters.AddWithValue("@counter", lblcounter.Text)
             Connection()

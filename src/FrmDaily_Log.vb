@@ -10,7 +10,7 @@ Public Class FrmDaily_Log
         Try
             sqlstr = "Select [Category],[Name],[Description],[Credit],[Remarks],[Counter] from [Cash_trans] where Date =@date"
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(dt)
             DataGridView1.DataSource = dt
@@ -35,7 +35,7 @@ Public Class FrmDaily_Log
             cmd.Parameters.AddWithValue("@Description", TextBox2.Text)
             cmd.Parameters.AddWithValue("@Credit", Val(TextBox3.Text))
             cmd.Parameters.AddWithValue("@Remarks", TextBox4.Text)
-            cmd.Parameters.AddWithValue("@Date", DateTimePicker1.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@Date", DateTimePicker1.Value.Date)
             cmd.Parameters.AddWithValue("@Counter", If(condb.counter, ""))
             Connection()
             cmd.ExecuteNonQuery()

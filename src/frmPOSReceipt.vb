@@ -141,10 +141,9 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Sales_rec] where counter =@counter and Sale_Date >=@date and Sale_Date <=@todate  Order by B_No, Counter"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
-            ' The date is sent as a string in the current culture's short date format, so matching
-            ' rows depends on the server reading that format the same way.
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
+            ' The dates are sent as date values.
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.Date)
             Connection()
             adp.Fill(dtr1)
             ' Clear removes the empty DataSet1 source added in the designer. The later sources are
@@ -160,8 +159,8 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Cash_trans] where counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.Date)
             adp.Fill(dtr2)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet2", dtr2.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -170,8 +169,8 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Customer_Acc] where Counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.Date)
             adp.Fill(dtr3)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet3", dtr3.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -180,8 +179,8 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Supplier_Acc] where Counter =@counter and Date >=@date and Date <=@todate"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@counter", FrmClosing.lblcounter.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker2.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@todate", FrmClosing.DateTimePicker3.Value.Date)
             adp.Fill(dtr4)
             ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet4", dtr4.Tables(0)))
             ReportViewer1.RefreshReport()
@@ -222,7 +221,7 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Sales_Detail] where User_name =@user and Sale_Date =@date"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@user", FrmPOS.ToolStripuser.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(tmp_rec)
 
@@ -263,7 +262,7 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select * from [Close_ac] where User_name =@user and Close_Date =@date"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@user", FrmPOS.ToolStripuser.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", FrmClosing.DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(tmp_rec)
 

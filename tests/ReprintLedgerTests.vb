@@ -121,6 +121,21 @@ Public Class ReprintLedgerTests
                F.frmPOSReceipt.Hide()
                F.FrmClosing.Close()
            End Sub)
+        ' On a day-first machine (en-GB) the close of 5 December totals that day's sale.
+        Sql("Insert into [Sales_rec]([B_No],[Sale_Date],[sTotal],[pTotal],[Payment_Mode],[Counter],[User_name],[Online]) Values('K3',@d,250,200,'Cash','C8','admin',0)", "@d", New Date(2026, 12, 5))
+        Ui(Sub()
+               Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+               Try
+                   F.FrmClosing.Show()
+                   F.FrmClosing.ComboBox1.SelectedItem = "C8"
+                   F.FrmClosing.DateTimePicker2.Value = New Date(2026, 12, 5)
+                   Assert.Equal("250", F.FrmClosing.TextBox1.Text)
+               Finally
+                   F.FrmClosing.Close()
+                   Threading.Thread.CurrentThread.CurrentCulture = culture
+               End Try
+           End Sub)
     End Sub
 
     <Fact>

@@ -66,6 +66,22 @@ Public Class StockFormsTests
                Assert.Equal(expenses, point.YValues(0))
                F.Frmmain.Hide()
            End Sub)
+        ' On a day-first machine (en-GB) an entry made for 5 December is stored on 5 December.
+        Ui(Sub()
+               Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+               Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+               Try
+                   F.FrmDaily_Log.Show()
+                   F.FrmDaily_Log.DateTimePicker1.Value = New Date(2026, 12, 5)
+                   F.FrmDaily_Log.TextBox2.Text = "StkT fuel"
+                   F.FrmDaily_Log.TextBox3.Text = "5"
+                   F.FrmDaily_Log.Button1.PerformClick()
+               Finally
+                   F.FrmDaily_Log.Close()
+                   Threading.Thread.CurrentThread.CurrentCulture = culture
+               End Try
+           End Sub)
+        Assert.Equal(New Date(2026, 12, 5), CDate(Sql("Select [Date] from [Cash_trans] where Description='StkT fuel' and Credit=5")))
         Sql("Delete from [Cash_trans] where Description='StkT fuel'")
     End Sub
 
