@@ -76,8 +76,8 @@ Public Class FrmClient_Supplier_Print
             sqlstr = "Select [Business],[Sub_Area],[Contact],[Bill_Date],[Credit],[Current_Bal],[Paid_Date],[Last_Paid]" & _
                     " from [Customer_Data] where Bill_Date >= @tdate and Bill_Date <= @tdate Order by Sub_Area"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            ' The date goes to the server as text from CStr.
-            adp.SelectCommand.Parameters.AddWithValue("@tdate", CStr(tdate))
+            ' The date goes to the server as a date value.
+            adp.SelectCommand.Parameters.AddWithValue("@tdate", tdate)
             Connection()
             adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
@@ -158,10 +158,9 @@ Public Class FrmClient_Supplier_Print
             ' Select * is used so the reader can read B_No, Cash_Status, Num and Date by name.
             sqlstr = "Select * from [Customer_acc] where Date Between @d1 and @d2 and Business =@client"
             cmd = New SqlClient.SqlCommand(sqlstr, cn)
-            ' ToShortDateString uses the current culture's pattern, and the server must convert
-            ' that text to a date. Between includes both end dates.
-            cmd.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+            ' Only the date part is sent, as a date value. Between includes both end dates.
+            cmd.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+            cmd.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
             Connection()
             dr = cmd.ExecuteReader
@@ -189,16 +188,16 @@ Public Class FrmClient_Supplier_Print
                 sqlstr = "Select [Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance],[Date],[B_No]" & _
                          " from [Customer_acc] where Date Between @d1 and @d2 and Business =@client Order by Num"
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
                 adp.Fill(ds)
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet1", ds.Tables(0)))
                 sqlstr = "Select [Code],[Product],[Qty],[R_Price],[sTotal],[B_No]" & _
                          " from [Sales_Detail] where Sale_Date Between @d1 and @d2 and Client_Name =@client Order by SN"
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
                 adp.Fill(ds1)
                 ReportViewer1.LocalReport.DataSources.Add(New ReportDataSource("DataSet2", ds1.Tables(0)))
@@ -206,8 +205,8 @@ Public Class FrmClient_Supplier_Print
                 sqlstr = "Select [Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance],[Date],[B_No]" & _
                    " from [Customer_acc] where Date Between @d1 and @d2 and Business =@client Order by Num"
                 adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+                adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+                adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
                 adp.SelectCommand.Parameters.AddWithValue("@client", frmClient_Legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
                 Connection()
                 adp.Fill(ds)
@@ -247,7 +246,7 @@ Public Class FrmClient_Supplier_Print
                 End If
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmReports.DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmReports.DateTimePicker1.Value.Date)
             ' @area is added in both cases; the "All" query simply does not reference it.
             adp.SelectCommand.Parameters.AddWithValue("@area", FrmReports.ComboBox3.Text)
             Connection()
@@ -384,8 +383,8 @@ Public Class FrmClient_Supplier_Print
             ' The same five parameters are added whichever branch built sqlstr, so any branch may
             ' use @d1, @d2, @status, @cat and @user by these names.
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
             adp.SelectCommand.Parameters.AddWithValue("@status", frmClient_Legder.ComboBox2.Text)
             adp.SelectCommand.Parameters.AddWithValue("@cat", frmClient_Legder.ComboBox1.Text)
             ' uuser becomes an empty string when it is Nothing. A SqlParameter whose Value is
@@ -427,8 +426,8 @@ Public Class FrmClient_Supplier_Print
                        " from [Customer_Acc] where Date Between @d1 and @d2 and Client_Status =@status Order by Business,Num"
             End If
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", frmClient_Legder.DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", frmClient_Legder.DateTimePicker2.Value.Date)
             adp.SelectCommand.Parameters.AddWithValue("@status", frmClient_Legder.ComboBox2.Text)
             Connection()
             adp.Fill(ds)
@@ -456,8 +455,8 @@ Public Class FrmClient_Supplier_Print
             ' ends included. They use the same layout as the full supplier list.
             sqlstr = "Select * from [Supplier] where Date Between @d1 and @d2 Order by Company"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmSupplier_legder.DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmSupplier_legder.DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.Date)
             Connection()
             adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()
@@ -546,8 +545,8 @@ Public Class FrmClient_Supplier_Print
             Dim ds As New DataSet
             sqlstr = "Select [Invoice],[Pre_Bal],[Credit],[Debit],[Balance],[Cash_Status],[Date] from [Supplier_acc] where Date Between @d1 and @d2 and Supplier=@supplier Order by Num"
             adp = New SqlClient.SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmSupplier_legder.DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", FrmSupplier_legder.DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", FrmSupplier_legder.DateTimePicker2.Value.Date)
             adp.SelectCommand.Parameters.AddWithValue("@supplier", FrmSupplier_legder.DataGridView1.CurrentRow.Cells(1).Value.ToString)
             Connection()
             adp.Fill(ds)

@@ -67,7 +67,7 @@ Public Class FrmCreate_Order
                     cmd.Parameters.AddWithValue("@qty", Val(row.Cells(5).Value.ToString))
                     cmd.Parameters.AddWithValue("@rate", Val(row.Cells(4).Value.ToString))
                     cmd.Parameters.AddWithValue("@total", Val(row.Cells(4).Value.ToString) * Val(row.Cells(5).Value.ToString))
-                    cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString)
+                    cmd.Parameters.AddWithValue("@date", Today.Date)
                     cmd.Parameters.AddWithValue("@man", If(uname, ""))
                     cmd.Parameters.AddWithValue("@order", lblorder_num.Text)
                     cmd.ExecuteNonQuery()

@@ -12,11 +12,11 @@ Public Class FrmReport_Preview
     ''' scheme amount limit FrmReports.Client_Sales_schem asked for.</summary>
     Public cnt_no, coupen_amount As String
     Private Sub FrmReport_Preview_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim d1 As String = FrmReports.DateTimePicker1.Value.ToShortDateString
-        Dim d2 As String = FrmReports.DateTimePicker2.Value.ToShortDateString
+        Dim d1 As Date = FrmReports.DateTimePicker1.Value.Date
+        Dim d2 As Date = FrmReports.DateTimePicker2.Value.Date
         If cw_rp Then
             Fill_report("Counter_Sales", cnt_no, "Select [B_No],[Client_Name],[Payment_Mode],[Discount],[sGST],[sTotal],[Paid],[Counter],[User_name] from [Sales_rec] where Sale_Date =@date and (@cnt ='All' or Counter =@cnt) Order by Counter, SN",
-                        "@date", Today.Date.ToShortDateString, "@cnt", cnt_no)
+                        "@date", Today.Date, "@cnt", cnt_no)
         ElseIf daily_log Then
             ' One day for "All"; with dlog_all the FrmReports date range, and its category unless "All".
             If dlog_all Then
@@ -27,7 +27,7 @@ Public Class FrmReport_Preview
             End If
         ElseIf ds_rpt Then
             Fill_report("Bill_Wise", Today.Date.ToShortDateString, "Select [B_No],[Code],[Product],[Qty],[R_Price],[Discount],[sTotal],[Client_Name],[Counter] from [Sales_Detail] where Sale_Date =@date Order by B_No, SN",
-                        "@date", Today.Date.ToShortDateString)
+                        "@date", Today.Date)
         ElseIf emp_list Then
             Fill_report("Employee_List", "Employees", "Select [Name],[FName],[CNIC],[Contact],[Address],[Designation_op],[Basic_Pay],[Level],[Counter] from [User] Order by Name")
         ElseIf stock_rpt Then

@@ -20,8 +20,8 @@ Public Class FrmSupplier_legder
         Try
             sqlstr = "Select [Num],[Supplier],[Company],[Invoice],[Date],[Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance] from [Supplier_Acc] where Date Between @d1 and @d2 Order by Num"
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             Connection()
             adp.Fill(dt)
             DataGridView1.DataSource = dt
@@ -41,8 +41,8 @@ Public Class FrmSupplier_legder
                      " from [Product_rec] where Supplier = @supplier and Date Between @d1 and @d2 Order by SN"
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@supplier", DataGridView1.CurrentRow.Cells(1).Value.ToString)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             Connection()
             adp.Fill(dt)
             DataGridView2.DataSource = dt

@@ -9,7 +9,7 @@ Public Class Frm_Summary
     Function Day_sum(ByVal sql As String, ByVal ucounter As String) As Double
         cmd = New SqlCommand(sql, cn)
         cmd.Parameters.AddWithValue("@counter", ucounter)
-        cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+        cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
         Day_sum = Val(cmd.ExecuteScalar().ToString)
         cmd.Dispose()
     End Function
@@ -17,7 +17,7 @@ Public Class Frm_Summary
         Try
             Dim dt As New DataTable
             adp = New SqlDataAdapter("Select Distinct [Counter] from [Sales_rec] where Sale_Date =@date", cn)
-            adp.SelectCommand.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(dt)
             cmd = New SqlCommand("Delete from [Summary]", cn)
@@ -34,7 +34,7 @@ Public Class Frm_Summary
                          " Select @counter,Count([B_No]),@cash,@credit,@net,@recovery,Sum([Online]),Sum([sTotal])-Sum([pTotal]),@expenses,@paid from [Sales_rec] where Counter =@counter and Sale_Date =@date"
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@counter", r(0).ToString)
-                cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+                cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
                 cmd.Parameters.AddWithValue("@cash", cash)
                 cmd.Parameters.AddWithValue("@credit", credit)
                 ' Cash in hand: cash sales and recoveries, less expenses and supplier payments.

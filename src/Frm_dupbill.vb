@@ -20,7 +20,7 @@ Public Class Frm_dupbill
             sqlstr = "Select [B_No],[Sale_Date],[Time],[Client_Name],[sTotal],[Payment_Mode],[Counter],[User_name],[Paid],[Change],[C_Bal],[Discount],[Adv_Tax],[FB_No],[Q_W],[C_Category],[Pre_Bal],[Status]," &
                      "(Select Max([Address]) from [Customer_Data] where [Business] = [Sales_rec].[Client_Name]) As Address from [Sales_rec] where Sale_Date = @sdate Order by SN"
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@sdate", DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(dt)
             DataGridView1.DataSource = dt

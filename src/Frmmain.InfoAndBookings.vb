@@ -267,8 +267,8 @@ Partial Public Class Frmmain
                 If Server_Status = "Cloud" Then
                     sqlstr = "Select Sum([total]) as Sumtotal from [online_booking] where Book_Date =@bookdate and Booker =@booker"
                     cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                    ' The date is sent as a short-date string in the current culture.
-                    cmd.Parameters.AddWithValue("@bookdate", Today.Date.ToShortDateString)
+                    ' The date is sent as a date value.
+                    cmd.Parameters.AddWithValue("@bookdate", Today.Date)
                     cmd.Parameters.AddWithValue("@booker", repts.clientname)
                     Connection()
                     dr = cmd.ExecuteReader
@@ -282,7 +282,7 @@ Partial Public Class Frmmain
                 Else
                     sqlstr = "Select Sum([total]) as Sumtotal from [online_booking] where Book_Date =@bookdate and Booker =@booker"
                     scmd = New SqlClient.SqlCommand(sqlstr, scn)
-                    scmd.Parameters.AddWithValue("@bookdate", Today.Date.ToShortDateString)
+                    scmd.Parameters.AddWithValue("@bookdate", Today.Date)
                     scmd.Parameters.AddWithValue("@booker", repts.clientname)
                     Sconnection()
                     sdr = scmd.ExecuteReader
@@ -333,7 +333,7 @@ Partial Public Class Frmmain
                 sqlstr = "Select Sum([sTotal]) as SumsTotal from [Sales_rec] where Sale_Date =@saledate" &
                     " and Payment_Mode ='Refund' and counter =@counter"
                 cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@saledate", Today.Date.ToShortDateString)
+                cmd.Parameters.AddWithValue("@saledate", Today.Date)
                 cmd.Parameters.AddWithValue("@counter", repts.client)
                 Connection()
                 dr = cmd.ExecuteReader
@@ -345,7 +345,7 @@ Partial Public Class Frmmain
                 sqlstr = "Select Sum([sTotal]) as SumsTotal from [Sales_rec] where Sale_Date =@saledate" &
                     " and Counter =@counter"
                 cmd = New SqlClient.SqlCommand(sqlstr, cn)
-                cmd.Parameters.AddWithValue("@saledate", Today.Date.ToShortDateString)
+                cmd.Parameters.AddWithValue("@saledate", Today.Date)
                 cmd.Parameters.AddWithValue("@counter", repts.client)
                 Connection()
                 dr = cmd.ExecuteReader

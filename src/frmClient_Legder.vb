@@ -40,8 +40,8 @@ Public Class frmClient_Legder
             sqlstr = "Select [Num],[Business],[Client],[Category],[Client_Status],[Date],[B_No],[Cash_Status],[Pre_Bal],[Credit],[Debit],[Balance] from [Customer_acc]" &
                      " where Date Between @d1 and @d2 and (@cat = '' or Category = @cat) and (@status = '' or Client_Status = @status) Order by Num"
             adp = New SqlDataAdapter(sqlstr, cn)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             adp.SelectCommand.Parameters.AddWithValue("@cat", ComboBox1.Text)
             adp.SelectCommand.Parameters.AddWithValue("@status", ComboBox2.Text)
             Connection()

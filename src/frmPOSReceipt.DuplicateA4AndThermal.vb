@@ -182,9 +182,8 @@ Partial Public Class frmPOSReceipt
             adp.SelectCommand.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
             ' @counter is always added; the admin query does not reference it.
             adp.SelectCommand.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
-            ' The date is sent as short-date text in the current culture, so SQL Server must be
-            ' able to read that format.
-            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.ToShortDateString)
+            ' The date is sent as a date value.
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.Date)
             Connection()
             adp.Fill(ds)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
@@ -323,7 +322,7 @@ Partial Public Class frmPOSReceipt
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
             adp.SelectCommand.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
-            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.Date)
             adp.Fill(ds)
             Me.ReportViewer1.LocalReport.DataSources.Clear()
             Me.ReportViewer1.LocalReport.DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet1", ds.Tables(0)))

@@ -182,9 +182,8 @@ Partial Public Class frmPOSReceipt
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
             adp.SelectCommand.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
-            ' Sale_Date is matched against the picker's date as a short-date string in the current
-            ' culture, so the match depends on how the server converts that text.
-            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.ToShortDateString)
+            ' Sale_Date is matched against the picker's date, sent as a date value.
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.Date)
             Call Connection()
             adp.Fill(ds11)
 
@@ -335,7 +334,7 @@ Partial Public Class frmPOSReceipt
             adp = New SqlDataAdapter(sqlstr, cn)
             adp.SelectCommand.Parameters.AddWithValue("@bno", If(dpbno, String.Empty))
             adp.SelectCommand.Parameters.AddWithValue("@counter", If(dpcounter, String.Empty))
-            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@sdate", Frm_dupbill.DateTimePicker1.Value.Date)
             Call Connection()
             adp.Fill(ds11)
 

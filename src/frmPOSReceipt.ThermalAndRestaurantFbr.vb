@@ -194,9 +194,8 @@ Partial Public Class frmPOSReceipt
             sqlstr = "Select [B_No],[Discount],[sGST],[pTotal],[sTotal],[Client_Name],[Counter] from [Sales_rec]" & _
                         " where Sale_Date = @saledate"
             adp = New SqlDataAdapter(sqlstr, cn)
-            ' The date goes in as text in this machine's short-date format. Whether rows match
-            ' depends on how that text compares with Sale_Date.
-            adp.SelectCommand.Parameters.AddWithValue("@saledate", Today.Date.ToShortDateString)
+            ' The date goes in as a date value.
+            adp.SelectCommand.Parameters.AddWithValue("@saledate", Today.Date)
             Connection()
             adp.Fill(ds)
             ReportViewer1.LocalReport.DataSources.Clear()

@@ -24,8 +24,8 @@ Public Class frm_Bank_Ledger
             Dim dt As New DataTable
             adp = New SqlDataAdapter("Select [Date],[Deposite],[Balance],[Cash_Status],[Remarks] from [Bank_Detail] where Account_No =@account and Date Between @d1 and @d2 Order by [Date]", cn)
             adp.SelectCommand.Parameters.AddWithValue("@account", ComboBox1.Text)
-            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.ToShortDateString)
-            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@d1", DateTimePicker1.Value.Date)
+            adp.SelectCommand.Parameters.AddWithValue("@d2", DateTimePicker2.Value.Date)
             Connection()
             adp.Fill(dt)
             DataGridView1.DataSource = dt

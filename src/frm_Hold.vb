@@ -9,7 +9,7 @@ Public Class frm_Hold
             Label1.Text = hold & "   " & hdate
             adp = New SqlDataAdapter("Select [BCode],[Product],[Qty],[Schem],[Discount],[R_Price],[sTotal] from [Bill_Hold] where User_name = @hold and [Date] = @date Order by SN", cn)
             adp.SelectCommand.Parameters.AddWithValue("@hold", hold & "")
-            adp.SelectCommand.Parameters.AddWithValue("@date", hdate)
+            adp.SelectCommand.Parameters.AddWithValue("@date", CDate(hdate))
             Connection()
             adp.Fill(dt)
             DataGridView1.DataSource = dt

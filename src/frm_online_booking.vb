@@ -22,7 +22,7 @@ Public Class frm_online_booking
             Else
                 adp = New SqlDataAdapter(sqlstr, scn)
             End If
-            adp.SelectCommand.Parameters.AddWithValue("@bookdate", DateTimePicker1.Value.ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@bookdate", DateTimePicker1.Value.Date)
             adp.Fill(dt)
             DataGridView1.DataSource = dt
             adp.Dispose()

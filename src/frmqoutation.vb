@@ -22,7 +22,7 @@ Public Class frmqoutation
             Dim dt As New DataTable
             adp = New SqlDataAdapter("Select [Code],[Product],[Category],[Q_W],[Qty],[R_Price],[sTotal] from [Quotation] where MS =@ms and Date =@date", cn)
             adp.SelectCommand.Parameters.AddWithValue("@ms", DataGridView1.CurrentRow.Cells(0).Value.ToString)
-            adp.SelectCommand.Parameters.AddWithValue("@date", CDate(DataGridView1.CurrentRow.Cells(1).Value).ToShortDateString)
+            adp.SelectCommand.Parameters.AddWithValue("@date", CDate(DataGridView1.CurrentRow.Cells(1).Value).Date)
             Connection()
             adp.Fill(dt)
             cn.Close()
