@@ -98,11 +98,11 @@ Public Class Frm_Import
                         ' Range.Text is the text Excel displays, so cell formatting carries into
                         ' the values. Date and Exp_Date both get today's date, and the remaining
                         ' columns get fixed values.
-                        sqlstr = "Insert Into[Product] ([Bcode],[Product],[Description],[Category],[Batch_No],[Qty],[Pur_Disc],[Pur_GST],[Discount],[Sale_GST],[S_Price],[R_Price],[Supplier],[Date],[Exp_Date],[sTotal],[pTotal],[Reorder],[User_name],[Location],[Q_W],[W_Qty],[Schem],[Revise_outlet],[Revise_whouse],[uproduct])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,'" & Today.Date.ToShortDateString & "'" & ",'" & Today.Date.ToShortDateString & "',0,0,0,'admin','0','Nos','0',0,'0','0','-')"
+                        sqlstr = "Insert Into[Product] ([Bcode],[Product],[Description],[Category],[Batch_No],[Qty],[Pur_Disc],[Pur_GST],[Discount],[Sale_GST],[S_Price],[R_Price],[Supplier],[Date],[Exp_Date],[sTotal],[pTotal],[Reorder],[User_name],[Location],[Q_W],[W_Qty],[Schem],[Revise_outlet],[Revise_whouse],[uproduct])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p13,0,0,0,'admin','0','Nos','0',0,'0','0','-')"
                         cmd = New SqlCommand(sqlstr, cn)
                         AddValues(cmd, Txt(xrange.Cells(i, 1).Text), Txt(xrange.Cells(i, 2).Text), Txt(xrange.Cells(i, 3).Text), Txt(xrange.Cells(i, 4).Text), Txt(xrange.Cells(i, 5).Text), Txt(xrange.Cells(i, 6).Text),
                                   xrange.Cells(i, 7).Text, xrange.Cells(i, 8).Text, xrange.Cells(i, 9).Text, xrange.Cells(i, 10).Text, xrange.Cells(i, 11).Text, xrange.Cells(i, 12).Text,
-                                  Txt(xrange.Cells(i, 13).Text))
+                                  Txt(xrange.Cells(i, 13).Text), Today.Date)
                         cmd.ExecuteNonQuery()
                         cmd.Dispose()
                         ' Row 1 is the header, so the bar reaches 100 only at the last row. With
@@ -243,12 +243,12 @@ Public Class Frm_Import
 
                     ' Sale_Gst, Pur_Gst and Pur_Disc are set to zero and both dates to today; the
                     ' old values for these columns are not copied.
-                    sqlstr = "Insert into[Product] ([BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_Gst],[Pur_Gst],[Pur_Disc],[S_Price],[W_Price],[R_Price],[pTotal],[sTotal],[Discount],[Qty],[W_Qty],[Ol_Wr],[Reorder],[User_name],[User_Type],[Batch_No],[Location],[Q_W],[Schem],[uproduct],[PCTCode])Values(@p0,@p1,@p2,@p3,@p4,'" & Today.Date.ToShortDateString & "','" & Today.Date.ToShortDateString & "',0.0,0.0,0.0,@p5,@p6,@p7,0,0,@p8,@p9,@p10,0,@p11,'admin','Administrator',@p12,'Nil',@p13,0,'-',@p14)"
+                    sqlstr = "Insert into[Product] ([BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_Gst],[Pur_Gst],[Pur_Disc],[S_Price],[W_Price],[R_Price],[pTotal],[sTotal],[Discount],[Qty],[W_Qty],[Ol_Wr],[Reorder],[User_name],[User_Type],[Batch_No],[Location],[Q_W],[Schem],[uproduct],[PCTCode])Values(@p0,@p1,@p2,@p3,@p4,@p15,@p15,0.0,0.0,0.0,@p5,@p6,@p7,0,0,@p8,@p9,@p10,0,@p11,'admin','Administrator',@p12,'Nil',@p13,0,'-',@p14)"
 
                     cmd = New SqlCommand(sqlstr, cn)
                     AddValues(cmd, drr.Item("Bcode").ToString, drr.Item("Product").ToString, drr.Item("Description").ToString, drr.Item("Category").ToString, drr.Item("Supplier").ToString,
                               drr.Item("S_Price"), drr.Item("W_Price"), drr.Item("R_price"), drr.Item("Discount"), drr.Item("Qty"), drr.Item("W_Qty"), drr.Item("Reorder"),
-                              drr.Item("Batch_No").ToString, drr.Item("Q_W").ToString, drr.Item("PCTCode").ToString)
+                              drr.Item("Batch_No").ToString, drr.Item("Q_W").ToString, drr.Item("PCTCode").ToString, Today.Date)
                     cmd.ExecuteNonQuery()
                     cmd.Dispose()
 
@@ -303,12 +303,12 @@ Public Class Frm_Import
             pro_item = (i / total) * 100
             pb.Value = pro_item
 
-            sqlstr = "Insert into[Product] ([BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_Gst],[Pur_Gst],[Pur_Disc],[S_Price],[W_Price],[R_Price],[pTotal],[sTotal],[Discount],[Qty],[W_Qty],[Ol_Wr],[Reorder],[User_name],[User_Type],[Batch_No],[Location],[Q_W],[Schem],[uproduct],[PCTCode])Values(@p0,@p1,@p2,@p3,@p4,'" & Today.Date.ToShortDateString & "','" & Today.Date.ToShortDateString & "',0.0,0.0,0.0,@p5,@p6,@p7,0,0,@p8,@p9,@p10,0,@p11,'admin','Administrator',@p12,'Nil',@p13,0,'-',@p14)"
+            sqlstr = "Insert into[Product] ([BCode],[Product],[Description],[Category],[Supplier],[Date],[Exp_Date],[Sale_Gst],[Pur_Gst],[Pur_Disc],[S_Price],[W_Price],[R_Price],[pTotal],[sTotal],[Discount],[Qty],[W_Qty],[Ol_Wr],[Reorder],[User_name],[User_Type],[Batch_No],[Location],[Q_W],[Schem],[uproduct],[PCTCode])Values(@p0,@p1,@p2,@p3,@p4,@p15,@p15,0.0,0.0,0.0,@p5,@p6,@p7,0,0,@p8,@p9,@p10,0,@p11,'admin','Administrator',@p12,'Nil',@p13,0,'-',@p14)"
 
             cmd = New SqlCommand(sqlstr, cn)
             AddValues(cmd, drr.Item("Bcode").ToString, drr.Item("Product").ToString, drr.Item("Description").ToString, drr.Item("Category").ToString, drr.Item("Supplier").ToString,
                       drr.Item("S_Price"), drr.Item("W_Price"), drr.Item("R_price"), drr.Item("Discount"), drr.Item("Qty"), drr.Item("W_Qty"), drr.Item("Reorder"),
-                      drr.Item("Batch_No").ToString, drr.Item("Q_W").ToString, drr.Item("PCTCode").ToString)
+                      drr.Item("Batch_No").ToString, drr.Item("Q_W").ToString, drr.Item("PCTCode").ToString, Today.Date)
             Connection()
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -354,13 +354,13 @@ Public Class Frm_Import
             pro_item = (i / total) * 100
             pb.Value = pro_item
             ' Date is set to today, while Bill_Date and Paid_Date are copied as text.
-            sqlstr = "Insert Into[Customer_data] ([ID],[Business],[Client],[Contact],[NIC],[Sub_Area],[Area],[Address],[NTN],[Non_Filer],[Whatsapp],[Remarks],[Current_Bal],[Credit_limit],[Bill_Date],[Credit],[Paid_Date],[Last_Paid],[Last_BNo],[Date])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,'" & Today.Date.ToShortDateString & "')"
+            sqlstr = "Insert Into[Customer_data] ([ID],[Business],[Client],[Contact],[NIC],[Sub_Area],[Area],[Address],[NTN],[Non_Filer],[Whatsapp],[Remarks],[Current_Bal],[Credit_limit],[Bill_Date],[Credit],[Paid_Date],[Last_Paid],[Last_BNo],[Date])Values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19)"
 
             cmd = New SqlCommand(sqlstr, cn)
             AddValues(cmd, drr.Item("ID").ToString, drr.Item("Business").ToString, drr.Item("Client").ToString, drr.Item("Contact").ToString, Txt(drr.Item("NIC")),
                       drr.Item("Sub_Area").ToString, drr.Item("Area").ToString, drr.Item("Address").ToString, Txt(drr.Item("NTN")), Txt(drr.Item("Non_Filer")),
                       Txt(drr.Item("Whatsapp")), drr.Item("Remarks").ToString, drr.Item("Current_Bal"), drr.Item("Credit_limit"), drr.Item("Bill_Date").ToString,
-                      drr.Item("Credit"), drr.Item("Paid_Date").ToString, drr.Item("Last_Paid"), drr.Item("Last_BNo").ToString)
+                      drr.Item("Credit"), drr.Item("Paid_Date").ToString, drr.Item("Last_Paid"), drr.Item("Last_BNo").ToString, Today.Date)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
         Loop

@@ -15,10 +15,10 @@ Partial Public Class Frmmain
             ' dr and cn are shared outside this form. Without MARS a connection serves one open
             ' reader at a time, so any reader left open is closed before this query runs.
             dr.Close()
-            ' Dates are compared as text in this machine's short date format, so rows match only
-            ' when they are stored in that same format.
-            sqlstr = "Select Sum([sTotal]) as SumsTotal,Sum([sTotal])-Sum([pTotal]) from [Sales_rec] where Sale_Date ='" & Today.Date.ToShortDateString & "' and Payment_Mode in('Refund','CRefund')"
+            ' Today's date is sent as a date value (@date) in each query below.
+            sqlstr = "Select Sum([sTotal]) as SumsTotal,Sum([sTotal])-Sum([pTotal]) from [Sales_rec] where Sale_Date =@date and Payment_Mode in('Refund','CRefund')"
             cmd = New SqlCommand(sqlstr, cn)
+            cmd.Parameters.AddWithValue("@date", Today.Date)
             Connection()
             dr = cmd.ExecuteReader
             dr.Read()
@@ -32,12 +32,13 @@ Partial Public Class Frmmain
             ' The three subqueries ignore the outer Payment_Mode filter; each one has its own
             ' table and date filter.
             sqlstr = "Select Sum([sTotal]) as SumsTotal,Sum([sTotal])-Sum([pTotal])," _
-                   & "(Select Sum([sTotal]) As SumsTotal from [Sales_rec] where Sale_Date ='" & Today.Date.ToShortDateString & "' and Payment_Mode ='Credit')," _
-                   & "(Select Sum([Credit]) as SumCredit from [Cash_trans] where Date ='" & Today.Date.ToShortDateString & "' and Category ='Expenses')," _
-                   & "(Select Sum([pTotal]) As SumpTotal from [Product_rec] where Date ='" & Today.Date.ToShortDateString & "')" _
-                   & " from [Sales_rec] where Sale_Date ='" & Today.Date.ToShortDateString & "' and Payment_Mode in('Cash','Credit')"
+                   & "(Select Sum([sTotal]) As SumsTotal from [Sales_rec] where Sale_Date =@date and Payment_Mode ='Credit')," _
+                   & "(Select Sum([Credit]) as SumCredit from [Cash_trans] where Date =@date and Category ='Expenses')," _
+                   & "(Select Sum([pTotal]) As SumpTotal from [Product_rec] where Date =@date)" _
+                   & " from [Sales_rec] where Sale_Date =@date and Payment_Mode in('Cash','Credit')"
             'Total Sale
             cmd = New SqlCommand(sqlstr, cn)
+            cmd.Parameters.AddWithValue("@date", Today.Date)
             dr = cmd.ExecuteReader
             dr.Read()
             profit = IIf(IsDBNull(dr(0)), 0, dr(0))
@@ -66,8 +67,9 @@ Partial Public Class Frmmain
             Chart1.Series(0).Points.AddXY("Total Purchase", IIf(condb.counter = "None", pre_d, 0))
             cmd.Dispose()
             dr.Close()
-            sqlstr = "Select Sum([Credit]) As SumCredit from [Customer_Acc] Where Date ='" & Today.Date.ToShortDateString & "' and Description ='Add Bill'"
+            sqlstr = "Select Sum([Credit]) As SumCredit from [Customer_Acc] Where Date =@date and Description ='Add Bill'"
             cmd = New SqlCommand(sqlstr, cn)
+            cmd.Parameters.AddWithValue("@date", Today.Date)
             dr = cmd.ExecuteReader
             dr.Read()
             ' Credit sale is today's Sales_rec credit sTotal plus the Customer_Acc credit posted

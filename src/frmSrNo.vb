@@ -7,13 +7,14 @@ Public Class frmSrNo
             Dim dt As New DataTable
 
             If CheckBox1.CheckState = CheckState.Checked Then
-                sqlstr = "Select [B_No],[Product],[Description],[sTotal],[Sale_Date] from [Sales_Detail] where Sale_Date ='" & Today.Date.ToShortDateString & "'"
+                sqlstr = "Select [B_No],[Product],[Description],[sTotal],[Sale_Date] from [Sales_Detail] where Sale_Date =@date"
             Else
-                sqlstr = "Select [B_No],[Sale_Date],[Serial_No],[Client_Name],[sTotal] from [Sales_rec] where Sale_Date ='" & Today.Date.ToShortDateString & "'"
+                sqlstr = "Select [B_No],[Sale_Date],[Serial_No],[Client_Name],[sTotal] from [Sales_rec] where Sale_Date =@date"
             End If
 
 
             condb.adp = New SqlDataAdapter(sqlstr, condb.cn)
+            condb.adp.SelectCommand.Parameters.AddWithValue("@date", Today.Date)
             Call condb.Connection()
             condb.adp.Fill(dt)
             DataGridView1.DataSource = dt.DefaultView
