@@ -82,8 +82,9 @@ Module condb
     End Sub
 
     ''' <summary>
-    ''' Loads the permission flags of the user named in uuser from the first matching row. If no row
-    ''' matches, or counter is "None", the flags keep their previous values.
+    ''' Loads the permission flags of the user named in uuser from the first matching row; a NULL
+    ''' flag is no right. If no row matches, or counter is "None", the flags keep their previous
+    ''' values. A failure is shown and leaves no right granted.
     ''' </summary>
     Public Sub User_privilege()
         Try
@@ -98,105 +99,104 @@ Module condb
             If dr.HasRows Then
 
 
-                ' If counter is Nothing, ToString throws and the Catch closes cn with every flag
-                ' unchanged.
+                ' If counter is Nothing, ToString throws; the Catch shows it and takes every right away.
                 If counter.ToString() <> "None" Then
-                    If dr("POS") = True Then
+                    If dr("POS").Equals(True) Then
                         upos = True
                     Else
                         upos = False
                     End If
-                    If dr("Control") = True Then
+                    If dr("Control").Equals(True) Then
                         ucontrol = True
                     Else
                         ucontrol = False
                     End If
 
-                    If dr("Bill_Edit") = True Then
+                    If dr("Bill_Edit").Equals(True) Then
                         Edit_bill = True
                     Else
                         Edit_bill = False
                     End If
 
-                    If dr("Set_Rate") = True Then
+                    If dr("Set_Rate").Equals(True) Then
                         s_rate = True
                     Else
                         s_rate = False
                     End If
 
 
-                    If dr("Refund") = True Then
+                    If dr("Refund").Equals(True) Then
                         urefund = True
                     Else
                         urefund = False
                     End If
 
-                    If dr("Discount") = True Then
+                    If dr("Discount").Equals(True) Then
                         udisc = True
                     Else
                         udisc = False
                     End If
 
-                    If dr("Add_Pro") = True Then
+                    If dr("Add_Pro").Equals(True) Then
                         add_pro = True
                     Else
                         add_pro = False
                     End If
-                    If dr("Del_pro") = True Then
+                    If dr("Del_pro").Equals(True) Then
                         Del_pro = True
                     Else
                         Del_pro = False
                     End If
-                    If dr("Edit_pro") = True Then
+                    If dr("Edit_pro").Equals(True) Then
                         edit_pro = True
                     Else
                         edit_pro = False
                     End If
-                    If dr("List_View") = True Then
+                    If dr("List_View").Equals(True) Then
                         list_view = True
                     Else
                         list_view = False
                     End If
-                    If dr("Client") = True Then
+                    If dr("Client").Equals(True) Then
                         add_client = True
                     Else
                         add_client = False
                     End If
-                    If dr("Supplier") = True Then
+                    If dr("Supplier").Equals(True) Then
                         add_supplier = True
                     Else
                         add_supplier = False
                     End If
 
-                    If dr("Account") = True Then
+                    If dr("Account").Equals(True) Then
                         uaccount = True
                     Else
                         uaccount = False
                     End If
 
 
-                    If dr("Reports") = True Then
+                    If dr("Reports").Equals(True) Then
                         sreport = True
                     Else
                         sreport = False
                     End If
 
-                    If dr("User_Settings") = True Then
+                    If dr("User_Settings").Equals(True) Then
                         user_setting = True
                     Else
                         user_setting = False
                     End If
-                    If dr("Barcode") = True Then
+                    If dr("Barcode").Equals(True) Then
                         ubarcode = True
                     Else
                         ubarcode = False
                     End If
-                    If dr("Stock") = True Then
+                    If dr("Stock").Equals(True) Then
                         ustock = True
                     Else
                         ustock = False
                     End If
-                    If dr("options") = True Then
+                    If dr("options").Equals(True) Then
                         uoption = True
                     Else
                         uoption = False
@@ -219,6 +219,10 @@ Module condb
             cn.Close()
         Catch ex As Exception
             cn.Close()
+            upos = False : ucontrol = False : Edit_bill = False : s_rate = False : urefund = False : udisc = False
+            add_pro = False : Del_pro = False : edit_pro = False : list_view = False : add_client = False : add_supplier = False
+            uaccount = False : sreport = False : user_setting = False : ubarcode = False : ustock = False : uoption = False
+            MsgBox(ex.Message, vbCritical)
         End Try
 
     End Sub

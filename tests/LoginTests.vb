@@ -48,4 +48,24 @@ Public Class LoginTests
             Assert.Contains("User name or password is not correct", Messages)
         Next
     End Sub
+
+    <Fact>
+    Public Sub UserWithUnsetRightsGetsNoneOfThePreviousUsers()
+        Sql("Delete from [User] where User_Name in('m31full','m31new')")
+        Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch],[POS],[Control],[Set_Rate],[Bill_Edit],[Refund],[Discount],[Add_Pro],[Del_Pro],[Edit_Pro],[List_View],[Client],[Supplier],[Account],[User_Settings],[Barcode],[Stock],[Options],[Reports]) Values('m31full','m31full','m31','Salesman','C31','Mends Full','Main',1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1)")
+        ' A user whose right columns were left unset (NULL) has none of those rights.
+        Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch]) Values('m31new','m31new','m31','Salesman','C31','Mends New','Main')")
+        Try
+            LogIn("m31full", "m31")
+            Ui(Sub() Assert.True(F.Frmmain.Report.Enabled))
+            LogIn("m31new", "m31")
+            Ui(Sub()
+                   Assert.False(F.Frmmain.Report.Enabled)
+                   Assert.False(condb.ucontrol Or condb.urefund Or condb.Edit_bill)
+                   F.Frmmain.Hide()
+               End Sub)
+        Finally
+            Sql("Delete from [User] where User_Name in('m31full','m31new')")
+        End Try
+    End Sub
 End Class
