@@ -6,8 +6,8 @@ Imports System.Data.SqlClient
 Public Class frmcontrol
     ''' <summary>
     ''' Fills the option boxes from the POS_Setting row of temp_user. A Nothing name is sent as "".
-    ''' If no row matches, the first dr(...) read throws, the Catch closes cn, and the boxes keep
-    ''' the states they already had.
+    ''' A user without a row, and a NULL flag, is shown as the default row Button1 inserts (every
+    ''' box unticked, Scale_Code 0), not with the states the boxes already had. A failure is shown.
     ''' </summary>
     Public Sub Load_settings(temp_user As String)
         Try
@@ -27,43 +27,44 @@ Public Class frmcontrol
             ' clears its partner. When both flags of a pair are stored true, the one loaded later
             ' wins: Rate_R over Rate_W, Summary_rpt over Sales_rpt, Bill_View over Bill_Print,
             ' Disc_R over Disc_P, and Rider_charges over Carriage.
-            If dr("auto_Stock") = True Then chkstock.CheckState = CheckState.Checked Else chkstock.CheckState = CheckState.Unchecked
-            If dr("Auto_Add") = True Then chkadd.CheckState = CheckState.Checked Else chkadd.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("auto_Stock").Equals(True) Then chkstock.CheckState = CheckState.Checked Else chkstock.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Auto_Add").Equals(True) Then chkadd.CheckState = CheckState.Checked Else chkadd.CheckState = CheckState.Unchecked
             ' Serial_No is loaded before Schem. The serial and scheme handlers reject each other,
             ' so a stored pair of trues can raise a message box during loading.
-            If dr("Serial_No") = True Then chksno.CheckState = CheckState.Checked Else chksno.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Serial_No").Equals(True) Then chksno.CheckState = CheckState.Checked Else chksno.CheckState = CheckState.Unchecked
             ' Column names do not follow the box names here and below: PR feeds chkAutos, Dup_item
             ' feeds chkA5, Summary_rpt feeds ChkSMS, FF_POS feeds chktoken, and ff_token feeds
             ' chkphbill.
-            If dr("PR") = True Then chkAutos.CheckState = CheckState.Checked Else chkAutos.CheckState = CheckState.Unchecked
-            If dr("Discount") = True Then chkdisc.CheckState = CheckState.Checked Else chkdisc.CheckState = CheckState.Unchecked
-            If dr("Thermal_Receipt") = True Then chkthermal.CheckState = CheckState.Checked Else chkthermal.CheckState = CheckState.Unchecked
-            If dr("A4_Receipt") = True Then chkA4.CheckState = CheckState.Checked Else chkA4.CheckState = CheckState.Unchecked
-            If dr("Dup_item") = True Then chkA5.CheckState = CheckState.Checked Else chkA5.CheckState = CheckState.Unchecked
-            If dr("GST") = True Then chkGst.CheckState = CheckState.Checked Else chkGst.CheckState = CheckState.Unchecked
-            If dr("Schem") = True Then chkschem.CheckState = CheckState.Checked Else chkschem.CheckState = CheckState.Unchecked
-            If dr("Self") = True Then chkself.CheckState = CheckState.Checked Else chkself.CheckState = CheckState.Unchecked
-            If dr("scale") = True Then chkscale.CheckState = CheckState.Checked Else chkscale.CheckState = CheckState.Unchecked
-            If dr("Rate_W") = True Then chkWrate.CheckState = CheckState.Checked Else chkWrate.CheckState = CheckState.Unchecked
-            If dr("Rate_R") = True Then chkRrate.CheckState = CheckState.Checked Else chkRrate.CheckState = CheckState.Unchecked
-            If dr("Sales_rpt") = True Then chkGstR.CheckState = CheckState.Checked Else chkGstR.CheckState = CheckState.Unchecked
-            If dr("Summary_rpt") = True Then ChkSMS.CheckState = CheckState.Checked Else ChkSMS.CheckState = CheckState.Unchecked
-            If dr("Bill_Print") = True Then chkprint.CheckState = CheckState.Checked Else chkprint.CheckState = CheckState.Unchecked
-            If dr("Bill_View") = True Then chkview.CheckState = CheckState.Checked Else chkview.CheckState = CheckState.Unchecked
-            If dr("Disc_P") = True Then chkdiscp.CheckState = CheckState.Checked Else chkdiscp.CheckState = CheckState.Unchecked
-            If dr("Disc_R") = True Then chkdiscr.CheckState = CheckState.Checked Else chkdiscr.CheckState = CheckState.Unchecked
-            If dr("FF_POS") = True Then chktoken.CheckState = CheckState.Checked Else chktoken.CheckState = CheckState.Unchecked
-            If dr("ff_token") = True Then chkphbill.CheckState = CheckState.Checked Else chkphbill.CheckState = CheckState.Unchecked
-            If dr("Cost") = True Then chkcost.CheckState = CheckState.Checked Else chkcost.CheckState = CheckState.Unchecked
-            If dr("Set_Qty") = True Then chksetqty.CheckState = CheckState.Checked Else chksetqty.CheckState = CheckState.Unchecked
-            If dr("Carriage") = True Then chkcarriage.CheckState = CheckState.Checked Else chkcarriage.CheckState = CheckState.Unchecked
-            If dr("Rider_charges") = True Then chkrider.CheckState = CheckState.Checked Else chkrider.CheckState = CheckState.Unchecked
-            If dr("jeweler_bill") = True Then chkjeweler.CheckState = CheckState.Checked Else chkjeweler.CheckState = CheckState.Unchecked
-            TextBox1.Text = dr("scale_Code").ToString
+            If dr.HasRows AndAlso dr("PR").Equals(True) Then chkAutos.CheckState = CheckState.Checked Else chkAutos.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Discount").Equals(True) Then chkdisc.CheckState = CheckState.Checked Else chkdisc.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Thermal_Receipt").Equals(True) Then chkthermal.CheckState = CheckState.Checked Else chkthermal.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("A4_Receipt").Equals(True) Then chkA4.CheckState = CheckState.Checked Else chkA4.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Dup_item").Equals(True) Then chkA5.CheckState = CheckState.Checked Else chkA5.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("GST").Equals(True) Then chkGst.CheckState = CheckState.Checked Else chkGst.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Schem").Equals(True) Then chkschem.CheckState = CheckState.Checked Else chkschem.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Self").Equals(True) Then chkself.CheckState = CheckState.Checked Else chkself.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("scale").Equals(True) Then chkscale.CheckState = CheckState.Checked Else chkscale.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Rate_W").Equals(True) Then chkWrate.CheckState = CheckState.Checked Else chkWrate.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Rate_R").Equals(True) Then chkRrate.CheckState = CheckState.Checked Else chkRrate.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Sales_rpt").Equals(True) Then chkGstR.CheckState = CheckState.Checked Else chkGstR.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Summary_rpt").Equals(True) Then ChkSMS.CheckState = CheckState.Checked Else ChkSMS.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Bill_Print").Equals(True) Then chkprint.CheckState = CheckState.Checked Else chkprint.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Bill_View").Equals(True) Then chkview.CheckState = CheckState.Checked Else chkview.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Disc_P").Equals(True) Then chkdiscp.CheckState = CheckState.Checked Else chkdiscp.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Disc_R").Equals(True) Then chkdiscr.CheckState = CheckState.Checked Else chkdiscr.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("FF_POS").Equals(True) Then chktoken.CheckState = CheckState.Checked Else chktoken.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("ff_token").Equals(True) Then chkphbill.CheckState = CheckState.Checked Else chkphbill.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Cost").Equals(True) Then chkcost.CheckState = CheckState.Checked Else chkcost.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Set_Qty").Equals(True) Then chksetqty.CheckState = CheckState.Checked Else chksetqty.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Carriage").Equals(True) Then chkcarriage.CheckState = CheckState.Checked Else chkcarriage.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("Rider_charges").Equals(True) Then chkrider.CheckState = CheckState.Checked Else chkrider.CheckState = CheckState.Unchecked
+            If dr.HasRows AndAlso dr("jeweler_bill").Equals(True) Then chkjeweler.CheckState = CheckState.Checked Else chkjeweler.CheckState = CheckState.Unchecked
+            TextBox1.Text = If(dr.HasRows, dr("scale_Code").ToString, "0")
             cmd.Dispose()
             dr.Close()
             cn.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
             cn.Close()
         End Try
     End Sub
@@ -161,13 +162,13 @@ Public Class frmcontrol
                   "[A4_Receipt],[Dup_item],[GST],[Schem],[Disc_P],[Disc_R],[Rate_W],[Rate_R],[GST_R]," &
                   "[GST_P],[Bill_Print],[Bill_View],[Manger],[Cash],[SMS],[vfd],[View_Code],[Urdu_Bill]," &
                   "[Self],[FBR],[D_Search],[Scale],[Scale_Code],[Cost],[Set_Qty],[Carriage],[Rider_Charges],[Sales_rpt]," &
-                  "[Summary_rpt],[ff_token],[FF_POS],[PR])" &
+                  "[Summary_rpt],[ff_token],[FF_POS],[PR],[auto_Stock],[jeweler_bill])" &
                   "Values(@user,@level,@counter,'" & False & "','" & False & "','" &
                   "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                   False & "'," & 20 & ",'" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" &
                     False & "','" & False & "','" & False & "'," & 0 & ",'" & False & "','" & False & "','" & False & "','" &
-                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "')"
+                    False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "','" & False & "')"
                 cmd = New SqlCommand(sSql, cn)
                 cmd.Parameters.AddWithValue("@user", lbllogin.Text)
                 cmd.Parameters.AddWithValue("@level", lbllevel.Text)

@@ -217,6 +217,24 @@ Public Class BillEntryAndSettingsTests
             Ui(Sub() F.FrmPOS.Button3.PerformClick())
             OnDialog = Nothing
             Assert.Equal("22|C2", Sql("Select Scale_Code from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select Counter from [POS_Setting] where user_name='m2clerk'"))
+            ' A user without a row is shown the default row, not the boxes of the user shown before him
+            ' (m2boss, GST on); saved by a cashier (no Administrator), his new row has every flag.
+            Sql("Update [User] Set [Level]='Salesman' where User_Name='m2boss'")
+            Sql("Update [POS_Setting] Set GST=1 where user_name='m2boss'")
+            Sql("Delete from [POS_Setting] where user_name='m2clerk'")
+            OpenPOS("m2boss", "m2")
+            OnDialog = Sub(control)
+                           Dim settings = CType(control, frmcontrol)
+                           settings.ListBox1.SelectedItem = "m2clerk"
+                           GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.ListBox1, {EventArgs.Empty})
+                           settings.BeginInvoke(New MethodInvoker(Sub()
+                                                                      settings.Button1.PerformClick()
+                                                                      settings.Close()
+                                                                  End Sub))
+                       End Sub
+            Ui(Sub() F.FrmPOS.Button3.PerformClick())
+            OnDialog = Nothing
+            Assert.Equal("False|0|False", Sql("Select GST from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select Scale_Code from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select auto_Stock from [POS_Setting] where user_name='m2clerk'"))
         Finally
             Sql("Delete from [User] where User_Name in('m2boss','m2clerk')")
             Sql("Delete from [POS_Setting] where user_name in('m2boss','m2clerk')")
