@@ -227,29 +227,35 @@ Partial Public Class FrmPOS
                 End If
             Else
 
+                ' A branch shows its own stock column, Qty1 to Qty3, as the search without
+                ' categories does.
+                Dim bqty As String = "[Qty]"
+                If Frmmain.lblbranch.Text = "Branch1" Then bqty = "[Qty1]"
+                If Frmmain.lblbranch.Text = "Branch2" Then bqty = "[Qty2]"
+                If Frmmain.lblbranch.Text = "Branch3" Then bqty = "[Qty3]"
                 For Each item As Object In catlist
 
-                    If chktrd.Checked Then
+                    If chktrd.Checked And bqty = "[Qty]" Then
                         sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Schem],[Qty],[R_Price] from [Bill_Hold] where Product like '%' + @stext + '%' and Category=@cat"
                     ElseIf schem And rprice Then
-                        sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Schem],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                        sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Schem]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                     ElseIf schem And wprice Then
-                        sqlstr = "Select [BCode],[Product],[Category],[Schem],[Qty],[w_price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                        sqlstr = "Select [BCode],[Product],[Category],[Schem]," & bqty & ",[w_price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                     ElseIf wprice Then
                         If Autos Then
-                            sqlstr = "Select [BCode],[Product],[Description],[Ol_Wr],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Description],[Ol_Wr]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         ElseIf ph_bill Then
-                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         Else
-                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Batch_No],[Qty],[w_price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Batch_No]," & bqty & ",[w_price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         End If
                     Else
                         If Autos Then
-                            sqlstr = "Select [BCode],[Product],[Description],[Ol_Wr],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Description],[Ol_Wr]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         ElseIf ph_bill Then
-                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         Else
-                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No],[Qty],[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
+                            sqlstr = "Select [BCode],[Product],[Category],[Batch_No]," & bqty & ",[R_Price] from [Product] where Product like '%' + @stext + '%' and Category=@cat"
                         End If
                     End If
                     If stext.ToString <> "" Then
