@@ -135,8 +135,8 @@ Partial Public Class FrmPOS
                 End If
             Next
 
-            ' Runs only after every stock call succeeds. If one throws, the rows stay, earlier
-            ' items' stock has already moved, and the error is swallowed.
+            ' Qtyplus and Qtydeduction show their own errors and return, so the rows are deleted
+            ' even when one item's stock call failed.
             sqlstr = "Delete from [Temp_Bill] where User_name =@uname"
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@uname", If(uname, String.Empty))
@@ -159,10 +159,10 @@ Partial Public Class FrmPOS
             lblcbal.Text = "0"
             lblcarige.Text = "0"
             clt_name = ""
-            ' Needs at least one pay mode entry. Otherwise the exception is swallowed after the
-            ' labels are already reset.
+            ' Back to Cash, the first of the pay modes the designer fills.
             cmbpaymode.SelectedIndex = 0
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             cn.Close()
         End Try
     End Sub
