@@ -42,9 +42,10 @@ Partial Public Class FrmPOS
             End If
             If condb.scale_code Then
                 ' A weighing-scale code is recognised by its prefix. Everything except the last 11
-                ' characters must parse as an integer equal to s_code. A code shorter than 11
-                ' characters, or one with a non-numeric prefix, throws here and ends in the Catch.
-                plcount = CInt(stext.Remove(stext.Length - 11))
+                ' characters must parse as an integer equal to s_code. A code of 11 characters or
+                ' fewer, or one with a non-numeric prefix, leaves plcount 0 and is billed as an
+                ' ordinary code.
+                If stext.Length > 11 Then Integer.TryParse(stext.Remove(stext.Length - 11), plcount)
                 If plcount = condb.s_code Then
                     ' For a matching code the last character is dropped, the next five from the
                     ' end become the weight, and what remains is the product code. With a

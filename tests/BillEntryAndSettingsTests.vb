@@ -252,6 +252,9 @@ Public Class BillEntryAndSettingsTests
             ' Scale prefix 21, product code 2196010, weight 01250 (1.25), check digit 7.
             Type("2196010012507")
             Assert.Equal(1.25, CDbl(Sql("Select Qty from [Temp_Bill] where Code='2196010'")))
+            ' An ordinary code, too short to be a scale code, is billed as it is.
+            Type("9601")
+            Assert.Equal(1.0, CDbl(Sql("Select Qty from [Temp_Bill] where Code='9601'")))
         Finally
             Sql("Update [POS_Setting] Set Scale=0, Scale_Code=0 where user_name=@u", "@u", AdminUser)
             Sql("Delete from [Product] where BCode='2196010'")
