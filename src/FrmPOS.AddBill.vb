@@ -245,15 +245,8 @@ Partial Public Class FrmPOS
                         If condb.dr("R_Price") <> price Then
                             If condb.gst = True Then
                                 pgst = IIf(condb.gst And Not IsDBNull(condb.dr("GSTp")), condb.dr("GSTp"), 0)
-                                If pgst < 10 Then
-                                    ' Builds the tax multiplier as text: a GSTp of 5 gives "1.05"
-                                    ' and 17 gives "1.17". This holds only for a whole-number
-                                    ' percentage from 0 to 99. A fraction such as 7.5 yields text
-                                    ' that will not parse, and the call throws into the Catch.
-                                    newrate = Convert.ToDouble("1.0" & pgst)
-                                Else
-                                    newrate = Convert.ToDouble("1." & pgst)
-                                End If
+                                ' The tax multiplier: a GSTp of 5 gives 1.05 and 7.5 gives 1.075.
+                                newrate = 1 + pgst / 100
                             End If
                             sdiscount = price * disc_percent / 100
                             rate_int = price - sdiscount
@@ -267,14 +260,10 @@ Partial Public Class FrmPOS
                     Dim forgdi As Double = org_rate - rate_int
 
                     If condb.gst = True Then
-                        If pgst < 10 Then
-                            ' The same text step turns the percentage into a fraction: 5 becomes
-                            ' 0.05 and 17 becomes 0.17. From here on pgst holds the fraction, not
-                            ' the percentage, and newrate is rebuilt from it.
-                            pgst = CDec(Convert.ToDouble("0.0" & pgst))
-                        Else
-                            pgst = CDec(Convert.ToDouble("0." & pgst))
-                        End If
+                        ' The percentage becomes a fraction: 5 becomes 0.05 and 17 becomes 0.17.
+                        ' From here on pgst holds the fraction, not the percentage, and newrate is
+                        ' rebuilt from it.
+                        pgst = pgst / 100
                         newrate = CDbl(1 + pgst)
                         If condb.pro_sno = True And condb.ufbr = True Then
                             rgst = price * pgst
@@ -327,11 +316,7 @@ Partial Public Class FrmPOS
                     If condb.gst = True Then
                         txt_tax = price * Val(txtfurtax.Text) / 100
                         pgst = IIf(condb.gst, sgst, 0)
-                        If pgst < 10 Then
-                            newrate = Convert.ToDouble("1.0" & pgst)
-                        Else
-                            newrate = Convert.ToDouble("1." & pgst)
-                        End If
+                        newrate = 1 + pgst / 100
                         ' With GST on, the entered amount is treated as tax-inclusive and reduced
                         ' to the net rate: 118 at 18 percent becomes 118 / 1.18 = 100. Further tax
                         ' is then recomputed on that net price.
@@ -429,11 +414,7 @@ Partial Public Class FrmPOS
                         If condb.sDisc = False And condb.Disc_P = False And condb.Disc_R = False Then
                             rate_int = price
                         End If
-                        If pgst < 10 Then
-                            pgst = CDec(Convert.ToDouble("0.0" & pgst))
-                        Else
-                            pgst = CDec(Convert.ToDouble("0." & pgst))
-                        End If
+                        pgst = pgst / 100
 
 
                         If condb.pro_sno = True And condb.ufbr = True Then

@@ -304,6 +304,31 @@ Public Class BillEntryAndSettingsTests
     End Sub
 
     <Fact>
+    Public Sub GstRateWithAFractionIsBilled()
+        Sql("Update [POS_Setting] Set GST=1 where user_name=@u", "@u", AdminUser)
+        Try
+            OpenPOS()
+            Sql("Update [Product] Set Sale_GST=7.5 where BCode='9601'")
+            Type("9601")
+            Type("9601")
+            ' The rate 90 holds 7.5% GST: 83.72 net and 6.28 tax a unit, for each of the two.
+            Assert.Equal(180.0, CDbl(Sql("Select sTotal from [Temp_Bill] where Code='9601'")), 1)
+            Assert.Equal(12.56, CDbl(Sql("Select GST from [Temp_Bill] where Code='9601'")), 2)
+            ' A net rate of 95 typed on the line: 2 x 95 x 1.075.
+            Ui(Sub()
+                   Dim g = F.FrmPOS.DataGridView1
+                   g.CurrentCell = g.Rows(0).Cells(3)
+                   g.BeginEdit(True)
+                   g.EditingControl.Text = "95"
+                   g.EndEdit()
+               End Sub)
+            Assert.Equal(204.25, CDbl(Sql("Select sTotal from [Temp_Bill] where Code='9601'")), 2)
+        Finally
+            Sql("Update [POS_Setting] Set GST=0 where user_name=@u", "@u", AdminUser)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ThirdScanOfADiscountedItemKeepsItsDiscount()
         Sql("Update [POS_Setting] Set Discount=1 where user_name=@u", "@u", AdminUser)
         Try
