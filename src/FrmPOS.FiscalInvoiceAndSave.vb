@@ -285,7 +285,7 @@ Partial Public Class FrmPOS
 
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@ms", TextBox5.Text)
-            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
             cmd.Parameters.AddWithValue("@user", uname & "")
             Call Connection()
             cmd.ExecuteNonQuery()
@@ -481,10 +481,9 @@ Partial Public Class FrmPOS
             cmd.Parameters.AddWithValue("@Paid", IIf(TextBox2.Text = "", 0, TextBox2.Text))
             cmd.Parameters.AddWithValue("@Change", SB_T)
             cmd.Parameters.AddWithValue("@C_Bal", SB_A)
-            ' Dates are stored as short-date strings, so their format follows the machine's
-            ' culture settings.
-            cmd.Parameters.AddWithValue("@Sale_Date", DateTimePicker2.Value.ToShortDateString)
-            cmd.Parameters.AddWithValue("@Date", Date.Today.Date.ToShortDateString)
+            ' Dates go in as date values, not as this machine's short date text.
+            cmd.Parameters.AddWithValue("@Sale_Date", DateTimePicker2.Value.Date)
+            cmd.Parameters.AddWithValue("@Date", Date.Today.Date)
             cmd.Parameters.AddWithValue("@Time", TimeOfDay.ToShortTimeString)
             cmd.Parameters.AddWithValue("@Counter", ToolStripcounter.Text)
             cmd.Parameters.AddWithValue("@User_name", ToolStripuser.Text)

@@ -180,9 +180,8 @@ Partial Public Class FrmPOS
                 cmd = New SqlCommand("Select count(B_NO) from [Sales_rec] where Counter =@counter and Sale_Date =@saledate and Method ='NGST'", cn)
             End If
             cmd.Parameters.AddWithValue("@counter", ToolStripcounter.Text)
-            ' Sale_Date is matched against the picker's date in the current culture's short date
-            ' format.
-            cmd.Parameters.AddWithValue("@saledate", DateTimePicker2.Value.ToShortDateString)
+            ' Sale_Date is matched against the picker's date, sent as a date value.
+            cmd.Parameters.AddWithValue("@saledate", DateTimePicker2.Value.Date)
             Connection()
             rcount = CInt(cmd.ExecuteScalar())
 

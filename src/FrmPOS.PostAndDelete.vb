@@ -38,9 +38,8 @@ Partial Public Class FrmPOS
             ' Nothing is sent as an empty bill number, so the parameter is never left without a
             ' value.
             cmd.Parameters.AddWithValue("@bno", If(bnodup, String.Empty))
-            ' Date and time go in as culture-formatted strings, so storing them relies on SQL
-            ' Server parsing this machine's short format.
-            cmd.Parameters.AddWithValue("@date", DateTimePicker2.Value.ToShortDateString())
+            ' The date goes in as a date value, not as this machine's short date text.
+            cmd.Parameters.AddWithValue("@date", DateTimePicker2.Value.Date)
             cmd.Parameters.AddWithValue("@counter", qcount)
             cmd.Parameters.AddWithValue("@user", quser)
             cmd.Parameters.AddWithValue("@level", ToolStriplevel.Text)
