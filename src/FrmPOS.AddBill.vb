@@ -92,10 +92,11 @@ Partial Public Class FrmPOS
                     condb.cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                     condb.cmd.ExecuteNonQuery()
                     condb.cmd.Dispose()
-                    sqlstr = "INSERT INTO [Product]([Bcode],[Product],[Category],[Reorder],[Date],[Exp_date],[Qty],[Ol_Wr],[W_Qty],[Schem],[Pur_Gst],[S_Price],[Pur_Disc],[R_Price],[w_price],[Sale_Gst],[Discount],[Q_W],[pTotal],[sTotal],[Invoice],[Supplier])Values(@code,@pname,'" & "Default" & "'," & 0 & ",'" & Today.Date.ToShortDateString & "','" & Today.Date.ToShortDateString & "','" & "0" & "','" & "Outlet" & "','" & "0" & "'," & 0 & "," & 0 & "," & 0 & "," & 0 & "," & price & "," & 0 & "," & 0 & "," & 0 & ",'" & "Nos" & "'," & 0 & "," & 0 & ",'" & "0" & "','" & "None" & "')"
+                    sqlstr = "INSERT INTO [Product]([Bcode],[Product],[Category],[Reorder],[Date],[Exp_date],[Qty],[Ol_Wr],[W_Qty],[Schem],[Pur_Gst],[S_Price],[Pur_Disc],[R_Price],[w_price],[Sale_Gst],[Discount],[Q_W],[pTotal],[sTotal],[Invoice],[Supplier])Values(@code,@pname,'" & "Default" & "'," & 0 & ",@date,@date,'" & "0" & "','" & "Outlet" & "','" & "0" & "'," & 0 & "," & 0 & "," & 0 & "," & 0 & "," & price & "," & 0 & "," & 0 & "," & 0 & ",'" & "Nos" & "'," & 0 & "," & 0 & ",'" & "0" & "','" & "None" & "')"
                     condb.cmd = New SqlCommand(sqlstr, condb.cn)
                     condb.cmd.Parameters.AddWithValue("@code", If(stext, ""))
                     condb.cmd.Parameters.AddWithValue("@pname", price_)
+                    condb.cmd.Parameters.AddWithValue("@date", Today.Date)
                     condb.cmd.ExecuteNonQuery()
                     condb.cmd.Dispose()
                     Load_bill()

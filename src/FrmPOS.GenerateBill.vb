@@ -117,8 +117,7 @@ Partial Public Class FrmPOS
             cmd = New SqlCommand(bsql, cn)
             cmd.Parameters.AddWithValue("@dep", rp)
             cmd.Parameters.AddWithValue("@acc", cmbrefund.Text)
-            ' Stored as a short-date string in the current culture's format.
-            cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString)
+            cmd.Parameters.AddWithValue("@date", Today.Date)
             cmd.Parameters.AddWithValue("@remarks", ToolStripcounter.Text)
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -591,7 +590,7 @@ Partial Public Class FrmPOS
             cmd = New SqlCommand(sqlstr, cn)
             cmd.Parameters.AddWithValue("@comp", ToolStripcounter.Text)
             cmd.Parameters.AddWithValue("@hold", ComboBox2.Text)
-            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.ToShortDateString)
+            cmd.Parameters.AddWithValue("@date", DateTimePicker1.Value.Date)
             ' Rows are copied by ToolStripuser.Text but deleted below by uname, so both must name
             ' the same user.
             cmd.Parameters.AddWithValue("@user", ToolStripuser.Text)

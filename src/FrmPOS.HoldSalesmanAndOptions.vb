@@ -285,9 +285,7 @@ Partial Public Class FrmPOS
         Try
             sqlstr = "Select * from [Customer_Data] where Bill_Date =@date"
             cmd = New SqlCommand(sqlstr, cn)
-            ' The date is matched as today's short date string, so it has to match how Bill_Date
-            ' and Sale_Date hold it.
-            cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString())
+            cmd.Parameters.AddWithValue("@date", Today.Date)
             Connection()
             dr = cmd.ExecuteReader
             cmd.Dispose()
@@ -311,7 +309,7 @@ Partial Public Class FrmPOS
                 End If
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@business", business)
-                cmd.Parameters.AddWithValue("@date", Today.Date.ToShortDateString())
+                cmd.Parameters.AddWithValue("@date", Today.Date)
                 cmd.Parameters.AddWithValue("@counter", ToolStripcounter.Text)
                 cmd.Parameters.AddWithValue("@salesman", ComboBox1.Text)
                 cmd.ExecuteNonQuery()

@@ -59,7 +59,7 @@ Partial Public Class FrmPOS
                 cmd.Parameters.AddWithValue("@Balance", billbal)
                 ' The ledger entry uses the picked bill date. The customer record below uses
                 ' today's date.
-                cmd.Parameters.AddWithValue("@Date", DateTimePicker2.Value.ToShortDateString)
+                cmd.Parameters.AddWithValue("@Date", DateTimePicker2.Value.Date)
                 cmd.Parameters.AddWithValue("@Cash_Status", cmbpaymode.Text)
                 cmd.Parameters.AddWithValue("@Business", TextBox5.Text)
                 ' An empty ComboBox1 falls back to uname, or to an empty string when uname is
@@ -72,7 +72,7 @@ Partial Public Class FrmPOS
                 cmd = New SqlCommand(sqlstr, cn)
                 cmd.Parameters.AddWithValue("@Current_Bal", billbal)
                 cmd.Parameters.AddWithValue("@Credit", TextBox3.Text)
-                cmd.Parameters.AddWithValue("@Bill_Date", Today.Date.ToShortDateString)
+                cmd.Parameters.AddWithValue("@Bill_Date", Today.Date)
                 ' Balance keeps the balance from before this bill, while Current_Bal gets the new
                 ' total.
                 cmd.Parameters.AddWithValue("@Balance", lblcbal.Text)
