@@ -554,7 +554,7 @@ Partial Public Class FrmPOS
                 condb.cmd.Parameters.AddWithValue("@cadd", lblcadd.Text)
                 condb.cmd.Parameters.AddWithValue("@carea", lblarea.Text)
                 condb.cmd.Parameters.AddWithValue("@paymode", cmbpaymode.Text)
-                condb.cmd.Parameters.AddWithValue("@sdate", lbldate.Text)
+                condb.cmd.Parameters.AddWithValue("@sdate", Today.Date)
                 condb.cmd.Parameters.AddWithValue("@furper", txtfurtax.Text)
                 condb.cmd.Parameters.AddWithValue("@uname", "" & condb.uname)
                 condb.cmd.Parameters.AddWithValue("@ucounter", "" & condb.counter)
