@@ -194,12 +194,13 @@ Partial Public Class FrmPOS
             For Each gp As gatepass In gplist
                 ' Cloud installations update bookings through cn. Otherwise the separate scn
                 ' connection is used. An exception stops the loop, so later gatepass entries stay
-                ' unmarked.
+                ' unmarked. A booking's date, kept as this machine's short date text, goes back as
+                ' a date value; hold and recipe lines in gplist have no date and match nothing.
                 If Server_Status = "Cloud" Then
                     sqlstr = "Update [Online_Booking] Set [Status] ='Invoice' where client =@client and Book_Date =@date and Booker =@booker"
                     cmd = New SqlCommand(sqlstr, cn)
                     cmd.Parameters.AddWithValue("@client", gp.gatepass_name & "")
-                    cmd.Parameters.AddWithValue("@date", gp.gatepass_date & "")
+                    cmd.Parameters.AddWithValue("@date", If(IsDate(gp.gatepass_date), CDate(gp.gatepass_date), CObj("")))
                     cmd.Parameters.AddWithValue("@booker", gp.gatepass_item & "")
                     Call Connection()
                     cmd.ExecuteNonQuery()
@@ -209,7 +210,7 @@ Partial Public Class FrmPOS
                     sqlstr = "Update [Online_Booking] Set [Status] ='Invoice' where client =@client and Book_Date =@date and Booker =@booker"
                     scmd = New SqlCommand(sqlstr, scn)
                     scmd.Parameters.AddWithValue("@client", gp.gatepass_name & "")
-                    scmd.Parameters.AddWithValue("@date", gp.gatepass_date & "")
+                    scmd.Parameters.AddWithValue("@date", If(IsDate(gp.gatepass_date), CDate(gp.gatepass_date), CObj("")))
                     scmd.Parameters.AddWithValue("@booker", gp.gatepass_item & "")
                     Call Sconnection()
                     scmd.ExecuteNonQuery()
