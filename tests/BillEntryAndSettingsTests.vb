@@ -188,34 +188,32 @@ Public Class BillEntryAndSettingsTests
         Sql("Delete from [POS_Setting] where user_name in('m2boss','m2clerk')")
         Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch],[POS],[Control],[Set_Rate],[Bill_Edit],[Refund],[Discount],[Add_Pro],[Del_Pro],[Edit_Pro],[List_View],[Client],[Supplier],[Account],[User_Settings],[Barcode],[Stock],[Options],[Reports]) Values('m2boss','m2boss','m2','Administrator','None','Mends Boss','Main',1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1,1)")
         Sql("Insert into [User]([User],[User_Name],[Password],[Level],[Counter],[Name],[Branch]) Values('m2clerk','m2clerk','m2','Salesman','C2','Mends Clerk','Main')")
+        ' Opens Settings from the sale screen, picks a user (or keeps the logged-in one), sets the scale
+        ' code unless Nothing, and saves.
+        Dim saveSettings = Sub(pick As String, scaleCode As String)
+                               OnDialog = Sub(control)
+                                              Dim settings = CType(control, frmcontrol)
+                                              If pick IsNot Nothing Then
+                                                  settings.ListBox1.SelectedItem = pick
+                                                  GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.ListBox1, {EventArgs.Empty})
+                                              End If
+                                              If scaleCode IsNot Nothing Then settings.TextBox1.Text = scaleCode
+                                              settings.BeginInvoke(New MethodInvoker(Sub()
+                                                                                         settings.Button1.PerformClick()
+                                                                                         settings.Close()
+                                                                                     End Sub))
+                                          End Sub
+                               Ui(Sub() F.FrmPOS.Button3.PerformClick())
+                               OnDialog = Nothing
+                           End Sub
         Try
             OpenPOS("m2boss", "m2")
             Messages.Clear()
-            OnDialog = Sub(control)
-                           Dim settings = CType(control, frmcontrol)
-                           settings.TextBox1.Text = "21"
-                           settings.BeginInvoke(New MethodInvoker(Sub()
-                                                                      settings.Button1.PerformClick()
-                                                                      settings.Close()
-                                                                  End Sub))
-                       End Sub
-            Ui(Sub() F.FrmPOS.Button3.PerformClick())
-            OnDialog = Nothing
+            saveSettings(Nothing, "21")
             Assert.Contains("User Settings update successfully", Messages)
             Assert.Equal(21, CInt(Sql("Select Scale_Code from [POS_Setting] where user_name='m2boss'")))
             ' The administrator picks another user without a row in the list and saves his settings.
-            OnDialog = Sub(control)
-                           Dim settings = CType(control, frmcontrol)
-                           settings.ListBox1.SelectedItem = "m2clerk"
-                           GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.ListBox1, {EventArgs.Empty})
-                           settings.TextBox1.Text = "22"
-                           settings.BeginInvoke(New MethodInvoker(Sub()
-                                                                      settings.Button1.PerformClick()
-                                                                      settings.Close()
-                                                                  End Sub))
-                       End Sub
-            Ui(Sub() F.FrmPOS.Button3.PerformClick())
-            OnDialog = Nothing
+            saveSettings("m2clerk", "22")
             Assert.Equal("22|C2", Sql("Select Scale_Code from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select Counter from [POS_Setting] where user_name='m2clerk'"))
             ' A user without a row is shown the default row, not the boxes of the user shown before him
             ' (m2boss, GST on); saved by a cashier (no Administrator), his new row has every flag.
@@ -223,17 +221,7 @@ Public Class BillEntryAndSettingsTests
             Sql("Update [POS_Setting] Set GST=1 where user_name='m2boss'")
             Sql("Delete from [POS_Setting] where user_name='m2clerk'")
             OpenPOS("m2boss", "m2")
-            OnDialog = Sub(control)
-                           Dim settings = CType(control, frmcontrol)
-                           settings.ListBox1.SelectedItem = "m2clerk"
-                           GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(settings.ListBox1, {EventArgs.Empty})
-                           settings.BeginInvoke(New MethodInvoker(Sub()
-                                                                      settings.Button1.PerformClick()
-                                                                      settings.Close()
-                                                                  End Sub))
-                       End Sub
-            Ui(Sub() F.FrmPOS.Button3.PerformClick())
-            OnDialog = Nothing
+            saveSettings("m2clerk", Nothing)
             Assert.Equal("False|0|False", Sql("Select GST from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select Scale_Code from [POS_Setting] where user_name='m2clerk'") & "|" & Sql("Select auto_Stock from [POS_Setting] where user_name='m2clerk'"))
         Finally
             Sql("Delete from [User] where User_Name in('m2boss','m2clerk')")
